@@ -1,0 +1,176 @@
+Option Compare Text
+Imports App.Strings
+
+Module AppSettings
+    Public ShopName As String
+    Public TaxRate As String
+    Public DefaultDiscount As Decimal
+    Public PrintCopies As Byte
+    Public CurrencyCode As String
+    Public LanguageCode As String
+    Public IsActive As Boolean
+    Public AllowBackdate As Boolean
+    Public LicenseExpiry As Date
+    Public StartDate As Date
+    Public DefaultUnit As String
+    Public RequirePassword As Boolean
+    Public SettingsKey As String = StringTable.CachedString965()
+
+    Sub Get_Company_Details()
+        ' CInt throws if the configured value is not numeric.
+        DatabaseModule.RetryCount = CInt(ConfigFile.ReadValue(StringTable.CachedString966()))
+        DatabaseModule.SharedSetting = StringTable.CachedString967()
+        Dim dt As DataTable = DatabaseModule.LoadTable(DatabaseModule.SharedSetting)
+        ' With no rows, every field keeps its earlier value and no error is raised.
+        If dt.Rows.Count > 0 Then
+            DatabaseModule.CustomerName = dt.Rows(0)(StringTable.CachedString968()).ToString
+            DatabaseModule.UserName = dt.Rows(0)(StringTable.CachedString969()).ToString
+            DatabaseModule.CompanyName = dt.Rows(0)(StringTable.CachedString970()).ToString
+            ShopName = dt.Rows(0)(StringTable.CachedString971()).ToString
+            DatabaseModule.ReleaseDate = CDate(dt.Rows(0)(StringTable.GetString87()))
+            DatabaseModule.LicenseKey = dt.Rows(0)(StringTable.CachedString972()).ToString
+            ' This branch reads ReleaseDate, so it must stay after the line that loads it. It also
+            ' overwrites the UserName loaded above.
+            If DatabaseModule.IsFirstRun Then
+                DatabaseModule.UserName = StringTable.CachedString973()
+                ' The result is ten days after ReleaseDate. A ReleaseDate at midnight on day 1
+                ' gives an ExpiryDate at midnight on day 11.
+                DatabaseModule.ExpiryDate = DatabaseModule.ReleaseDate.AddDays(10)
+                DatabaseModule.IsUpdatePending = True
+            End If
+            CurrencyCode = dt.Rows(0)(StringTable.CachedString974()).ToString
+            LanguageCode = dt.Rows(0)(StringTable.CachedString975()).ToString
+            DatabaseModule.ActivationCode = dt.Rows(0)(StringTable.CachedString976()).ToString
+            DatabaseModule.SupportEmail = dt.Rows(0)(StringTable.CachedString977()).ToString
+            DatabaseModule.MachineName = dt.Rows(0)(StringTable.CachedString978()).ToString
+            DatabaseModule.SerialToken = dt.Rows(0)(StringTable.CachedString979()).ToString
+            DatabaseModule.HostName = dt.Rows(0)(StringTable.CachedString980()).ToString
+            TaxRate = dt.Rows(0)(StringTable.CachedString981()).ToString
+            ' CDec, CBool, CByte and CDate throw on DBNull or unconvertible values. CByte also
+            ' throws when PrintCopies exceeds 255.
+            DefaultDiscount = CDec(dt.Rows(0)(StringTable.CachedString982()))
+            DefaultUnit = dt.Rows(0)(StringTable.CachedString983()).ToString
+            RequirePassword = CBool(dt.Rows(0)(StringTable.CachedString984()))
+            AllowBackdate = CBool(dt.Rows(0)(StringTable.CachedString985()))
+            PrintCopies = CByte(dt.Rows(0)(StringTable.CachedString986()))
+            StartDate = CDate(dt.Rows(0)(StringTable.CachedString987()))
+            LicenseExpiry = CDate(dt.Rows(0)(StringTable.CachedString988()))
+            IsActive = CBool(dt.Rows(0)(StringTable.CachedString989()))
+        End If
+    End Sub
+
+    Sub UpdateTitleBar()
+        ' Run this only after Get_Company_Details, because it reads UserName and ExpiryDate.
+        ' HostName is passed as the date format pattern.
+        AppState.EditorDialogs.MainForm().Text = Application.ProductName + DatabaseModule.VersionTag + StringTable.CachedString816() + DatabaseModule.UserName + StringTable.CachedString817() + Format(DatabaseModule.ExpiryDate, DatabaseModule.HostName) + StringTable.GetString318()
+    End Sub
+
+    Sub UpdateLabels(grid As DataGridView, firstLabel As ToolStripLabel, secondLabel As ToolStripLabel)
+        ' CurrentRow must be set, or this throws. Both labels use the same format pattern.
+        secondLabel.Text = Format(grid(StringTable.GetString701(), grid.CurrentRow.Index).Value, DatabaseModule.HostName + StringTable.GetString169())
+        firstLabel.Text = Format(grid(StringTable.GetString143(), grid.CurrentRow.Index).Value, DatabaseModule.HostName + StringTable.GetString169())
+    End Sub
+
+    Function IsDateInRange(value As Date) As Boolean
+        Dim result As Boolean
+        ' Both bounds are inclusive. The comparison includes the time of day, so a value later in
+        ' the day than ExpiryDate's time fails.
+        If value < StartDate Or value > DatabaseModule.ExpiryDate Then
+            MsgBox(StringTable.CachedString990() + Format(StartDate, DatabaseModule.HostName) + StringTable.CachedString991() + Format(DatabaseModule.ExpiryDate, DatabaseModule.HostName) + StringTable.GetString553(), vbInformation, StringTable.GetString90())
+            result = False
+        Else
+            result = True
+        End If
+        Return result
+    End Function
+
+    Public Function GetSettingValue(_id As String, Optional cBank_Acc_Name_Arabic As String = "") As Object
+        ' Unknown keys return the Integer 0, not Nothing.
+        Dim _Value As Object = 0
+        ' Option Compare Text makes these key matches case-insensitive.
+        Select Case _id
+            Case StringTable.CachedString992()
+                _Value = DatabaseModule.CompanyName
+            ' Several keys here are the same strings used as column names in Get_Company_Details,
+            ' so renaming one affects both.
+            Case StringTable.CachedString974()
+                _Value = CurrencyCode
+            Case StringTable.CachedString993()
+                _Value = DatabaseModule.LicenseNumber
+            Case StringTable.CachedString994()
+                _Value = DatabaseModule.UserName
+            Case StringTable.CachedString976()
+                _Value = DatabaseModule.ActivationCode
+            Case StringTable.CachedString977()
+                _Value = DatabaseModule.SupportEmail
+            Case StringTable.CachedString978()
+                _Value = DatabaseModule.MachineName
+            Case StringTable.CachedString983()
+                _Value = DefaultUnit
+            Case StringTable.CachedString980()
+                _Value = DatabaseModule.HostName
+            Case StringTable.CachedString971()
+                _Value = ShopName
+            Case StringTable.CachedString975()
+                _Value = LanguageCode
+            Case StringTable.CachedString979()
+                _Value = DatabaseModule.SerialToken
+            Case StringTable.CachedString981()
+                _Value = TaxRate
+            Case StringTable.GetString580()
+                _Value = Now
+            Case StringTable.GetString250()
+                _Value = DatabaseModule.LastImportedFile
+            Case StringTable.CachedString995()
+                _Value = DatabaseModule.ImportStatus
+            Case StringTable.CachedString996()
+                ' The optional argument is passed to the speller as its text input. When it is
+                ' omitted, the speller receives an empty string.
+                _Value = AlternateNumberSpeller.SpellNumberText(cBank_Acc_Name_Arabic)
+            Case StringTable.CachedString997()
+                _Value = NumberSpeller.SpellNumberText(cBank_Acc_Name_Arabic)
+        End Select
+        Return _Value
+    End Function
+
+    Public Sub LoadCustomerDueDay(ByVal cStock_Item_Name_ As String, Optional ByRef cItem_Barcode As String = "", Optional ByRef cItem_Measure As String = "", Optional ByRef csymbol As String = "", Optional ByRef cDue_Day As Decimal = 0)
+        ' This exit leaves every ByRef output at the caller's value.
+        If cStock_Item_Name_ = StringTable.GetString50() Then Exit Sub
+        ' Doubling single quotes keeps the name inside one quoted SQL literal, so O'Neil becomes
+        ' O''Neil.
+        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString998() + Replace(cStock_Item_Name_, "'", "''"))
+        ' With no row, the ByRef outputs are left unchanged.
+        If dt.Rows.Count > 0 Then
+            cItem_Barcode = dt.Rows(0)(StringTable.GetString272()).ToString
+            cItem_Measure = Trim(dt.Rows(0)(StringTable.CachedString999()).ToString)
+            csymbol = dt.Rows(0)(StringTable.GetString9()).ToString
+            cDue_Day = CDec(dt.Rows(0)(StringTable.CachedString1000()))
+        End If
+    End Sub
+
+    Public Sub LoadSaleDetails(ByVal cStock_Item_Name_ As String, Optional ByRef cItem_Barcode As String = "", Optional ByRef cItem_Measure As String = "", Optional ByRef csymbol As String = "", Optional ByRef cSale_Price As Decimal = 0, Optional ByRef cSale_Discount As Decimal = 0, Optional ByRef cSale_Discount_price As Decimal = 0)
+        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString1001() + Replace(cStock_Item_Name_, "'", "''"))
+        If dt.Rows.Count > 0 Then
+            ' The item name is passed ByVal, so this assignment never reaches the caller.
+            cStock_Item_Name_ = dt.Rows(0)(StringTable.GetString258()).ToString
+            cItem_Barcode = dt.Rows(0)(StringTable.GetString259()).ToString
+            cItem_Measure = dt.Rows(0)(StringTable.GetString261()).ToString
+            csymbol = dt.Rows(0)(StringTable.CachedString1002()).ToString
+            cSale_Price = CDec(dt.Rows(0)(StringTable.CachedString1003()))
+            cSale_Discount = CDec(dt.Rows(0)(StringTable.CachedString1004()))
+            cSale_Discount_price = CDec(dt.Rows(0)(StringTable.CachedString1005()))
+        End If
+    End Sub
+
+    Public Function ReadSingleValue(cItem_Barcode As String) As String
+        ' This default is returned when no row matches, after the message box is shown.
+        Dim tmpItemCode As String = StringTable.GetString102()
+        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString1006() + Replace(cItem_Barcode, "'", "''") + StringTable.GetString309())
+        If dt.Rows.Count > 0 Then
+            tmpItemCode = dt.Rows(0)(StringTable.GetString258()).ToString
+        Else
+            MsgBox(StringTable.CachedString1007() + cItem_Barcode + StringTable.CachedString1008(), vbInformation, StringTable.GetString90())
+        End If
+        Return tmpItemCode
+    End Function
+End Module

@@ -1,0 +1,56 @@
+Partial Public Class BusinessSetupForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MainTabs As System.Windows.Forms.TabControl
+    Friend WithEvents GeneralTab As System.Windows.Forms.TabPage
+    Friend WithEvents BusinessTypeLabel As System.Windows.Forms.Label
+    Friend WithEvents SaleTypeLabel As System.Windows.Forms.Label
+    Friend WithEvents DescriptionLabel As System.Windows.Forms.Label
+    Friend WithEvents CustomerNameLabel As System.Windows.Forms.Label
+    Friend WithEvents BusinessDescription As System.Windows.Forms.TextBox
+    Friend WithEvents SaleNote As System.Windows.Forms.TextBox
+    Friend WithEvents SaleNoteLabel As System.Windows.Forms.Label
+    Friend WithEvents NoteLabel As System.Windows.Forms.Label
+    Friend WithEvents PageSize As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CurrencyName As System.Windows.Forms.TextBox
+    Friend WithEvents CurrencyNameLabel As System.Windows.Forms.Label
+    Friend WithEvents CurrencyCode As System.Windows.Forms.TextBox
+    Friend WithEvents PrimaryComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PrimaryLabel As System.Windows.Forms.Label
+    Friend WithEvents SecondaryComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents SecondaryLabel As System.Windows.Forms.Label
+    Friend WithEvents TertiaryComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents TertiaryLabel As System.Windows.Forms.Label
+    Friend WithEvents QuaternaryComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents QuaternaryLabel As System.Windows.Forms.Label
+    Friend WithEvents AddressLine1Box As System.Windows.Forms.TextBox
+    Friend WithEvents AddressLine2Box As System.Windows.Forms.TextBox
+    Friend WithEvents AddressLine1Label As System.Windows.Forms.Label
+    Friend WithEvents AddressLine3Box As System.Windows.Forms.TextBox
+    Friend WithEvents AddressLine2Label As System.Windows.Forms.Label
+    Friend WithEvents AddressLine3Label As System.Windows.Forms.Label
+    Friend WithEvents QuantityUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents PhoneBox As System.Windows.Forms.TextBox
+    Friend WithEvents PhoneLabel As System.Windows.Forms.Label
+    Friend WithEvents EmailBox As System.Windows.Forms.TextBox
+    Friend WithEvents WebsiteBox As System.Windows.Forms.TextBox
+    Friend WithEvents SaveButton As System.Windows.Forms.Button
+    Friend WithEvents FaxBox As System.Windows.Forms.TextBox
+    Friend WithEvents CancelButton As System.Windows.Forms.Button
+    Friend WithEvents FaxLabel As System.Windows.Forms.Label
+    Friend WithEvents WebsiteLabel As System.Windows.Forms.Label
+    Friend WithEvents RegionComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents RegionLabel As System.Windows.Forms.Label
+    Friend WithEvents CountryLabel As System.Windows.Forms.Label
+    Friend WithEvents EmailLabel As System.Windows.Forms.Label
+    Friend WithEvents ZipLabel As System.Windows.Forms.Label
+    Friend WithEvents CityLabel As System.Windows.Forms.Label
+    Friend WithEvents StateLabel As System.Windows.Forms.Label
+    Friend WithEvents TaxLabel As System.Windows.Forms.Label
+    Friend WithEvents DiscountLabel As System.Windows.Forms.Label
+    Friend WithEvents DiscountUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents MarginLabel As System.Windows.Forms.Label
+    Friend WithEvents RateLabel As System.Windows.Forms.Label
+    Friend WithEvents RateUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TotalLabel As System.Windows.Forms.Label
+End Class
