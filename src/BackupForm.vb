@@ -10,12 +10,12 @@ Public Class BackupForm
 
     '-------------------------------------------------------------------------
     Private Sub btnCreate_Click(sender As Object, e As EventArgs) Handles BackupButton.Click
-        ' backupOK must be read after the dialog closes and before Dispose.
-        frmBackupCreate.ShowDialog()
-        If frmBackupCreate.backupOK Then 'form backup_create setelah proses OK
+        ' _saved must be read after the dialog closes and before Dispose.
+        BackupNameForm.ShowDialog()
+        If BackupNameForm._saved Then 'form backup_create setelah proses OK
             getListBackup(True)
         End If
-        frmBackupCreate.Dispose()
+        BackupNameForm.Dispose()
     End Sub
     '-------------------------------------------------------------------------
     Private Sub btnRestore_Click(sender As Object, e As EventArgs) Handles RestoreItem.Click, RestoreButton.Click

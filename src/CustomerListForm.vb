@@ -17,11 +17,11 @@ Public Class CustomerListForm
 
     Private Sub NewMenu_Click(sender As System.Object, e As System.EventArgs) Handles NewMenu.Click, NewButton.Click
 
-        My.Forms.CustomerForm.CustomerFormKode = StringTable.GetString102()
-        My.Forms.CustomerForm.CustomerFormClone = False
-        My.Forms.CustomerForm.ShowDialog()
-        If My.Forms.CustomerForm.CustomerFormReturnValidated = True Then UpdateGrid(True)
-        My.Forms.CustomerForm.Dispose()
+        My.Forms.CustomerEditForm._customerCode = StringTable.GetString102()
+        My.Forms.CustomerEditForm._isEditing = False
+        My.Forms.CustomerEditForm.ShowDialog()
+        If My.Forms.CustomerEditForm._saved = True Then UpdateGrid(True)
+        My.Forms.CustomerEditForm.Dispose()
 
     End Sub
 
@@ -29,11 +29,11 @@ Public Class CustomerListForm
 
         If CustomerGrid.Rows.Count <> 0 And EditButton.Enabled = True Then
 
-            My.Forms.CustomerForm.CustomerFormKode = CustomerGrid.Item(StringTable.GetString271(), CustomerGrid.CurrentRow.Index).Value.ToString
-            My.Forms.CustomerForm.CustomerFormClone = True
-            My.Forms.CustomerForm.ShowDialog()
-            If My.Forms.CustomerForm.CustomerFormReturnValidated = True Then UpdateGrid(True)
-            My.Forms.CustomerForm.Dispose()
+            My.Forms.CustomerEditForm._customerCode = CustomerGrid.Item(StringTable.GetString271(), CustomerGrid.CurrentRow.Index).Value.ToString
+            My.Forms.CustomerEditForm._isEditing = True
+            My.Forms.CustomerEditForm.ShowDialog()
+            If My.Forms.CustomerEditForm._saved = True Then UpdateGrid(True)
+            My.Forms.CustomerEditForm.Dispose()
 
         End If
 

@@ -218,7 +218,7 @@ Friend Module DatabaseModule
             UserName = StringTable.CachedString973
         End If
         DecimalSeparator = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
-        AppSettings.LoadSettings()
+        AppSettings.Get_Company_Details()
         AppSettings.UpdateTitleBar()
         ' This check runs after the licence load, so the licensed UserLimit replaces the default
         ' of 1. For example, with UserLimit 3 and 3 rows, startup ends.
@@ -479,17 +479,17 @@ err_:
 
     Public Function ShowEditDialog(ByVal caption As String, Optional ByVal sql As String = "", Optional ByVal table As DataTable = Nothing) As Boolean
         If sql <> StringTable.GetString102 Then table = LoadTable(sql)
-        My.Forms.TableEditForm.Caption = caption
-        My.Forms.TableEditForm.SourceTable = table
-        My.Forms.TableEditForm.ShowDialog()
-        Dim result As Boolean = My.Forms.TableEditForm.Saved
+        My.Forms.ReportPreviewForm._templatePath = caption
+        My.Forms.ReportPreviewForm._reportData = table
+        My.Forms.ReportPreviewForm.ShowDialog()
+        Dim result As Boolean = My.Forms.ReportPreviewForm._isPrinted
         ' On reopen the form is disposed and shown again with the same table. The sql is not
         ' re-run, so the table is not reloaded.
-        If My.Forms.TableEditForm.ReopenRequested Then
-            My.Forms.TableEditForm.Dispose()
+        If My.Forms.ReportPreviewForm._isPreviewing Then
+            My.Forms.ReportPreviewForm.Dispose()
             result = ShowEditDialog(caption, StringTable.GetString102, table)
         Else
-            My.Forms.TableEditForm.Dispose()
+            My.Forms.ReportPreviewForm.Dispose()
         End If
         Return result
     End Function

@@ -21,8 +21,8 @@ Module DatabaseSetup
         DatabaseModule.Connection.ConnectionString = DatabaseModule.BaseConnectionString
         DatabaseModule.Connection.Open()
         'Membuat journal_trans
-        DatabaseModule.ExecuteCommand(StringTable.CachedString881() & DatabaseModule.ProductName & StringTable.CachedString882() & DatabaseModule.ProductName & StringTable.CachedString883() & DatabaseModule.DatabaseSuffix _
-        & StringTable.GetString165() & DatabaseModule.ProductName & StringTable.CachedString884() & DatabaseModule.ProductName & StringTable.CachedString885() & DatabaseModule.DatabaseSuffix _
+        DatabaseModule.ExecuteCommand(StringTable.CachedString881() & DatabaseModule.ProductName & StringTable.CachedString882() & DatabaseModule.ProductName & StringTable.CachedString883() & DatabaseModule.DatabaseFolder _
+        & StringTable.GetString165() & DatabaseModule.ProductName & StringTable.CachedString884() & DatabaseModule.ProductName & StringTable.CachedString885() & DatabaseModule.DatabaseFolder _
         & StringTable.GetString165() & DatabaseModule.ProductName & StringTable.CachedString886())
 
         DatabaseModule.Connection.Close()
@@ -36,8 +36,8 @@ Module DatabaseSetup
         DatabaseModule.ExecuteCommand(StringTable.CachedString887() & DatabaseModule.ProductName & StringTable.CachedString888())
         DatabaseModule.ExecuteCommand(StringTable.CachedString889() & DatabaseModule.ProductName & StringTable.CachedString890())
         'Membuat journal_trans
-        DatabaseModule.ExecuteCommand(StringTable.CachedString881() & DatabaseModule.ProductName & StringTable.CachedString882() & DatabaseModule.ProductName & StringTable.CachedString883() & DatabaseModule.DatabaseSuffix _
-        & StringTable.GetString165() & DatabaseModule.ProductName & StringTable.CachedString884() & DatabaseModule.ProductName & StringTable.CachedString885() & DatabaseModule.DatabaseSuffix _
+        DatabaseModule.ExecuteCommand(StringTable.CachedString881() & DatabaseModule.ProductName & StringTable.CachedString882() & DatabaseModule.ProductName & StringTable.CachedString883() & DatabaseModule.DatabaseFolder _
+        & StringTable.GetString165() & DatabaseModule.ProductName & StringTable.CachedString884() & DatabaseModule.ProductName & StringTable.CachedString885() & DatabaseModule.DatabaseFolder _
         & StringTable.GetString165() & DatabaseModule.ProductName & StringTable.CachedString886())
         DatabaseModule.Connection.Close()
 
@@ -66,8 +66,8 @@ errHandler:
         DatabaseModule.ExecuteCommand(StringTable.CachedString887() & DatabaseModule.ProductName & StringTable.CachedString888())
 
         'Setelah instalasi selesai maka ddimasukkan ke biro
-        DatabaseModule.ExecuteCommand(StringTable.CachedString893() & DatabaseModule.ProductName & StringTable.CachedString894() & tableName & StringTable.CachedString895() & DatabaseModule.ProductName & StringTable.CachedString896() & DatabaseModule.DatabaseSuffix & StringTable.GetString165() & DatabaseModule.ProductName & _
-        StringTable.CachedString897() & DatabaseModule.ProductName & StringTable.CachedString898() & DatabaseModule.DatabaseSuffix & StringTable.GetString165() & DatabaseModule.ProductName & StringTable.CachedString899())
+        DatabaseModule.ExecuteCommand(StringTable.CachedString893() & DatabaseModule.ProductName & StringTable.CachedString894() & tableName & StringTable.CachedString895() & DatabaseModule.ProductName & StringTable.CachedString896() & DatabaseModule.DatabaseFolder & StringTable.GetString165() & DatabaseModule.ProductName & _
+        StringTable.CachedString897() & DatabaseModule.ProductName & StringTable.CachedString898() & DatabaseModule.DatabaseFolder & StringTable.GetString165() & DatabaseModule.ProductName & StringTable.CachedString899())
 
         DatabaseModule.ExecuteCommand(StringTable.CachedString887() & DatabaseModule.ProductName & StringTable.CachedString900())
 

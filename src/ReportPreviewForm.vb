@@ -120,15 +120,15 @@ Public Class ReportPreviewForm
     End Sub
 
     Private Sub btnPage_Setup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPage_Setup.Click
-        hr036.varName = _paperName
-        hr036.varLandscape = _landscape
-        hr036.ShowDialog()
+        PaperSizeDialog._selectedPaperName = _paperName
+        PaperSizeDialog._landscape = _landscape
+        PaperSizeDialog.ShowDialog()
         ' jika tekan OK 
-        If hr036.varBool Then
-            _paperName = hr036.varName
-            _paperHeight = hr036.varHeight
-            _paperWidth = hr036.varWidth
-            _landscape = hr036.varLandscape
+        If PaperSizeDialog._accepted Then
+            _paperName = PaperSizeDialog._selectedPaperName
+            _paperHeight = PaperSizeDialog._selectedHeight
+            _paperWidth = PaperSizeDialog._selectedWidth
+            _landscape = PaperSizeDialog._landscape
             ' The new page settings are written into the template's PageSize attributes. Then the
             ' preview document and control are disposed and the layout is rebuilt with the new
             ' size.
@@ -156,7 +156,7 @@ Public Class ReportPreviewForm
                 ProsesXML()
             End If
         End If
-        hr036.Dispose()
+        PaperSizeDialog.Dispose()
     End Sub
 
     Private Sub btnXDF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnXDF.Click
@@ -1492,7 +1492,7 @@ Public Class ReportPreviewForm
         ' Names with this six-character prefix read a column of the current row. Mid(sName, 7,
         ' Len(sName) - 7) drops the prefix and the final character, so a 12-character name yields
         ' the column name in characters 7 to 11. With no rows the result stays 0.
-        If Strings.Left(sName, 6) = StringTable.GetString643() Then
+        If Microsoft.VisualBasic.Strings.Left(sName, 6) = StringTable.GetString643() Then
             If _reportData.Rows.Count > 0 Then
                 vResult = _reportData.Rows(Row_Number).Item(Mid(sName, 7, Len(sName) - 7))
             End If

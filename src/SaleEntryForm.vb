@@ -202,14 +202,14 @@ Public Class SaleEntryForm
 
     Private Sub btnCustomer_ID_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCustomer_ID.Click
 
-        AppState.EditorDialogs.dh().acf = CStr(btnCustomer_ID.Tag)
-        AppState.EditorDialogs.dh().ace = True
+        AppState.EditorDialogs.dh()._selectedId = CStr(btnCustomer_ID.Tag)
+        AppState.EditorDialogs.dh()._pickMode = True
         AppState.EditorDialogs.dh().ShowDialog()
         Dim message As String
         ' The customer fields reload only when the dialog leaves acf different from GetString50.
-        If AppState.EditorDialogs.dh().acf <> StringTable.GetString50() Then
-            btnCustomer_ID.Tag = AppState.EditorDialogs.dh().acf
-            AppSettings.LoadCustomerDueDay(AppState.EditorDialogs.dh().acf, txtCustomer_Name.Text, txtDelivery_Address.Text, StringTable.GetString102(), TxtDue_Day.Value)
+        If AppState.EditorDialogs.dh()._selectedId <> StringTable.GetString50() Then
+            btnCustomer_ID.Tag = AppState.EditorDialogs.dh()._selectedId
+            AppSettings.LoadCustomerDueDay(AppState.EditorDialogs.dh()._selectedId, txtCustomer_Name.Text, txtDelivery_Address.Text, StringTable.GetString102(), TxtDue_Day.Value)
         End If
         AppState.EditorDialogs.dh().Dispose()
 
@@ -235,8 +235,8 @@ Public Class SaleEntryForm
         If Grid.Columns(e.ColumnIndex).Name = StringTable.GetString1127() Then
             ' An existing line passes its current product id to the picker; the new-row
             ' placeholder passes none.
-            If Not Grid.CurrentRow.IsNewRow Then AppState.EditorDialogs.dn().afj = Grid.Item(StringTable.GetString258(), Grid.CurrentRow.Index).Value.ToString
-            AppState.EditorDialogs.dn().afi = True
+            If Not Grid.CurrentRow.IsNewRow Then AppState.EditorDialogs.dn()._selectedId = Grid.Item(StringTable.GetString258(), Grid.CurrentRow.Index).Value.ToString
+            AppState.EditorDialogs.dn()._pickMode = True
             AppState.EditorDialogs.dn().ShowDialog()
             ' Picking on the placeholder row adds a real row, and its quantity starts at 1.
             If Grid.CurrentRow.IsNewRow Then
@@ -244,9 +244,9 @@ Public Class SaleEntryForm
                 DatabaseModule.MoveUp(Grid)
                 Grid.Item(StringTable.GetString1129(), Grid.CurrentRow.Index).Value = 1
             End If
-            Grid.Item(StringTable.GetString258(), Grid.CurrentRow.Index).Value = AppState.EditorDialogs.dn().afj
-            Grid.Item(StringTable.GetString259(), Grid.CurrentRow.Index).Value = AppState.EditorDialogs.dn().afk
-            Grid.Item(StringTable.GetString1128(), Grid.CurrentRow.Index).Value = AppState.EditorDialogs.dn().afl
+            Grid.Item(StringTable.GetString258(), Grid.CurrentRow.Index).Value = AppState.EditorDialogs.dn()._selectedId
+            Grid.Item(StringTable.GetString259(), Grid.CurrentRow.Index).Value = AppState.EditorDialogs.dn()._selectedCode
+            Grid.Item(StringTable.GetString1128(), Grid.CurrentRow.Index).Value = AppState.EditorDialogs.dn()._selectedName
             AppState.EditorDialogs.dn().Dispose()
 
             Dim productId As String = Grid.Item(StringTable.GetString258(), Grid.CurrentRow.Index).Value.ToString
@@ -689,9 +689,9 @@ Public Class SaleEntryForm
         DatabaseModule.CommitTransaction()
         If message <> StringTable.GetString102() Then MsgBox(message, MsgBoxStyle.Information, StringTable.GetString90())
 
-        ' The caller reads _saleSaved and wj to find the saved sale.
+        ' The caller reads _saleSaved and _selectedId to find the saved sale.
         _saleSaved = True
-        AppState.EditorDialogs.du().wj = _currentSaleId
+        AppState.EditorDialogs.du()._selectedId = _currentSaleId
         Me.Close()
         Exit Sub
 ' Reached only through GoTo after StartTransaction, so the rollback always matches an open

@@ -25,17 +25,17 @@ Public Class SalesForm
 
     <STAThread()>
     Public Shared Sub StartApplication()
-        Application.Run(FrmStartup)
+        Application.Run(SalesForm)
     End Sub
 
     Private Sub MnuSettingGeneral_Click(sender As Object, e As EventArgs) Handles MnuSettingGeneral.Click
-        DlgSettingGeneral.ShowDialog()
-        ' IsRefreshNeeded must be read before Dispose. Settings reload only when the dialog asks
+        BusinessSetupForm.ShowDialog()
+        ' DataSaved must be read before Dispose. Settings reload only when the dialog asks
         ' for it.
-        If DlgSettingGeneral.IsRefreshNeeded Then
-            AppSettings.Reload()
+        If BusinessSetupForm.DataSaved Then
+            AppSettings.Get_Company_Details()
         End If
-        DlgSettingGeneral.Dispose()
+        BusinessSetupForm.Dispose()
     End Sub
 
     Private Sub MnuReportSetting_Click(sender As Object, e As EventArgs) Handles MnuReportSetting.Click
@@ -51,27 +51,27 @@ Public Class SalesForm
     End Sub
 
     Private Sub MnuCustomer_Click(sender As Object, e As EventArgs) Handles MnuCustomer.Click
-        DlgCustomer.IsSelectionMode = False
-        DlgCustomer.ShowDialog()
-        DlgCustomer.Dispose()
+        CustomerListForm._pickMode = False
+        CustomerListForm.ShowDialog()
+        CustomerListForm.Dispose()
     End Sub
 
     Private Sub MnuProduct_Click(sender As Object, e As EventArgs) Handles MnuProduct.Click
-        DlgProduct.IsSelectionMode = False
-        DlgProduct.ShowDialog()
-        DlgProduct.Dispose()
+        ProductListForm._pickMode = False
+        ProductListForm.ShowDialog()
+        ProductListForm.Dispose()
     End Sub
 
     Private Sub MnuBackup_Click(sender As Object, e As EventArgs) Handles MnuBackup.Click
-        DlgBackupRestore.IsBackup = True
-        DlgBackupRestore.ShowDialog()
-        DlgBackupRestore.Dispose()
+        BackupForm._showAdvanced = True
+        BackupForm.ShowDialog()
+        BackupForm.Dispose()
     End Sub
 
     Private Sub MnuRestore_Click(sender As Object, e As EventArgs) Handles MnuRestore.Click
-        DlgBackupRestore.IsBackup = False
-        DlgBackupRestore.ShowDialog()
-        DlgBackupRestore.Dispose()
+        BackupForm._showAdvanced = False
+        BackupForm.ShowDialog()
+        BackupForm.Dispose()
     End Sub
 
     Private Sub MnuReset_Click(sender As Object, e As EventArgs) Handles MnuReset.Click
@@ -79,9 +79,9 @@ Public Class SalesForm
             If MsgBox(StringTable.CachedString784(), MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                 ' The backup dialog is offered before the reset, and the reset runs whatever that
                 ' dialog returns.
-                DlgBackupRestore.IsBackup = True
-                DlgBackupRestore.ShowDialog()
-                DlgBackupRestore.Dispose()
+                BackupForm._showAdvanced = True
+                BackupForm.ShowDialog()
+                BackupForm.Dispose()
                 DatabaseSetup.ResetDatabase()
                 MsgBox(StringTable.CachedString785(), MsgBoxStyle.Information, StringTable.GetString90())
                 ' Restart starts a new instance, and ExitThread ends this message loop.
@@ -92,18 +92,18 @@ Public Class SalesForm
     End Sub
 
     Private Sub MnuContactUs_Click(sender As Object, e As EventArgs) Handles MnuContactUs.Click
-        DlgContactUs.ShowDialog()
-        DlgContactUs.Dispose()
+        ExpiryNoticeForm.ShowDialog()
+        ExpiryNoticeForm.Dispose()
     End Sub
 
     Private Sub MnuTutorial_Click(sender As Object, e As EventArgs) Handles MnuTutorial.Click
-        DlgTutorial.ShowDialog()
-        DlgTutorial.Dispose()
+        MainForm.ShowDialog()
+        MainForm.Dispose()
     End Sub
 
     Private Sub MnuAbout_Click(sender As Object, e As EventArgs) Handles MnuAbout.Click
-        DlgAbout.ShowDialog()
-        DlgAbout.Dispose()
+        AboutForm.ShowDialog()
+        AboutForm.Dispose()
     End Sub
 
     Private Sub MnuSpecialUpdate_Click(sender As Object, e As EventArgs) Handles MnuSpecialUpdate.Click
@@ -111,29 +111,29 @@ Public Class SalesForm
     End Sub
 
     Private Sub MnuNew_Click(sender As Object, e As EventArgs) Handles MnuNew.Click, BtnNew.Click
-        DlgSales.TransactionType = strTransaction_Type
-        DlgSales.SaleId = StringTable.GetString102()
-        DlgSales.IsEdit = False
-        DlgSales.ShowDialog()
+        SaleEntryForm._customerCode = strTransaction_Type
+        SaleEntryForm._currentSaleId = StringTable.GetString102()
+        SaleEntryForm._isExistingSale = False
+        SaleEntryForm.ShowDialog()
         ' The grid reloads and reselects only when the dialog saved.
-        If DlgSales.IsSaved Then
+        If SaleEntryForm._saleSaved Then
             fn_Load_Subfolder(True)
         End If
-        DlgSales.Dispose()
+        SaleEntryForm.Dispose()
     End Sub
 
     Private Sub MnuEdit_Click(sender As Object, e As EventArgs) Handles MnuEdit.Click, BtnEdit.Click
         ' Requiring BtnEdit.Enabled means disabling the button also blocks the menu, double-click,
         ' Enter and filter-box paths.
         If Grid.Rows.Count <> 0 And BtnEdit.Enabled Then
-            DlgSales.TransactionType = strTransaction_Type
-            DlgSales.SaleId = Grid(StringTable.GetString680(), Grid.CurrentRow.Index).Value.ToString()
-            DlgSales.IsEdit = True
-            DlgSales.ShowDialog()
-            If DlgSales.IsSaved Then
+            SaleEntryForm._customerCode = strTransaction_Type
+            SaleEntryForm._currentSaleId = Grid(StringTable.GetString680(), Grid.CurrentRow.Index).Value.ToString()
+            SaleEntryForm._isExistingSale = True
+            SaleEntryForm.ShowDialog()
+            If SaleEntryForm._saleSaved Then
                 fn_Load_Subfolder(True)
             End If
-            DlgSales.Dispose()
+            SaleEntryForm.Dispose()
         End If
     End Sub
 
@@ -309,8 +309,8 @@ Public Class SalesForm
         If Not blnNoticeShown AndAlso forceReload Then
             Dim blnUpToDate As Boolean = Await UpdateService.CheckForUpdateAsync(DatabaseModule.CustomerName, DatabaseModule.IsUpdatePending)
             If Not blnUpToDate Then
-                DlgUpdate.ShowDialog()
-                DlgUpdate.Dispose()
+                SpecialUpdateCodeForm.ShowDialog()
+                SpecialUpdateCodeForm.Dispose()
             End If
         End If
     End Sub
@@ -330,7 +330,7 @@ Public Class SalesForm
         MnuAbout.Text = StringTable.CachedString815() & Application.ProductName
         Me.Text = Application.ProductName & strTitle & StringTable.CachedString816() & DatabaseModule.UserName & StringTable.CachedString817() & Format(DatabaseModule.ExpiryDate, DatabaseModule.HostName) & StringTable.GetString318()
         ' The flag is set from ten days before expiry. With expiry on the 20th it is set from the
-        ' 11th on. SalesForm_Shown shows DlgAbout when it is set.
+        ' 11th on. SalesForm_Shown shows AboutForm when it is set.
         If DatabaseModule.ExpiryDate.AddDays(-10) < Today Then
             DatabaseModule.IsUpdatePending = True
         End If
@@ -375,15 +375,15 @@ Public Class SalesForm
     Private Async Sub SalesForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Await UpdateService.CheckForUpdateAsync(DatabaseModule.CustomerName, DatabaseModule.IsUpdatePending)
         If DatabaseModule.IsUpdatePending Then
-            DlgAbout.ShowDialog()
-            DlgAbout.Dispose()
+            AboutForm.ShowDialog()
+            AboutForm.Dispose()
         End If
         ' When the config value differs from GetString50, the landing page is shown and the Help
         ' menu is opened on Tutorial.
         If ConfigFile.ReadValue(StringTable.GetString49()) <> StringTable.GetString50() Then
             MnuHelp.Select()
-            DlgLandingPage.ShowDialog()
-            DlgLandingPage.Dispose()
+            DisclaimerForm.ShowDialog()
+            DisclaimerForm.Dispose()
             MnuHelp.ShowDropDown()
             MnuTutorial.Select()
         End If
@@ -467,14 +467,14 @@ Public Class SalesForm
                     ' A null paid date means unpaid. Saving with the box unchecked writes DBNull
                     ' back.
                     If IsDBNull(dtSale.Rows(0)(StringTable.GetString698())) Then
-                        DlgPaidDate.ChkPaid.Checked = False
+                        PaymentEntryForm.chkPaid.Checked = False
                     Else
-                        DlgPaidDate.ChkPaid.Checked = True
-                        DlgPaidDate.DtPaidDate.Value = CDate(dtSale.Rows(0)(StringTable.GetString698()))
+                        PaymentEntryForm.chkPaid.Checked = True
+                        PaymentEntryForm.dtDate.Value = CDate(dtSale.Rows(0)(StringTable.GetString698()))
                     End If
-                    DlgPaidDate.TxtDescription.Text = dtSale.Rows(0)(StringTable.GetString700()).ToString()
-                    DlgPaidDate.ShowDialog()
-                    If DlgPaidDate.IsSaved Then
+                    PaymentEntryForm.txtDescription.Text = dtSale.Rows(0)(StringTable.GetString700()).ToString()
+                    PaymentEntryForm.ShowDialog()
+                    If PaymentEntryForm._confirmed Then
                         ' The calls before and after the save pass the same id and 4, with -1 here
                         ' and 1 after SaveTable. Keep any new save step between them.
                         RecordUpdater.TryUpdateRecord(_selectedId, 4, -1)
@@ -488,12 +488,12 @@ Public Class SalesForm
                             MsgBox(StringTable.CachedString823(), MsgBoxStyle.Information, StringTable.GetString90())
                             Exit Sub
                         End If
-                        If DlgPaidDate.ChkPaid.Checked Then
-                            drSale(StringTable.GetString698()) = DlgPaidDate.DtPaidDate.Value
+                        If PaymentEntryForm.chkPaid.Checked Then
+                            drSale(StringTable.GetString698()) = PaymentEntryForm.dtDate.Value
                         Else
                             drSale(StringTable.GetString698()) = DBNull.Value
                         End If
-                        drSale(StringTable.GetString700()) = DlgPaidDate.TxtDescription.Text
+                        drSale(StringTable.GetString700()) = PaymentEntryForm.txtDescription.Text
                         ' Stamping DateModified here means any other edit that read the row
                         ' earlier fails the check above.
                         drSale(StringTable.GetString701()) = DatabaseModule.GetCurrentTime()
@@ -501,7 +501,7 @@ Public Class SalesForm
                         RecordUpdater.TryUpdateRecord(_selectedId, 4, 1)
                         fn_Load_Subfolder(True)
                     End If
-                    DlgPaidDate.Dispose()
+                    PaymentEntryForm.Dispose()
                     Exit Sub
                 End If
                 MsgBox(StringTable.CachedString824(), MsgBoxStyle.Information, StringTable.GetString90())
@@ -585,13 +585,13 @@ Public Class SalesForm
     End Sub
 
     Private Sub MnuPurge_Click(sender As Object, e As EventArgs) Handles MnuPurge.Click
-        DlgPurge.ShowDialog()
-        DlgPurge.Dispose()
+        YearEndSourceForm.ShowDialog()
+        YearEndSourceForm.Dispose()
     End Sub
 
     Private Sub MnuReport_Click(sender As Object, e As EventArgs) Handles MnuReport.Click
-        DlgReport.ShowDialog()
-        DlgReport.Dispose()
+        ReportForm.ShowDialog()
+        ReportForm.Dispose()
     End Sub
 
     Private Sub ChkPrinted_CheckedChanged(sender As Object, e As EventArgs) Handles ChkPrinted.CheckedChanged

@@ -9,3 +9,9 @@ Friend Module SettingsAccessor
         End Get
     End Property
 End Module
+
+Namespace Global
+    Friend NotInheritable Class SettingsStore
+        Friend Shared ReadOnly Property ft As New SettingsStore
+    End Class
+End Namespace

@@ -1,0 +1,11 @@
+''' <summary>
+''' The report settings dialog that SalesForm opens. Its settings are not in the repository (see
+''' issue 4): it shows the product name as its title and closes.
+''' </summary>
+Public Class DlgReportSetting
+    Inherits System.Windows.Forms.Form
+
+    Private Sub DlgReportSetting_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Text = Application.ProductName
+    End Sub
+End Class
