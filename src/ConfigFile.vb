@@ -77,7 +77,7 @@ Module ConfigFile
         Dim result As String
         Dim separatorPos As Integer = InStr(line, StringTable.CachedString853(), CompareMethod.Text)
         If separatorPos > 0 Then
-            result = Right(line, Len(line) - separatorPos)
+            result = Mid(line, separatorPos + Len(StringTable.CachedString853()))
         Else
             result = StringTable.GetString102()
         End If
