@@ -93,7 +93,7 @@ Partial Class BusinessSetupForm
         Me.companyAddress = New System.Windows.Forms.TextBox()
         Me.Label82 = New System.Windows.Forms.Label()
         Me.VatFormat = New System.Windows.Forms.ComboBox()
-        Me.companyName = New System.Windows.Forms.TextBox()
+        Me.CompanyNameBox = New System.Windows.Forms.TextBox()
         Me.PriceLabel = New System.Windows.Forms.Label()
         Me.Label73 = New System.Windows.Forms.Label()
         Me.VatTextBox = New NumericTextBox()
@@ -245,7 +245,7 @@ Partial Class BusinessSetupForm
         Me.GeneralTab.Controls.Add(Me.companyAddress)
         Me.GeneralTab.Controls.Add(Me.Label82)
         Me.GeneralTab.Controls.Add(Me.VatFormat)
-        Me.GeneralTab.Controls.Add(Me.companyName)
+        Me.GeneralTab.Controls.Add(Me.CompanyNameBox)
         Me.GeneralTab.Controls.Add(Me.PriceLabel)
         Me.GeneralTab.Controls.Add(Me.Label73)
         Me.GeneralTab.Controls.Add(Me.VatTextBox)
@@ -388,16 +388,16 @@ Partial Class BusinessSetupForm
         Me.VatFormat.Size = New System.Drawing.Size(105, 21)
         Me.VatFormat.TabIndex = 13
         '
-        'companyName
+        'CompanyNameBox
         '
-        Me.companyName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.companyName.Enabled = False
-        Me.companyName.Font = New System.Drawing.Font(StringTable.GetString63(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.companyName.Location = New System.Drawing.Point(141, 17)
-        Me.companyName.MaxLength = 50
-        Me.companyName.Name = StringTable.GetString1239()
-        Me.companyName.Size = New System.Drawing.Size(264, 21)
-        Me.companyName.TabIndex = 0
+        Me.CompanyNameBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CompanyNameBox.Enabled = False
+        Me.CompanyNameBox.Font = New System.Drawing.Font(StringTable.GetString63(), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CompanyNameBox.Location = New System.Drawing.Point(141, 17)
+        Me.CompanyNameBox.MaxLength = 50
+        Me.CompanyNameBox.Name = StringTable.GetString1239()
+        Me.CompanyNameBox.Size = New System.Drawing.Size(264, 21)
+        Me.CompanyNameBox.TabIndex = 0
         '
         'PriceLabel
         '

@@ -65,7 +65,7 @@ Partial Public Class BusinessSetupForm
     Friend WithEvents vatTextBox As NumericTextBox
     Friend WithEvents companyAddress As TextBox
     Friend WithEvents label82 As Label
-    Friend WithEvents companyName As TextBox
+    Friend WithEvents CompanyNameBox As TextBox
 
     Friend WithEvents PriceLabel As System.Windows.Forms.Label
     Friend WithEvents CurrencyFormat As System.Windows.Forms.ComboBox
@@ -96,7 +96,7 @@ Partial Public Class BusinessSetupForm
 
         DatabaseModule.SharedSetting = StringTable.GetString1387()
         DatabaseModule.SettingsTable = DatabaseModule.LoadTable(DatabaseModule.SharedSetting)
-        companyName.Text = DatabaseModule.UserName
+        CompanyNameBox.Text = DatabaseModule.UserName
         companyAddress.Text = DatabaseModule.CompanyName
         TaxId.Text = AppSettings.ShopName
         BusinessDescription.Text = Trim(AppSettings.CurrencyCode)
@@ -129,9 +129,9 @@ Partial Public Class BusinessSetupForm
 
     Private Sub OnSaveClicked(sender As System.Object, e As System.EventArgs) Handles OkButton.Click
 
-        If Trim(companyName.Text) = StringTable.GetString102() Then
+        If Trim(CompanyNameBox.Text) = StringTable.GetString102() Then
             MsgBox(StringTable.GetString1388(), vbInformation, StringTable.GetString90())
-            companyName.Focus()
+            CompanyNameBox.Focus()
             Exit Sub
         End If
 
@@ -141,7 +141,7 @@ Partial Public Class BusinessSetupForm
         DatabaseModule.SettingsTable = DatabaseModule.LoadTable(StringTable.GetString1389())
 
         With DatabaseModule.SettingsTable.Rows(0)
-            .Item(StringTable.CachedString969()) = DatabaseModule.TrimOrEmpty(companyName.Text)
+            .Item(StringTable.CachedString969()) = DatabaseModule.TrimOrEmpty(CompanyNameBox.Text)
             .Item(StringTable.CachedString970()) = DatabaseModule.TrimOrEmpty(companyAddress.Text)
             .Item(StringTable.CachedString971()) = DatabaseModule.TrimOrEmpty(TaxId.Text)
             .Item(StringTable.CachedString974()) = DatabaseModule.TrimOrEmpty(BusinessDescription.Text)
