@@ -1,6 +1,6 @@
 ''' <summary>
-''' The report settings dialog that SalesForm opens. Its settings are not in the repository (see
-''' issue 4): it shows the product name as its title and closes.
+''' The report settings dialog that SalesForm opens. What it sets is not in the repository: it
+''' shows the product name as its title and closes.
 ''' </summary>
 Public Class DlgReportSetting
     Inherits System.Windows.Forms.Form
