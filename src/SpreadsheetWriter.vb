@@ -772,10 +772,10 @@ Module SpreadsheetWriter
                         cellStyles(styleIndex).FontColor = String.Format(StringTable.CachedString939(), CByte(parts(0)), CByte(parts(1)), CByte(parts(2)), CByte(parts(3))).ToUpper
                     Case StringTable.GetString630()
                         parts = Split(source.Value, StringTable.GetString306(), , CompareMethod.Text)
-                        cellStyles(styleIndex).FontColor = String.Format(StringTable.CachedString939(), CByte(parts(0)), CByte(parts(1)), CByte(parts(2)), CByte(parts(3))).ToUpper
+                        cellStyles(styleIndex).FillColor = String.Format(StringTable.CachedString939(), CByte(parts(0)), CByte(parts(1)), CByte(parts(2)), CByte(parts(3))).ToUpper
                     Case StringTable.GetString606()
                         parts = Split(source.Value, StringTable.GetString306(), , CompareMethod.Text)
-                        cellStyles(styleIndex).FontColor = String.Format(StringTable.CachedString939(), CByte(parts(0)), CByte(parts(1)), CByte(parts(2)), CByte(parts(3))).ToUpper
+                        cellStyles(styleIndex).BorderColor = String.Format(StringTable.CachedString939(), CByte(parts(0)), CByte(parts(1)), CByte(parts(2)), CByte(parts(3))).ToUpper
                     Case StringTable.GetString612()
                         Dim topCode As Integer = source.ValueAsInt
                         ' Codes -1 to 4 map to border styles; any other code leaves the side as it
