@@ -1,5 +1,3 @@
-Imports App.Strings
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class DlgMaster
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,3 @@
-Option Compare Text
-
-Imports App.Strings
-
 ''' <summary>
 ''' Edits the stored code formats of one transaction type: SalesForm sets MasterType (the type, as
 ''' SaleEntryForm passes it in _customerCode) and MasterName (the title) before showing it. The

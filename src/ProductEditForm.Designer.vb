@@ -1,5 +1,3 @@
-Imports App.Strings
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ProductEditForm
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,3 @@
-Option Compare Text
-
-Imports App.Strings
-
 ''' <summary>
 ''' Adds or edits one product for ProductListForm, which sets NewForm (the product id) and EditForm
 ''' before showing it and reads FormSaveSuccessfuly afterwards.
