@@ -20,7 +20,6 @@ Partial Class BusinessSetupForm
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.IContainer
 
-
     Friend WithEvents MainTabs As System.Windows.Forms.TabControl
     Friend WithEvents GeneralTab As System.Windows.Forms.TabPage
     Friend WithEvents BusinessTypeLabel As System.Windows.Forms.Label

@@ -206,7 +206,7 @@ Public Class SaleEntryForm
         AppState.EditorDialogs.dh()._pickMode = True
         AppState.EditorDialogs.dh().ShowDialog()
         Dim message As String
-        ' The customer fields reload only when the dialog leaves acf different from GetString50.
+        ' The customer fields reload only when the dialog leaves _selectedId different from GetString50.
         If AppState.EditorDialogs.dh()._selectedId <> StringTable.GetString50() Then
             btnCustomer_ID.Tag = AppState.EditorDialogs.dh()._selectedId
             AppSettings.LoadCustomerDueDay(AppState.EditorDialogs.dh()._selectedId, txtCustomer_Name.Text, txtDelivery_Address.Text, StringTable.GetString102(), TxtDue_Day.Value)
