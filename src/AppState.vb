@@ -3,11 +3,12 @@
 ''' </summary>
 Module AppState
     ''' <summary>
-    ''' The program's entry.
+    ''' The program's entry. When the main window's loop ends, Shutdown takes the rotating backup.
     ''' </summary>
     <STAThread()>
     Sub Main()
         SalesForm.StartApplication()
+        DatabaseModule.Shutdown()
     End Sub
 
     Friend ReadOnly Property ProductInfo As My.MyApplication
