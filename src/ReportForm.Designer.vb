@@ -270,7 +270,7 @@ Partial Class ReportForm
         Me.SelectOption2Column.DataPropertyName = StringTable.GetString242()
         Me.SelectOption2Column.FalseValue = StringTable.GetString243()
         Me.SelectOption2Column.FillWeight = 10.0!
-        Me.SelectOption2Column.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.SelectOption2Column.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.SelectOption2Column.HeaderText = StringTable.GetString244()
         Me.SelectOption2Column.Name = StringTable.GetString242()
         Me.SelectOption2Column.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
@@ -559,7 +559,7 @@ Partial Class ReportForm
         Me.SelectProductColumn.DataPropertyName = StringTable.GetString263()
         Me.SelectProductColumn.FalseValue = StringTable.GetString243()
         Me.SelectProductColumn.FillWeight = 10.0!
-        Me.SelectProductColumn.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.SelectProductColumn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.SelectProductColumn.HeaderText = StringTable.GetString244()
         Me.SelectProductColumn.Name = StringTable.GetString263()
         Me.SelectProductColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
@@ -704,7 +704,7 @@ Partial Class ReportForm
         Me.SelectCustomerColumn.DataPropertyName = StringTable.GetString276()
         Me.SelectCustomerColumn.FalseValue = StringTable.GetString243()
         Me.SelectCustomerColumn.FillWeight = 10.0!
-        Me.SelectCustomerColumn.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.SelectCustomerColumn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.SelectCustomerColumn.HeaderText = StringTable.GetString244()
         Me.SelectCustomerColumn.Name = StringTable.GetString276()
         Me.SelectCustomerColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
@@ -917,7 +917,7 @@ Partial Class ReportForm
         Me.SelectOptionColumn.DataPropertyName = StringTable.GetString295()
         Me.SelectOptionColumn.FalseValue = StringTable.GetString243()
         Me.SelectOptionColumn.FillWeight = 10.0!
-        Me.SelectOptionColumn.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.SelectOptionColumn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.SelectOptionColumn.HeaderText = StringTable.GetString244()
         Me.SelectOptionColumn.Name = StringTable.GetString295()
         Me.SelectOptionColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
