@@ -9,7 +9,7 @@ Public Class BackupForm
     Friend _sortColumn As String
 
     '-------------------------------------------------------------------------
-    Private Sub btnCreate_Click(sender As Object, e As EventArgs) Handles BackupButton.Click
+    Private Sub btnCreate_Click(sender As Object, e As EventArgs) Handles BackupButton.Click, BackupItem.Click
         ' _saved must be read after the dialog closes and before Dispose.
         BackupNameForm.ShowDialog()
         If BackupNameForm._saved Then 'form backup_create setelah proses OK
