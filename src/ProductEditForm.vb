@@ -35,6 +35,8 @@ Partial Public Class ProductEditForm
         dr.Item(StringTable.CachedString1005()) = TxtSale_Discount_Price.Value
         If EditForm = False Then DT.Rows.Add(dr)
         DatabaseModule.SaveTable(DT)
+        DT = DatabaseModule.FetchTable()
+        AppState.EditorDialogs.dn()._selectedId = DT.Rows(0).Item(StringTable.GetString258()).ToString
         FormSaveSuccessfuly = True
         Me.Close()
     End Sub
