@@ -36,7 +36,7 @@ Partial Public Class MainForm
                 If r > 0 Then
                     TutorialGrid.Rows.Add()
                     TutorialGrid(StringTable.CachedString846(), d).Value = Microsoft.VisualBasic.Strings.Left(hitung, r - 1)
-                    TutorialGrid(StringTable.CachedString848(), d).Value = Microsoft.VisualBasic.Strings.Right(hitung, Len(hitung) - r)
+                    TutorialGrid(StringTable.CachedString848(), d).Value = Mid(hitung, r + Len(StringTable.CachedString853()))
                     d = d + 1
                 End If
             Loop Until bsk.Peek = -1
