@@ -1,0 +1,34 @@
+Imports System.Globalization
+Imports System.Reflection
+Imports System.Windows.Forms
+
+Public Class NumericTextBoxTests
+    ''' <summary>Raises one of the text box's own events, as the window system would.</summary>
+    Private Sub Raise(textBox As TextBox, handler As String, e As EventArgs)
+        GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(textBox, {e})
+    End Sub
+
+    <Fact>
+    Public Sub TypedDigitsAndOneSeparatorBecomeTheValueOnLeavingAndLettersAreDropped()
+        Dim separator As String = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+        Dim form As New Form
+        Dim box As New NumericTextBox With {.DisplayFormat = "#,##0.00"}
+        form.Controls.Add(box)
+        Try
+            form.Show()
+            Dim textBox As TextBox = CType(box.Controls(0), TextBox)
+            Raise(textBox, "OnGotFocus", EventArgs.Empty)
+            For Each key As Char In "12a3" & separator & "4" & separator
+                Dim e As New KeyPressEventArgs(key)
+                Raise(textBox, "OnKeyPress", e)
+                If e.KeyChar <> vbNullChar Then textBox.SelectedText = e.KeyChar
+            Next
+            Assert.Equal("123" & separator & "4", box.GetText())
+            Raise(textBox, "OnValidated", EventArgs.Empty)
+            Assert.Equal(123.4D, box.Value)
+            Assert.Equal(123.4D.ToString("#,##0.00"), box.GetText())
+        Finally
+            form.Close()
+        End Try
+    End Sub
+End Class
