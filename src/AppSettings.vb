@@ -138,7 +138,7 @@ Module AppSettings
         If cStock_Item_Name_ = StringTable.GetString50() Then Exit Sub
         ' Doubling single quotes keeps the name inside one quoted SQL literal, so O'Neil becomes
         ' O''Neil.
-        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString998() + Replace(cStock_Item_Name_, "'", "''"))
+        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString998() + Replace(cStock_Item_Name_, "'", "''") + StringTable.GetString309())
         ' With no row, the ByRef outputs are left unchanged.
         If dt.Rows.Count > 0 Then
             cItem_Barcode = dt.Rows(0)(StringTable.GetString272()).ToString
@@ -149,7 +149,7 @@ Module AppSettings
     End Sub
 
     Public Sub LoadSaleDetails(ByVal cStock_Item_Name_ As String, Optional ByRef cItem_Barcode As String = "", Optional ByRef cItem_Measure As String = "", Optional ByRef csymbol As String = "", Optional ByRef cSale_Price As Decimal = 0, Optional ByRef cSale_Discount As Decimal = 0, Optional ByRef cSale_Discount_price As Decimal = 0)
-        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString1001() + Replace(cStock_Item_Name_, "'", "''"))
+        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString1001() + Replace(cStock_Item_Name_, "'", "''") + StringTable.GetString309())
         If dt.Rows.Count > 0 Then
             ' The item name is passed ByVal, so this assignment never reaches the caller.
             cStock_Item_Name_ = dt.Rows(0)(StringTable.GetString258()).ToString

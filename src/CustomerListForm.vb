@@ -39,6 +39,12 @@ Public Class CustomerListForm
 
     End Sub
 
+    ' Delete in a filter box edits its text; elsewhere it is the delete menu's shortcut.
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If keyData = Keys.Delete AndAlso TypeOf ActiveControl Is TextBox Then Return False
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     Private Sub DeleteItem_Click(sender As System.Object, e As System.EventArgs) Handles DeleteItem.Click, DeleteButton.Click
 
         If CustomerGrid.Rows.Count <> 0 And DeleteButton.Enabled = True Then

@@ -13,7 +13,7 @@ Partial Public Class ProductEditForm
         TxtSale_Discount.DisplayFormat = AppSettings.DefaultUnit
         TxtSale_Discount_Price.DisplayFormat = DatabaseModule.MachineName
         ' A new product loads the empty row set of the id that means no product.
-        DT = DatabaseModule.LoadTable(StringTable.CachedString1001() & If(EditForm, NewForm, StringTable.GetString50()))
+        DT = DatabaseModule.LoadTable(StringTable.CachedString1001() & If(EditForm, NewForm, StringTable.GetString50()) & StringTable.GetString309())
         If EditForm Then
             txtProduct_Code.Text = DT.Rows(0).Item(StringTable.GetString259()).ToString
             txtProduct_Name.Text = DT.Rows(0).Item(StringTable.GetString261()).ToString
