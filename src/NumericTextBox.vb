@@ -35,10 +35,10 @@ Public Class NumericTextBox
         If Not IsNumeric(e.KeyChar) And e.KeyChar <> SBDesimal And e.KeyChar <> StringTable.GetString1469() And Not IXAsc = 8 And Not IXAsc = 27 And Not IXAsc = 13 Then
             e.KeyChar = vbNullChar
         ElseIf IXAsc <> 8 Then
-            ' MaxLength counts the characters of the stored value, not the typed text, and 0
-            ' disables the cap; with MaxLength 5 and value 12345, every key but Backspace is
-            ' dropped.
-            If Len(CStr(DecimalValue)) >= Decimals And Decimals <> 0 Then
+            ' MaxLength counts the characters the typed key would join (the text less its
+            ' selection), and 0 disables the cap; with MaxLength 5 and five characters, every key
+            ' but Backspace is dropped.
+            If Len(Text1.Text) - Text1.SelectionLength >= Decimals And Decimals <> 0 Then
                 e.KeyChar = vbNullChar
             ElseIf Chr(IXAsc) = SBDesimal Then
                 ' A second decimal separator is dropped, so typing adds at most one separator.
@@ -179,9 +179,9 @@ Public Class NumericTextBox
 
                 rmDecimal = Len(MDDesimal(1))
 
-                ' The fraction digits are divided back to a fraction, e.g. "25" over 10^2 gives
-                ' 0.25.
-                Formatting = MDDesimal(0) + SBDesimal + DatabaseModule.TakeRight((CDbl(CDec(MDDesimal(1))) / 10 ^ rmDecimal).ToString, rmDecimal)
+                ' The fraction digits are divided back to a fraction written with as many
+                ' digits, e.g. "50" over 10^2 gives 0.50, so a trailing zero stays.
+                Formatting = MDDesimal(0) + SBDesimal + DatabaseModule.TakeRight((CDbl(CDec(MDDesimal(1))) / 10 ^ rmDecimal).ToString("F" & rmDecimal), rmDecimal)
 
         End Select
 
