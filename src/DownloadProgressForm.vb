@@ -61,16 +61,17 @@ Public NotInheritable Class DownloadProgressForm
         Dim hasil As Integer = 0
         Try
             hasil = Await Task.Run(Function()
-                                       Dim osi2 As New Process()
-                                       With osi2.StartInfo
-                                           .FileName = "expand.exe"
-                                           .Arguments = String.Format("""{0}""", sPath)
-                                           .Verb = "RunAs"
-                                           .UseShellExecute = True
-                                       End With
-                                       osi2.Start()
-                                       osi2.WaitForExit()
-                                       Return osi2.ExitCode
+                                       Using osi2 As New Process()
+                                           With osi2.StartInfo
+                                               .FileName = "expand.exe"
+                                               .Arguments = String.Format("""{0}""", sPath)
+                                               .Verb = "RunAs"
+                                               .UseShellExecute = True
+                                           End With
+                                           osi2.Start()
+                                           osi2.WaitForExit()
+                                           Return osi2.ExitCode
+                                       End Using
                                    End Function)
             If hasil = 0 Then
                 Me.lblStatus.Text = "Berhasil!"

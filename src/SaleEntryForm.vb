@@ -214,7 +214,8 @@ Public Class SaleEntryForm
         AppState.EditorDialogs.dh().Dispose()
 
         ' These checks only warn; the chosen customer stays. Both checks run again inside the save
-        ' transaction.
+        ' transaction. With no customer chosen there is nothing to check.
+        If btnCustomer_ID.Tag.ToString = StringTable.GetString50() Then Exit Sub
         message = StringTable.GetString102()
         If Not CheckCreditLimit(btnCustomer_ID.Tag.ToString, TxtSale_VAT_Total.Value, message) Then
             MsgBox(message, MsgBoxStyle.Information, StringTable.GetString90())
@@ -312,7 +313,7 @@ Public Class SaleEntryForm
                     Grid.Item(StringTable.GetString1128(), Grid.CurrentRow.Index).Value = description
                     ' A quantity the user already entered is kept; only an empty one defaults to
                     ' 1.
-                    If IsDBNull(Grid.Item(StringTable.GetString1129(), Grid.CurrentRow.Index).Value) Then
+                    If IsDBNull(Grid.Item(StringTable.GetString1129(), Grid.CurrentRow.Index).Value) Or IsNothing(Grid.Item(StringTable.GetString1129(), Grid.CurrentRow.Index).Value) Then
                         Grid.Item(StringTable.GetString1129(), Grid.CurrentRow.Index).Value = 1
                     End If
                     Grid.Item(StringTable.CachedString1002(), Grid.CurrentRow.Index).Value = unitName
@@ -537,8 +538,8 @@ Public Class SaleEntryForm
                 Exit Sub
             End If
 
-            If CDec(Grid(StringTable.GetString1133(), row).Value) > CDec(Grid(StringTable.GetString1131(), row).Value) Then
-                Grid.CurrentCell = Grid(StringTable.GetString1133(), row)
+            If CDec(Grid(StringTable.GetString1135(), row).Value) > CDec(Grid(StringTable.GetString1131(), row).Value) Then
+                Grid.CurrentCell = Grid(If(AppSettings.RequirePassword, StringTable.GetString1133(), StringTable.GetString1135()), row)
                 MsgBox(StringTable.GetString1206(), MsgBoxStyle.Information, StringTable.GetString90())
                 Exit Sub
             End If
@@ -550,9 +551,10 @@ Public Class SaleEntryForm
             Exit Sub
         End If
 
-        ' From here on, every failure must leave through GoTo insert_failure so the transaction is
-        ' rolled back; an Exit Sub would leave it open.
+        ' From here on, every failure must leave through insert_failure so the transaction is
+        ' rolled back; an Exit Sub would leave it open. An exception goes there too.
         DatabaseModule.StartTransaction()
+        On Error GoTo insert_failure
 
         If Not _isExistingSale Then
             ' The checks run again inside the transaction because data may have changed since the
@@ -687,6 +689,7 @@ Public Class SaleEntryForm
             End If
         End If
         DatabaseModule.CommitTransaction()
+        On Error GoTo 0
         If message <> StringTable.GetString102() Then MsgBox(message, MsgBoxStyle.Information, StringTable.GetString90())
 
         ' The caller reads _saleSaved and _selectedId to find the saved sale.
@@ -694,10 +697,11 @@ Public Class SaleEntryForm
         AppState.EditorDialogs.du()._selectedId = _currentSaleId
         Me.Close()
         Exit Sub
-' Reached only through GoTo after StartTransaction, so the rollback always matches an open
-' transaction.
+' Reached only through GoTo or an exception after StartTransaction, so the rollback always
+' matches an open transaction. An exception's description is the message shown.
 insert_failure:
         DatabaseModule.RollbackTransaction()
+        If Err.Number <> 0 Then message = Err.Description
         If message <> StringTable.GetString102() Then MsgBox(message, MsgBoxStyle.Information, StringTable.GetString90())
     End Sub
 

@@ -482,9 +482,11 @@ Public Class SalesForm
                         dtSale = DatabaseModule.LoadTable(strSQL)
                         drSale = dtSale.Rows(0)
                         ' DateModified is compared with the value read before the dialog opened.
-                        ' If another save changed the row meanwhile, the edit is dropped and a
-                        ' message is shown.
+                        ' If another save changed the row meanwhile, the edit is dropped, the
+                        ' record is restored with the matching 1 call and a message is shown.
                         If CDate(drSale(StringTable.GetString701())) <> dtModified Then
+                            RecordUpdater.TryUpdateRecord(_selectedId, 4, 1)
+                            PaymentEntryForm.Dispose()
                             MsgBox(StringTable.CachedString823(), MsgBoxStyle.Information, StringTable.GetString90())
                             Exit Sub
                         End If
@@ -557,11 +559,12 @@ Public Class SalesForm
 
     Private Sub TxtSaleValue_TextChanged(sender As Object, e As EventArgs) Handles TxtSaleValue.TextChanged
         ' Empty or non-numeric text falls back to the month filter, so only numeric text reaches
-        ' the query.
+        ' the query, written as the sale save writes a price: no group separators, one decimal
+        ' mark.
         If TxtSaleValue.Text = StringTable.GetString102() Or Not IsNumeric(TxtSaleValue.Text) Then
             Me.DtDate_ValueChanged(sender, e)
         Else
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString831() & TxtSaleValue.Text
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString831() & Replace(CDec(TxtSaleValue.Text).ToString, StringTable.GetString306(), StringTable.GetString553())
             fn_Load_Subfolder(False)
         End If
     End Sub
@@ -570,7 +573,7 @@ Public Class SalesForm
         If TxtSaleVatTotal.Text = StringTable.GetString102() Or Not IsNumeric(TxtSaleVatTotal.Text) Then
             Me.DtDate_ValueChanged(sender, e)
         Else
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString832() & TxtSaleVatTotal.Text
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString832() & Replace(CDec(TxtSaleVatTotal.Text).ToString, StringTable.GetString306(), StringTable.GetString553())
             fn_Load_Subfolder(False)
         End If
     End Sub
