@@ -54,7 +54,7 @@ Public Class ReportForm
     End Sub
     ''' <summary>
     ''' Ticking switches from the single month picker to the explicit From/To range, and unticking
-    ''' switches back.
+    ''' switches back, with From/To on the month shown again.
     ''' </summary>
     Private Sub Period_Selected(ByVal sender As Object, ByVal e As EventArgs) Handles PrintSelectedDateCheckBox.CheckedChanged
         If PrintSelectedDateCheckBox.Checked = True Then
@@ -65,6 +65,7 @@ Public Class ReportForm
             PeriodPicker.Enabled = True
             FromDatePicker.Enabled = False
             ToDatePicker.Enabled = False
+            Period(sender, e)
         End If
     End Sub
     ''' <summary>
@@ -386,19 +387,19 @@ Public Class ReportForm
                 report_query = StringTable.GetString366() & start_date & StringTable.GetString334() & end_date & Get_Product_option() & Get_Customer_Option() & StringTable.GetString367()
                 report_file = report_folder & StringTable.GetString368()
             Case StringTable.GetString369()
-                ' These two cases replace LastImportedFile with text built from the To date alone.
-                ' They also filter on today's date rather than the picked range.
+                ' These two cases replace LastImportedFile with text built from the To date alone,
+                ' and filter on that date rather than the picked range.
                 DatabaseModule.LastImportedFile = StringTable.GetString370() & Format(Me.ToDatePicker.Value, StringTable.GetString371())
                 option_criteria = Get_All_Option()
                 customer_option = Get_Customer_Option()
-                date_option = StringTable.GetString372() & Format(Today, StringTable.GetString326()) & StringTable.GetString373()
+                date_option = StringTable.GetString372() & Format(Me.ToDatePicker.Value, StringTable.GetString326()) & StringTable.GetString373()
                 report_query = StringTable.GetString374() & date_option & StringTable.GetString375() & date_option & StringTable.GetString376() & date_option & StringTable.GetString377() & date_option & StringTable.GetString378() & date_option & StringTable.GetString379() & date_option & StringTable.GetString380() & option_criteria & StringTable.GetString381() & customer_option & StringTable.GetString382()
                 report_file = report_folder & StringTable.GetString383()
             Case StringTable.GetString384()
                 DatabaseModule.LastImportedFile = StringTable.GetString370() & Format(Me.ToDatePicker.Value, StringTable.GetString371())
                 option_criteria = Get_All_Option()
                 customer_option = Get_Customer_Option()
-                date_option = StringTable.GetString372() & Format(Today, StringTable.GetString326()) & StringTable.GetString373()
+                date_option = StringTable.GetString372() & Format(Me.ToDatePicker.Value, StringTable.GetString326()) & StringTable.GetString373()
                 report_query = StringTable.GetString374() & date_option & StringTable.GetString375() & date_option & StringTable.GetString376() & date_option & StringTable.GetString377() & date_option & StringTable.GetString378() & date_option & StringTable.GetString379() & date_option & StringTable.GetString380() & option_criteria & StringTable.GetString381() & customer_option & StringTable.GetString382()
                 report_file = report_folder & StringTable.GetString385()
             Case StringTable.GetString386()

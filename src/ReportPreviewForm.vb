@@ -1457,8 +1457,8 @@ Public Class ReportPreviewForm
                                     arGetVariable(iArGetVariable).variableRawValue = AppSettings.GetSettingValue(arSource(1), "")
                                 Case StringTable.GetString520()
                                     ' Column sources read the row at Row_Number, which is 0 at
-                                    ' load, so an empty table throws here.
-                                    arGetVariable(iArGetVariable).variableRawValue = _reportData.Rows(Row_Number).Item(arSource(1))
+                                    ' load; an empty table leaves the value unset.
+                                    If _reportData.Rows.Count > Row_Number Then arGetVariable(iArGetVariable).variableRawValue = _reportData.Rows(Row_Number).Item(arSource(1))
                                 Case StringTable.GetString641()
                                     arGetVariable(iArGetVariable).variableRawValue = StringTable.GetString642()
                                 Case Else

@@ -58,6 +58,8 @@ Module SpreadsheetWriter
 
 
     Public Sub SaveWorkbook(ByVal filePath As String, ByVal source As XPathNavigator)
+        ' Each workbook starts its own shared string table.
+        sharedStrings = {}
         ' Disposing the document at End Using writes the package to filePath.
         Using document As SpreadsheetDocument = SpreadsheetDocument.Create(filePath, DocumentFormat.OpenXml.SpreadsheetDocumentType.Workbook)
             WriteDocument(document, source)

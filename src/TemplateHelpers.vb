@@ -57,7 +57,7 @@ Module TemplateHelpers
         If markerPos > 0 Then
             'hitung ada berapa digit bagian angka yang tercantum dalam nomer itu
             digitCount = 1
-            Do While InStr(markerPos + digitCount, template, StringTable.GetString303(), CompareMethod.Text) > 0 Or InStr(markerPos + digitCount, template, StringTable.GetString50(), CompareMethod.Text) > 0
+            Do While InStr(markerPos + digitCount, template, StringTable.GetString303(), CompareMethod.Text) = markerPos + digitCount Or InStr(markerPos + digitCount, template, StringTable.GetString50(), CompareMethod.Text) = markerPos + digitCount
                 digitCount = digitCount + 1
             Loop
 

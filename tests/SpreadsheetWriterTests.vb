@@ -7,8 +7,8 @@ Public Class SpreadsheetWriterTests
         Return String.Format(StringTable.CachedString939(), parts(0), parts(1), parts(2), parts(3)).ToUpper
     End Function
 
-    <Fact>
-    Public Sub SaveWorkbookWritesTheCellTextWithItsFontAndBorderColors()
+    ''' <summary>Saves a one-cell report holding the text to a new file and returns its path.</summary>
+    Private Shared Function SaveReport(text As String) As String
         Dim colors As String() = {"255,1,2,3", "255,4,5,6", "255,7,8,9"}
         ' The writer looks its elements up in the namespace GetString102.
         Dim ns As XNamespace = StringTable.GetString102()
@@ -21,7 +21,7 @@ Public Class SpreadsheetWriterTests
                 New XAttribute(StringTable.GetString630(), Join(colors(1).Split(","c), StringTable.GetString306())),
                 New XAttribute(StringTable.GetString606(), Join(colors(2).Split(","c), StringTable.GetString306())))),
             New XElement(ns + StringTable.GetString485(), New XElement(ns + StringTable.GetString486(),
-                New XAttribute(StringTable.GetString660(), "S1"), New XAttribute(StringTable.GetString670(), "Hello"),
+                New XAttribute(StringTable.GetString660(), "S1"), New XAttribute(StringTable.GetString670(), text),
                 New XAttribute(StringTable.GetString658(), 50), New XAttribute(StringTable.GetString664(), 100),
                 New XAttribute(StringTable.GetString486(), 100), New XAttribute(StringTable.GetString665(), 20))))
         Dim source = New Xml.XPath.XPathDocument(report.CreateReader()).CreateNavigator()
@@ -29,8 +29,12 @@ Public Class SpreadsheetWriterTests
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".xlsx")
 
         SpreadsheetWriter.SaveWorkbook(path, source)
+        Return path
+    End Function
 
-        Using document = SpreadsheetDocument.Open(path, False)
+    <Fact>
+    Public Sub SaveWorkbookWritesTheCellTextWithItsFontAndBorderColors()
+        Using document = SpreadsheetDocument.Open(SaveReport("Hello"), False)
             Dim part = document.WorkbookPart
             Dim cell = part.WorksheetParts.First().Worksheet.Descendants(Of Cell)().Single()
             Dim text = part.SharedStringTablePart.SharedStringTable.Elements(Of SharedStringItem)().ElementAt(CInt(cell.CellValue.Text))
@@ -40,6 +44,10 @@ Public Class SpreadsheetWriterTests
             Dim border = part.WorkbookStylesPart.Stylesheet.Borders.Elements(Of Border)().ElementAt(CInt(format.BorderId.Value))
             Assert.Equal(Color(255, 1, 2, 3), font.Color.Rgb.Value)
             Assert.Equal(Color(255, 7, 8, 9), border.LeftBorder.Color.Rgb.Value)
+        End Using
+        ' A second workbook holds only its own strings.
+        Using document = SpreadsheetDocument.Open(SaveReport("World"), False)
+            Assert.Equal({"World"}, document.WorkbookPart.SharedStringTablePart.SharedStringTable.Elements(Of SharedStringItem)().Select(Function(item) item.InnerText))
         End Using
     End Sub
 End Class

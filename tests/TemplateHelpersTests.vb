@@ -2,9 +2,10 @@ Public Class TemplateHelpersTests
     <Fact>
     Public Sub FormatDatedLabelSplitsTheTemplateAtTheCounterAndGivesTheNextNumber()
         Dim digitFormat As String = Nothing, prefix As String = Nothing, suffix As String = Nothing, result As String = Nothing
-        TemplateHelpers.FormatDatedLabel("Q" & StringTable.GetString303() & "Z", digitFormat, #1/5/2026#, prefix, suffix, 7, result)
+        ' A marker in the suffix, after other text, stays in the suffix.
+        TemplateHelpers.FormatDatedLabel("Q" & StringTable.GetString303() & "Z" & StringTable.GetString303(), digitFormat, #1/5/2026#, prefix, suffix, 7, result)
         Assert.Equal("Q", prefix)
-        Assert.EndsWith("Z", suffix)
+        Assert.EndsWith("Z" & StringTable.GetString303(), suffix)
         Assert.Equal("Q" & Format(8, digitFormat) & suffix, result)
     End Sub
 
