@@ -264,9 +264,11 @@ Public Class ReportPreviewForm
     End Sub
 
     Private Sub Null_Data(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Drops the template and data references when the form closes.
+        ' Drops the template and data references, and releases the measurement graphics, when
+        ' the form closes.
         oXML_Def = Nothing
         _reportData = Nothing
+        If cGraph IsNot Nothing Then cGraph.Dispose()
     End Sub
 
 #Region "PROSES PEMBUATAN AWAL"
@@ -338,6 +340,7 @@ Public Class ReportPreviewForm
         oDoc.DefaultPageSettings.Landscape = _landscape
         ' Text is measured with the printer's measurement graphics, so layout heights follow the
         ' metrics used when drawing.
+        If cGraph IsNot Nothing Then cGraph.Dispose()
         cGraph = oDoc.PrinterSettings.CreateMeasurementGraphics()
         cGraph.TextRenderingHint = System.Drawing.Text.TextRenderingHint.SystemDefault
         cGraph.SmoothingMode = SmoothingMode.None
@@ -764,7 +767,9 @@ Public Class ReportPreviewForm
                                 If decZoom = 1 Then
                                     imgX = Image.FromFile(oXML_DefNav.Value)
                                 Else
-                                    imgX = ResizeImage(Image.FromFile(oXML_DefNav.Value), decZoom)
+                                    Using fileImage As Image = Image.FromFile(oXML_DefNav.Value)
+                                        imgX = ResizeImage(fileImage, decZoom)
+                                    End Using
                                 End If
                                 imgX.Save(strm, Imaging.ImageFormat.Jpeg)
                                 strm.Close()
@@ -1191,8 +1196,10 @@ Public Class ReportPreviewForm
                     ' attribute therefore has to follow the font, width and value attributes in
                     ' the template element.
                     vFontStyle = CType(bBold Or bItalic Or bUnderline, FontStyle)
+                    fntField.Dispose()
                     fntField = New Font(fontName, CSng(fontSize), vFontStyle, GraphicsUnit.Point)
                     iFieldHeight = CInt(MeasureStringHeight(sDisplay, iWidth, fntField))
+                    fntField.Dispose()
                     arValue = Split(oXML_DefNav.Value, "|")
                     If arValue.Length = 1 Then
                         iValue = oXML_DefNav.ValueAsInt
@@ -1828,8 +1835,10 @@ Public Class ReportPreviewForm
                     ' The rectangle is filled and then outlined, with sx and sy as its width and
                     ' height.
                     recImg = New Rectangle(CInt(imgArr(0)) - MarginX, CInt(imgArr(1)) - MarginY, sx, sy)
-                    e.Graphics.FillRectangle(New SolidBrush(BgColor), recImg)
-                    e.Graphics.DrawRectangle(New Pen(Bcolor, TableLine_Width), recImg)
+                    Using fillBrush As New SolidBrush(BgColor), outlinePen As New Pen(Bcolor, TableLine_Width)
+                        e.Graphics.FillRectangle(fillBrush, recImg)
+                        e.Graphics.DrawRectangle(outlinePen, recImg)
+                    End Using
                 Case StringTable.GetString666()
                     oXML_ResultNav.MoveToFirstAttribute()
                     Do
@@ -1850,7 +1859,9 @@ Public Class ReportPreviewForm
                         End Select
                     Loop While oXML_ResultNav.MoveToNextAttribute
                     oXML_ResultNav.MoveToParent()
-                    DrawRectangle(e, New Pen(Bcolor, TableLine_Width), CInt(imgArr(0)) - MarginX, CInt(imgArr(1)) - MarginY, sx, sy, iRadius)
+                    Using outlinePen As New Pen(Bcolor, TableLine_Width)
+                        DrawRectangle(e, outlinePen, CInt(imgArr(0)) - MarginX, CInt(imgArr(1)) - MarginY, sx, sy, iRadius)
+                    End Using
                 Case StringTable.GetString667() 'tampilkan gambar
                     oXML_ResultNav.MoveToFirstAttribute()
                     Do
@@ -1880,6 +1891,7 @@ Public Class ReportPreviewForm
                     If sy > 0 And sx > 0 Then
                         e.Graphics.DrawImage(ImgX, CInt(imgArr(0)) - MarginX, CInt(imgArr(1)) - MarginY, sx, sy)
                     End If
+                    If ImgX IsNot Nothing Then ImgX.Dispose()
                     oXML_ResultNav.MoveToParent()
             End Select
         Loop While oXML_ResultNav.MoveToNext
@@ -2105,6 +2117,10 @@ Public Class ReportPreviewForm
                 tmpLeft = varLeft
                 tmpTop = varTop
         End Select
+        ' White means no fill, so a white background is never painted.
+        If pColor_Background <> Color.White Then
+            e.Graphics.FillRectangle(New SolidBrush(pColor_Background), tmpLeft, tmpTop, varWidth, varHeight)
+        End If
         ' Border values are DashStyle indexes, and -1 means no border. An item definition supplies
         ' them from itemX, itemY, itemWidth and itemHeight for the top, bottom, left and right
         ' edges.
@@ -2119,10 +2135,6 @@ Public Class ReportPreviewForm
         End If
         If bLineRC_WD <> -1 Then
             OnGambarLine(e, pColor_Border, bLineRC_WD, tmpLeft + varWidth, tmpTop, tmpLeft + varWidth, tmpTop + varHeight)
-        End If
-        ' White means no fill, so a white background is never painted.
-        If pColor_Background <> Color.White Then
-            e.Graphics.FillRectangle(New SolidBrush(pColor_Background), tmpLeft, tmpTop, varWidth, varHeight)
         End If
         If strData <> "" Then
             Dim drawBrush_Overlay As New SolidBrush(pColor_Foreground)
