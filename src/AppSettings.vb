@@ -62,7 +62,7 @@ Module AppSettings
     Sub UpdateTitleBar()
         ' Run this only after Get_Company_Details, because it reads UserName and ExpiryDate.
         ' HostName is passed as the date format pattern.
-        AppState.EditorDialogs.MainForm().Text = Application.ProductName + DatabaseModule.VersionTag + StringTable.CachedString816() + DatabaseModule.UserName + StringTable.CachedString817() + Format(DatabaseModule.ExpiryDate, DatabaseModule.HostName) + StringTable.GetString318()
+        My.Forms.SalesForm.Text = Application.ProductName + DatabaseModule.VersionTag + StringTable.CachedString816() + DatabaseModule.UserName + StringTable.CachedString817() + Format(DatabaseModule.ExpiryDate, DatabaseModule.HostName) + StringTable.GetString318()
     End Sub
 
     Sub UpdateLabels(grid As DataGridView, firstLabel As ToolStripLabel, secondLabel As ToolStripLabel)

@@ -25,7 +25,7 @@ Public Class BackupNameForm
 
             Me._saved = True
 
-            AppState.EditorDialogs.dd()._sortColumn = Me.txtBackup_Name.Text & StringTable.GetString177()
+            My.Forms.BackupForm._sortColumn = Me.txtBackup_Name.Text & StringTable.GetString177()
 
             Me.Close()
         End If

@@ -98,7 +98,7 @@ Partial Public Class CustomerEditForm
         'refresh dan tampilkan daftar toko 
         DT = DatabaseModule.FetchTable()
         'tampilkan Kode Toko hasil update
-        AppState.EditorDialogs.GetMainForm()._selectedId = DT.Rows(0).Item(StringTable.GetString271()).ToString
+        My.Forms.CustomerListForm._selectedId = DT.Rows(0).Item(StringTable.GetString271()).ToString
         _saved = True 'sukses cetak data 
 
         Me.Close()

@@ -36,7 +36,7 @@ Partial Public Class ProductEditForm
         If EditForm = False Then DT.Rows.Add(dr)
         DatabaseModule.SaveTable(DT)
         DT = DatabaseModule.FetchTable()
-        AppState.EditorDialogs.dn()._selectedId = DT.Rows(0).Item(StringTable.GetString258()).ToString
+        My.Forms.ProductListForm._selectedId = DT.Rows(0).Item(StringTable.GetString258()).ToString
         FormSaveSuccessfuly = True
         Me.Close()
     End Sub

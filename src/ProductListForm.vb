@@ -18,24 +18,24 @@ Public Class ProductListForm
     Private _windowResized As Boolean
 
     Private Sub NewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewItem.Click, NewButton.Click
-        AppState.EditorDialogs.fmProductSales.NewForm = StringTable.GetString102()
-        AppState.EditorDialogs.fmProductSales.EditForm = False
-        AppState.EditorDialogs.fmProductSales.ShowDialog()
-        If AppState.EditorDialogs.fmProductSales.FormSaveSuccessfuly = True Then
+        My.Forms.ProductEditForm.NewForm = StringTable.GetString102()
+        My.Forms.ProductEditForm.EditForm = False
+        My.Forms.ProductEditForm.ShowDialog()
+        If My.Forms.ProductEditForm.FormSaveSuccessfuly = True Then
             LoadData(True)
         End If
-        AppState.EditorDialogs.fmProductSales.Dispose()
+        My.Forms.ProductEditForm.Dispose()
     End Sub
 
     Private Sub EditItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditItem.Click, EditButton.Click
         If ProductGrid.Rows.Count <> 0 And EditButton.Enabled Then
-            AppState.EditorDialogs.fmProductSales.NewForm = ProductGrid.Item(StringTable.GetString258(), ProductGrid.CurrentRow.Index).Value.ToString
-            AppState.EditorDialogs.fmProductSales.EditForm = True
-            AppState.EditorDialogs.fmProductSales.ShowDialog()
-            If AppState.EditorDialogs.fmProductSales.FormSaveSuccessfuly = True Then
+            My.Forms.ProductEditForm.NewForm = ProductGrid.Item(StringTable.GetString258(), ProductGrid.CurrentRow.Index).Value.ToString
+            My.Forms.ProductEditForm.EditForm = True
+            My.Forms.ProductEditForm.ShowDialog()
+            If My.Forms.ProductEditForm.FormSaveSuccessfuly = True Then
                 LoadData(True)
             End If
-            AppState.EditorDialogs.fmProductSales.Dispose()
+            My.Forms.ProductEditForm.Dispose()
         End If
     End Sub
 

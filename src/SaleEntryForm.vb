@@ -202,16 +202,16 @@ Public Class SaleEntryForm
 
     Private Sub btnCustomer_ID_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCustomer_ID.Click
 
-        AppState.EditorDialogs.dh()._selectedId = CStr(btnCustomer_ID.Tag)
-        AppState.EditorDialogs.dh()._pickMode = True
-        AppState.EditorDialogs.dh().ShowDialog()
+        My.Forms.CustomerListForm._selectedId = CStr(btnCustomer_ID.Tag)
+        My.Forms.CustomerListForm._pickMode = True
+        My.Forms.CustomerListForm.ShowDialog()
         Dim message As String
         ' The customer fields reload only when the dialog leaves _selectedId different from GetString50.
-        If AppState.EditorDialogs.dh()._selectedId <> StringTable.GetString50() Then
-            btnCustomer_ID.Tag = AppState.EditorDialogs.dh()._selectedId
-            AppSettings.LoadCustomerDueDay(AppState.EditorDialogs.dh()._selectedId, txtCustomer_Name.Text, txtDelivery_Address.Text, StringTable.GetString102(), TxtDue_Day.Value)
+        If My.Forms.CustomerListForm._selectedId <> StringTable.GetString50() Then
+            btnCustomer_ID.Tag = My.Forms.CustomerListForm._selectedId
+            AppSettings.LoadCustomerDueDay(My.Forms.CustomerListForm._selectedId, txtCustomer_Name.Text, txtDelivery_Address.Text, StringTable.GetString102(), TxtDue_Day.Value)
         End If
-        AppState.EditorDialogs.dh().Dispose()
+        My.Forms.CustomerListForm.Dispose()
 
         ' These checks only warn; the chosen customer stays. Both checks run again inside the save
         ' transaction. With no customer chosen there is nothing to check.
@@ -236,19 +236,19 @@ Public Class SaleEntryForm
         If Grid.Columns(e.ColumnIndex).Name = StringTable.GetString1127() Then
             ' An existing line passes its current product id to the picker; the new-row
             ' placeholder passes none.
-            If Not Grid.CurrentRow.IsNewRow Then AppState.EditorDialogs.dn()._selectedId = Grid.Item(StringTable.GetString258(), Grid.CurrentRow.Index).Value.ToString
-            AppState.EditorDialogs.dn()._pickMode = True
-            AppState.EditorDialogs.dn().ShowDialog()
+            If Not Grid.CurrentRow.IsNewRow Then My.Forms.ProductListForm._selectedId = Grid.Item(StringTable.GetString258(), Grid.CurrentRow.Index).Value.ToString
+            My.Forms.ProductListForm._pickMode = True
+            My.Forms.ProductListForm.ShowDialog()
             ' Picking on the placeholder row adds a real row, and its quantity starts at 1.
             If Grid.CurrentRow.IsNewRow Then
                 Grid.Rows.Add()
                 DatabaseModule.MoveUp(Grid)
                 Grid.Item(StringTable.GetString1129(), Grid.CurrentRow.Index).Value = 1
             End If
-            Grid.Item(StringTable.GetString258(), Grid.CurrentRow.Index).Value = AppState.EditorDialogs.dn()._selectedId
-            Grid.Item(StringTable.GetString259(), Grid.CurrentRow.Index).Value = AppState.EditorDialogs.dn()._selectedCode
-            Grid.Item(StringTable.GetString1128(), Grid.CurrentRow.Index).Value = AppState.EditorDialogs.dn()._selectedName
-            AppState.EditorDialogs.dn().Dispose()
+            Grid.Item(StringTable.GetString258(), Grid.CurrentRow.Index).Value = My.Forms.ProductListForm._selectedId
+            Grid.Item(StringTable.GetString259(), Grid.CurrentRow.Index).Value = My.Forms.ProductListForm._selectedCode
+            Grid.Item(StringTable.GetString1128(), Grid.CurrentRow.Index).Value = My.Forms.ProductListForm._selectedName
+            My.Forms.ProductListForm.Dispose()
 
             Dim productId As String = Grid.Item(StringTable.GetString258(), Grid.CurrentRow.Index).Value.ToString
             Dim productCode As String = StringTable.GetString102()
@@ -694,7 +694,7 @@ Public Class SaleEntryForm
 
         ' The caller reads _saleSaved and _selectedId to find the saved sale.
         _saleSaved = True
-        AppState.EditorDialogs.du()._selectedId = _currentSaleId
+        My.Forms.SalesForm._selectedId = _currentSaleId
         Me.Close()
         Exit Sub
 ' Reached only through GoTo or an exception after StartTransaction, so the rollback always

@@ -64,7 +64,7 @@ Module SchemaInstaller
 
         DatabaseModule.SharedSetting = StringTable.CachedString923() & Replace(DatabaseModule.CustomerName, "'", "''") & StringTable.CachedString924() & Replace(DatabaseModule.UserName, "'", "''") & StringTable.CachedString925() & as_biro _
         & StringTable.CachedString926() & as_biro & StringTable.CachedString926() & as_biro & StringTable.CachedString927() _
-        & AppState.ProductInfo.Info.Version.ToString() _
+        & My.Application.Info.Version.ToString() _
         & StringTable.CachedString928()
         DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
 

@@ -3,7 +3,7 @@
 Public Class LicenseImporterTests
     <Fact>
     Public Sub ParseLicenseDataTakesTheHolderTheUserLimitAndExpiresTheDayBeforeTheLicensedMonthsEnd()
-        Dim fields As String() = {"Holder", "Company", "No-1", "Type", "Customer", AppState.ProductInfo.Info.ProductName,
+        Dim fields As String() = {"Holder", "Company", "No-1", "Type", "Customer", Global.App.Licensing.My.MyProject.Application.Info.ProductName,
                                   "3", Join({"2026", "3", "15"}, StringTable.GetString1469()), "12"}
         Assert.True(LicenseImporter.ParseLicenseData(Join(fields, StringTable.GetString305())))
         Assert.Equal("Holder", DatabaseModule.UserName)
