@@ -128,8 +128,8 @@ Module AlternateNumberSpeller
             End If
             stDesimal = StringTable.GetString1509() & stDesimal & StringTable.GetString1510()
         End If
-        ' SupportEmail comes after the decimal words here. NumberSpeller puts it between the
+        ' CurrencyName comes after the decimal words here. NumberSpeller puts it between the
         ' integer and the decimal words.
-        SpellNumberText = stAns & stDesimal & DatabaseModule.SupportEmail
+        SpellNumberText = stAns & stDesimal & DatabaseModule.CurrencyName
     End Function
 End Module

@@ -2,23 +2,23 @@ Option Compare Text
 Imports App.Strings
 
 Module AppSettings
-    Public ShopName As String
-    Public TaxRate As String
-    Public DefaultDiscount As Decimal
-    Public PrintCopies As Byte
-    Public CurrencyCode As String
-    Public LanguageCode As String
-    Public IsActive As Boolean
-    Public AllowBackdate As Boolean
-    Public LicenseExpiry As Date
+    Public TaxId As String
+    Public VatFormat As String
+    Public DefaultVat As Decimal
+    Public SaleDueDay As Byte
+    Public BusinessDescription As String
+    Public SaleNote As String
+    Public AutosaveSalePrice As Boolean
+    Public SalePriceTaxIncluded As Boolean
+    Public MinimalSearchingDate As Date
     Public StartDate As Date
-    Public DefaultUnit As String
-    Public RequirePassword As Boolean
+    Public DiscountFormat As String
+    Public UseDiscountPercent As Boolean
     Public SettingsKey As String = StringTable.CachedString965()
 
     Sub Get_Company_Details()
         ' CInt throws if the configured value is not numeric.
-        DatabaseModule.RetryCount = CInt(ConfigFile.ReadValue(StringTable.CachedString966()))
+        DatabaseModule.PageSize = CInt(ConfigFile.ReadValue(StringTable.CachedString966()))
         DatabaseModule.SharedSetting = StringTable.CachedString967()
         Dim dt As DataTable = DatabaseModule.LoadTable(DatabaseModule.SharedSetting)
         ' With no rows, every field keeps its earlier value and no error is raised.
@@ -26,7 +26,7 @@ Module AppSettings
             DatabaseModule.CustomerName = dt.Rows(0)(StringTable.CachedString968()).ToString
             DatabaseModule.UserName = dt.Rows(0)(StringTable.CachedString969()).ToString
             DatabaseModule.CompanyName = dt.Rows(0)(StringTable.CachedString970()).ToString
-            ShopName = dt.Rows(0)(StringTable.CachedString971()).ToString
+            TaxId = dt.Rows(0)(StringTable.CachedString971()).ToString
             DatabaseModule.ReleaseDate = CDate(dt.Rows(0)(StringTable.GetString87()))
             DatabaseModule.LicenseKey = dt.Rows(0)(StringTable.CachedString972()).ToString
             ' This branch reads ReleaseDate, so it must stay after the line that loads it. It also
@@ -38,37 +38,36 @@ Module AppSettings
                 DatabaseModule.ExpiryDate = DatabaseModule.ReleaseDate.AddDays(10)
                 DatabaseModule.IsUpdatePending = True
             End If
-            CurrencyCode = dt.Rows(0)(StringTable.CachedString974()).ToString
-            LanguageCode = dt.Rows(0)(StringTable.CachedString975()).ToString
-            DatabaseModule.ActivationCode = dt.Rows(0)(StringTable.CachedString976()).ToString
-            DatabaseModule.SupportEmail = dt.Rows(0)(StringTable.CachedString977()).ToString
-            DatabaseModule.MachineName = dt.Rows(0)(StringTable.CachedString978()).ToString
-            DatabaseModule.SerialToken = dt.Rows(0)(StringTable.CachedString979()).ToString
-            DatabaseModule.HostName = dt.Rows(0)(StringTable.CachedString980()).ToString
-            TaxRate = dt.Rows(0)(StringTable.CachedString981()).ToString
+            BusinessDescription = dt.Rows(0)(StringTable.CachedString974()).ToString
+            SaleNote = dt.Rows(0)(StringTable.CachedString975()).ToString
+            DatabaseModule.CurrencyCode = dt.Rows(0)(StringTable.CachedString976()).ToString
+            DatabaseModule.CurrencyName = dt.Rows(0)(StringTable.CachedString977()).ToString
+            DatabaseModule.CurrencyFormat = dt.Rows(0)(StringTable.CachedString978()).ToString
+            DatabaseModule.QuantityFormat = dt.Rows(0)(StringTable.CachedString979()).ToString
+            DatabaseModule.DateFormat = dt.Rows(0)(StringTable.CachedString980()).ToString
+            VatFormat = dt.Rows(0)(StringTable.CachedString981()).ToString
             ' CDec, CBool, CByte and CDate throw on DBNull or unconvertible values. CByte also
-            ' throws when PrintCopies exceeds 255.
-            DefaultDiscount = CDec(dt.Rows(0)(StringTable.CachedString982()))
-            DefaultUnit = dt.Rows(0)(StringTable.CachedString983()).ToString
-            RequirePassword = CBool(dt.Rows(0)(StringTable.CachedString984()))
-            AllowBackdate = CBool(dt.Rows(0)(StringTable.CachedString985()))
-            PrintCopies = CByte(dt.Rows(0)(StringTable.CachedString986()))
+            ' throws when SaleDueDay exceeds 255.
+            DefaultVat = CDec(dt.Rows(0)(StringTable.CachedString982()))
+            DiscountFormat = dt.Rows(0)(StringTable.CachedString983()).ToString
+            UseDiscountPercent = CBool(dt.Rows(0)(StringTable.CachedString984()))
+            SalePriceTaxIncluded = CBool(dt.Rows(0)(StringTable.CachedString985()))
+            SaleDueDay = CByte(dt.Rows(0)(StringTable.CachedString986()))
             StartDate = CDate(dt.Rows(0)(StringTable.CachedString987()))
-            LicenseExpiry = CDate(dt.Rows(0)(StringTable.CachedString988()))
-            IsActive = CBool(dt.Rows(0)(StringTable.CachedString989()))
+            MinimalSearchingDate = CDate(dt.Rows(0)(StringTable.CachedString988()))
+            AutosaveSalePrice = CBool(dt.Rows(0)(StringTable.CachedString989()))
         End If
     End Sub
 
     Sub UpdateTitleBar()
         ' Run this only after Get_Company_Details, because it reads UserName and ExpiryDate.
-        ' HostName is passed as the date format pattern.
-        My.Forms.SalesForm.Text = Application.ProductName + DatabaseModule.VersionTag + StringTable.CachedString816() + DatabaseModule.UserName + StringTable.CachedString817() + Format(DatabaseModule.ExpiryDate, DatabaseModule.HostName) + StringTable.GetString318()
+        My.Forms.SalesForm.Text = Application.ProductName + DatabaseModule.VersionTag + StringTable.CachedString816() + DatabaseModule.UserName + StringTable.CachedString817() + Format(DatabaseModule.ExpiryDate, DatabaseModule.DateFormat) + StringTable.GetString318()
     End Sub
 
     Sub UpdateLabels(grid As DataGridView, firstLabel As ToolStripLabel, secondLabel As ToolStripLabel)
         ' CurrentRow must be set, or this throws. Both labels use the same format pattern.
-        secondLabel.Text = Format(grid(StringTable.GetString701(), grid.CurrentRow.Index).Value, DatabaseModule.HostName + StringTable.GetString169())
-        firstLabel.Text = Format(grid(StringTable.GetString143(), grid.CurrentRow.Index).Value, DatabaseModule.HostName + StringTable.GetString169())
+        secondLabel.Text = Format(grid(StringTable.GetString701(), grid.CurrentRow.Index).Value, DatabaseModule.DateFormat + StringTable.GetString169())
+        firstLabel.Text = Format(grid(StringTable.GetString143(), grid.CurrentRow.Index).Value, DatabaseModule.DateFormat + StringTable.GetString169())
     End Sub
 
     Function IsDateInRange(value As Date) As Boolean
@@ -76,7 +75,7 @@ Module AppSettings
         ' Both bounds are inclusive. The comparison includes the time of day, so a value later in
         ' the day than ExpiryDate's time fails.
         If value < StartDate Or value > DatabaseModule.ExpiryDate Then
-            MsgBox(StringTable.CachedString990() + Format(StartDate, DatabaseModule.HostName) + StringTable.CachedString991() + Format(DatabaseModule.ExpiryDate, DatabaseModule.HostName) + StringTable.GetString553(), vbInformation, StringTable.GetString90())
+            MsgBox(StringTable.CachedString990() + Format(StartDate, DatabaseModule.DateFormat) + StringTable.CachedString991() + Format(DatabaseModule.ExpiryDate, DatabaseModule.DateFormat) + StringTable.GetString553(), vbInformation, StringTable.GetString90())
             result = False
         Else
             result = True
@@ -94,29 +93,29 @@ Module AppSettings
             ' Several keys here are the same strings used as column names in Get_Company_Details,
             ' so renaming one affects both.
             Case StringTable.CachedString974()
-                _Value = CurrencyCode
+                _Value = BusinessDescription
             Case StringTable.CachedString993()
                 _Value = DatabaseModule.LicenseNumber
             Case StringTable.CachedString994()
                 _Value = DatabaseModule.UserName
             Case StringTable.CachedString976()
-                _Value = DatabaseModule.ActivationCode
+                _Value = DatabaseModule.CurrencyCode
             Case StringTable.CachedString977()
-                _Value = DatabaseModule.SupportEmail
+                _Value = DatabaseModule.CurrencyName
             Case StringTable.CachedString978()
-                _Value = DatabaseModule.MachineName
+                _Value = DatabaseModule.CurrencyFormat
             Case StringTable.CachedString983()
-                _Value = DefaultUnit
+                _Value = DiscountFormat
             Case StringTable.CachedString980()
-                _Value = DatabaseModule.HostName
+                _Value = DatabaseModule.DateFormat
             Case StringTable.CachedString971()
-                _Value = ShopName
+                _Value = TaxId
             Case StringTable.CachedString975()
-                _Value = LanguageCode
+                _Value = SaleNote
             Case StringTable.CachedString979()
-                _Value = DatabaseModule.SerialToken
+                _Value = DatabaseModule.QuantityFormat
             Case StringTable.CachedString981()
-                _Value = TaxRate
+                _Value = VatFormat
             Case StringTable.GetString580()
                 _Value = Now
             Case StringTable.GetString250()

@@ -65,7 +65,7 @@ Public Class BackupForm
     Private Sub BackupForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = Application.ProductName + StringTable.GetString168()
         ' This replaces the designer's date format for the date column at load.
-        BackupGrid.Columns(StringTable.GetString143()).DefaultCellStyle.Format = DatabaseModule.HostName + StringTable.GetString169()
+        BackupGrid.Columns(StringTable.GetString143()).DefaultCellStyle.Format = DatabaseModule.DateFormat + StringTable.GetString169()
         ' Backup and restore controls are mutually exclusive. _showAdvanced must be set before the
         ' form loads.
         BackupButton.Visible = _showAdvanced

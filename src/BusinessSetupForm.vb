@@ -98,30 +98,30 @@ Partial Public Class BusinessSetupForm
         DatabaseModule.SettingsTable = DatabaseModule.LoadTable(DatabaseModule.SharedSetting)
         CompanyNameBox.Text = DatabaseModule.UserName
         companyAddress.Text = DatabaseModule.CompanyName
-        TaxId.Text = AppSettings.ShopName
-        BusinessDescription.Text = Trim(AppSettings.CurrencyCode)
-        SaleNote.Text = Trim(AppSettings.LanguageCode)
+        TaxId.Text = AppSettings.TaxId
+        BusinessDescription.Text = Trim(AppSettings.BusinessDescription)
+        SaleNote.Text = Trim(AppSettings.SaleNote)
 
-        PageSize.Value = DatabaseModule.RetryCount
-        SaleDueDay.Value = CInt(AppSettings.PrintCopies)
+        PageSize.Value = DatabaseModule.PageSize
+        SaleDueDay.Value = CInt(AppSettings.SaleDueDay)
 
         MinimalInputDate.Value = AppSettings.StartDate
-        MinimalSearchingDate.Value = AppSettings.LicenseExpiry
+        MinimalSearchingDate.Value = AppSettings.MinimalSearchingDate
 
-        CurrencyCode.Text = DatabaseModule.ActivationCode
-        CurrencyName.Text = DatabaseModule.SupportEmail
+        CurrencyCode.Text = DatabaseModule.CurrencyCode
+        CurrencyName.Text = DatabaseModule.CurrencyName
 
-        AutosaveSalePrice.Checked = AppSettings.IsActive
+        AutosaveSalePrice.Checked = AppSettings.AutosaveSalePrice
 
-        CurrencyFormat.SelectedItem = DatabaseModule.MachineName
-        QuantityFormat.SelectedItem = DatabaseModule.SerialToken
-        DateFormat.SelectedItem = DatabaseModule.HostName
-        VatFormat.SelectedItem = AppSettings.TaxRate
-        VatTextBox.DisplayFormat = AppSettings.TaxRate
-        VatTextBox.Value = AppSettings.DefaultDiscount
-        DiscountFormat.SelectedItem = AppSettings.DefaultUnit
-        UseDiscountPercent.Checked = AppSettings.RequirePassword
-        SalePriceTaxIncluded.Checked = AppSettings.AllowBackdate
+        CurrencyFormat.SelectedItem = DatabaseModule.CurrencyFormat
+        QuantityFormat.SelectedItem = DatabaseModule.QuantityFormat
+        DateFormat.SelectedItem = DatabaseModule.DateFormat
+        VatFormat.SelectedItem = AppSettings.VatFormat
+        VatTextBox.DisplayFormat = AppSettings.VatFormat
+        VatTextBox.Value = AppSettings.DefaultVat
+        DiscountFormat.SelectedItem = AppSettings.DiscountFormat
+        UseDiscountPercent.Checked = AppSettings.UseDiscountPercent
+        SalePriceTaxIncluded.Checked = AppSettings.SalePriceTaxIncluded
 
     End Sub
 

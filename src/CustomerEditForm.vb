@@ -17,7 +17,7 @@ Partial Public Class CustomerEditForm
         _saved = False
 
         'atur format angka agar hanya menerima uang (tambahi , dan .)
-        TxtCredit_Limit.DisplayFormat = DatabaseModule.MachineName
+        TxtCredit_Limit.DisplayFormat = DatabaseModule.CurrencyFormat
 
         If _isEditing = False Then
             'mode baru

@@ -190,11 +190,11 @@ Public Class CustomerListForm
         PrintCustomLabelMenu.Visible = My.Computer.FileSystem.FileExists(Application.StartupPath & StringTable.CachedString1043())
 
         CustomerGrid.AutoGenerateColumns = False
-        CustomerGrid.Columns.Item(StringTable.CachedString1016()).DefaultCellStyle.Format = DatabaseModule.MachineName
-        CustomerGrid.Columns.Item(StringTable.CachedString1018()).DefaultCellStyle.Format = DatabaseModule.MachineName
+        CustomerGrid.Columns.Item(StringTable.CachedString1016()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
+        CustomerGrid.Columns.Item(StringTable.CachedString1018()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
         CustomerGrid.Columns.Item(StringTable.CachedString1020()).DefaultCellStyle.Format = StringTable.CachedString1046()
 
-        WhereClause = StringTable.CachedString818() & DatabaseModule.RetryCount.ToString & StringTable.CachedString1047()
+        WhereClause = StringTable.CachedString818() & DatabaseModule.PageSize.ToString & StringTable.CachedString1047()
         OrderValue = StringTable.GetString301()
         SearchValue = StringTable.GetString102()
         UpdateGrid(False)

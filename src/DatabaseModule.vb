@@ -9,7 +9,7 @@ Friend Module DatabaseModule
     Public ServerName As String = StringTable.GetString1422
     Public InstanceName As String = StringTable.GetString1423
     Public SharedSetting, DecimalSeparator, ReportTitle As String
-    Public RetryCount As Integer
+    Public PageSize As Integer
     Public ReleaseDate, ExpiryDate As Date
     Public CustomerName As String = StringTable.GetString50
     Public UserName As String = StringTable.GetString102
@@ -22,11 +22,11 @@ Friend Module DatabaseModule
     Public ImportStatus As String
     Public IsAdminMode As Boolean
     Public IsTrialMode As Boolean
-    Public MachineName As String
-    Public HostName As String
-    Public SerialToken As String
-    Public ActivationCode As String
-    Public SupportEmail As String
+    Public CurrencyFormat As String
+    Public DateFormat As String
+    Public QuantityFormat As String
+    Public CurrencyCode As String
+    Public CurrencyName As String
     Public IsFirstRun As Boolean
     Public IsUpdatePending As Boolean = False
     Public LicenseFields() As String

@@ -124,11 +124,11 @@ Module NumberSpeller
         stAns = SpellInteger(parts(0))
         Select Case stAns
             Case StringTable.GetString102()
-                stAns = StringTable.GetString1486() & DatabaseModule.SupportEmail
+                stAns = StringTable.GetString1486() & DatabaseModule.CurrencyName
             Case StringTable.GetString1487()
-                stAns = stAns & DatabaseModule.SupportEmail
+                stAns = stAns & DatabaseModule.CurrencyName
             Case Else
-                stAns = stAns & DatabaseModule.SupportEmail & StringTable.GetString660()
+                stAns = stAns & DatabaseModule.CurrencyName & StringTable.GetString660()
         End Select
         If parts.Length > 1 Then
             stDesimal = SpellInteger(parts(1))

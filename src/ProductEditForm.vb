@@ -9,9 +9,9 @@ Partial Public Class ProductEditForm
 
     Private Sub ProductEditForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FormSaveSuccessfuly = False
-        TxtSale_Price.DisplayFormat = DatabaseModule.MachineName
-        TxtSale_Discount.DisplayFormat = AppSettings.DefaultUnit
-        TxtSale_Discount_Price.DisplayFormat = DatabaseModule.MachineName
+        TxtSale_Price.DisplayFormat = DatabaseModule.CurrencyFormat
+        TxtSale_Discount.DisplayFormat = AppSettings.DiscountFormat
+        TxtSale_Discount_Price.DisplayFormat = DatabaseModule.CurrencyFormat
         ' A new product loads the empty row set of the id that means no product.
         DT = DatabaseModule.LoadTable(StringTable.CachedString1001() & If(EditForm, NewForm, StringTable.GetString50()) & StringTable.GetString309())
         If EditForm Then

@@ -89,15 +89,15 @@ Public Class ProductListForm
         Me.Text = Application.ProductName & StringTable.CachedString1102()
         ' Only the designer columns, bound by DataPropertyName, appear.
         ProductGrid.AutoGenerateColumns = False
-        ProductGrid.Columns.Item(StringTable.CachedString1003()).DefaultCellStyle.Format = DatabaseModule.MachineName
-        ProductGrid.Columns.Item(StringTable.CachedString1004()).DefaultCellStyle.Format = AppSettings.DefaultUnit
+        ProductGrid.Columns.Item(StringTable.CachedString1003()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
+        ProductGrid.Columns.Item(StringTable.CachedString1004()).DefaultCellStyle.Format = AppSettings.DiscountFormat
         ' The discount column and the discounted-price column are driven by the same setting with
         ' opposite values, so exactly one of them is shown.
-        ProductGrid.Columns.Item(StringTable.CachedString1004()).Visible = AppSettings.RequirePassword
-        ProductGrid.Columns.Item(StringTable.CachedString1005()).DefaultCellStyle.Format = DatabaseModule.MachineName
-        ProductGrid.Columns.Item(StringTable.CachedString1005()).Visible = Not (AppSettings.RequirePassword)
+        ProductGrid.Columns.Item(StringTable.CachedString1004()).Visible = AppSettings.UseDiscountPercent
+        ProductGrid.Columns.Item(StringTable.CachedString1005()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
+        ProductGrid.Columns.Item(StringTable.CachedString1005()).Visible = Not (AppSettings.UseDiscountPercent)
         ' The query is built once; LoadData always appends the filter and then the order clause.
-        _selectQuery = StringTable.CachedString1103() & DatabaseModule.RetryCount.ToString() & StringTable.CachedString1104()
+        _selectQuery = StringTable.CachedString1103() & DatabaseModule.PageSize.ToString() & StringTable.CachedString1104()
         _orderClause = StringTable.GetString299()
         _filterClause = StringTable.GetString102()
         LoadData(False)

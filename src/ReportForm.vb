@@ -342,7 +342,7 @@ Public Class ReportForm
         start_date = StringTable.GetString325() & Format(Me.FromDatePicker.Value, StringTable.GetString326()) & StringTable.GetString327()
         end_date = StringTable.GetString325() & Format(Me.ToDatePicker.Value, StringTable.GetString326()) & StringTable.GetString328()
         DatabaseModule.ImportStatus = Me.MainGrid.Item(StringTable.GetString104(), Me.MainGrid.CurrentRow.Index).Value.ToString
-        DatabaseModule.LastImportedFile = Format(Me.FromDatePicker.Value, DatabaseModule.HostName) & StringTable.GetString329() & Format(Me.ToDatePicker.Value, DatabaseModule.HostName)
+        DatabaseModule.LastImportedFile = Format(Me.FromDatePicker.Value, DatabaseModule.DateFormat) & StringTable.GetString329() & Format(Me.ToDatePicker.Value, DatabaseModule.DateFormat)
         Dim customer_option As String, date_option As String, report_folder As String
         ' The hidden Custom column chooses between the two report folders under the startup path.
         If CBool(Me.MainGrid.Item(StringTable.GetString106(), Me.MainGrid.CurrentRow.Index).Value) Then

@@ -153,9 +153,9 @@ Public Class SaleEntryForm
         If _currentSaleId = StringTable.GetString102() Then
             _isExistingSale = False
             cboStatus.SelectedIndex = 0
-            txtSale_Note.Text = AppSettings.LanguageCode
-            TxtVAT.Value = AppSettings.DefaultDiscount
-            chkTax_Included.Checked = AppSettings.AllowBackdate
+            txtSale_Note.Text = AppSettings.SaleNote
+            TxtVAT.Value = AppSettings.DefaultVat
+            chkTax_Included.Checked = AppSettings.SalePriceTaxIncluded
         Else
             ' Must be set before LoadSale. Setting dtSale_Date there raises ValueChanged, which
             ' regenerates the code only while _isExistingSale is False.
@@ -170,27 +170,27 @@ Public Class SaleEntryForm
         _saleSaved = False
 
         Grid.AutoGenerateColumns = False
-        Grid.Columns(StringTable.GetString1129()).DefaultCellStyle.Format = DatabaseModule.SerialToken
-        Grid.Columns(StringTable.GetString1131()).DefaultCellStyle.Format = DatabaseModule.MachineName
-        Grid.Columns(StringTable.GetString1133()).DefaultCellStyle.Format = AppSettings.DefaultUnit
+        Grid.Columns(StringTable.GetString1129()).DefaultCellStyle.Format = DatabaseModule.QuantityFormat
+        Grid.Columns(StringTable.GetString1131()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
+        Grid.Columns(StringTable.GetString1133()).DefaultCellStyle.Format = AppSettings.DiscountFormat
         ' Exactly one of the two discount columns is visible: the factor column when
-        ' RequirePassword is True, the per-unit discount price column otherwise.
-        Grid.Columns(StringTable.GetString1133()).Visible = AppSettings.RequirePassword
-        Grid.Columns(StringTable.GetString1135()).DefaultCellStyle.Format = DatabaseModule.MachineName
-        Grid.Columns(StringTable.GetString1135()).Visible = Not AppSettings.RequirePassword
-        Grid.Columns(StringTable.GetString1136()).DefaultCellStyle.Format = DatabaseModule.MachineName
+        ' UseDiscountPercent is True, the per-unit discount price column otherwise.
+        Grid.Columns(StringTable.GetString1133()).Visible = AppSettings.UseDiscountPercent
+        Grid.Columns(StringTable.GetString1135()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
+        Grid.Columns(StringTable.GetString1135()).Visible = Not AppSettings.UseDiscountPercent
+        Grid.Columns(StringTable.GetString1136()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
 
-        dtSale_Date.CustomFormat = DatabaseModule.HostName
+        dtSale_Date.CustomFormat = DatabaseModule.DateFormat
 
         TxtDue_Day.DisplayFormat = StringTable.CachedString1046()
-        txtSubTotal.DisplayFormat = DatabaseModule.MachineName
-        TxtAdditional_Discount.DisplayFormat = DatabaseModule.MachineName
-        TxtSale_Total.DisplayFormat = DatabaseModule.MachineName
-        TxtVAT.DisplayFormat = AppSettings.TaxRate
-        TxtSale_Value.DisplayFormat = DatabaseModule.MachineName
-        TxtVAT_Total.DisplayFormat = DatabaseModule.MachineName
-        TxtSale_VAT_Total.DisplayFormat = DatabaseModule.MachineName
-        txtDP_SO.DisplayFormat = DatabaseModule.MachineName
+        txtSubTotal.DisplayFormat = DatabaseModule.CurrencyFormat
+        TxtAdditional_Discount.DisplayFormat = DatabaseModule.CurrencyFormat
+        TxtSale_Total.DisplayFormat = DatabaseModule.CurrencyFormat
+        TxtVAT.DisplayFormat = AppSettings.VatFormat
+        TxtSale_Value.DisplayFormat = DatabaseModule.CurrencyFormat
+        TxtVAT_Total.DisplayFormat = DatabaseModule.CurrencyFormat
+        TxtSale_VAT_Total.DisplayFormat = DatabaseModule.CurrencyFormat
+        txtDP_SO.DisplayFormat = DatabaseModule.CurrencyFormat
     End Sub
     Private Sub dtSale_Date_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtSale_Date.ValueChanged
         ' Only a new sale gets its code rebuilt from the date; an existing sale keeps its stored
@@ -539,7 +539,7 @@ Public Class SaleEntryForm
             End If
 
             If CDec(Grid(StringTable.GetString1135(), row).Value) > CDec(Grid(StringTable.GetString1131(), row).Value) Then
-                Grid.CurrentCell = Grid(If(AppSettings.RequirePassword, StringTable.GetString1133(), StringTable.GetString1135()), row)
+                Grid.CurrentCell = Grid(If(AppSettings.UseDiscountPercent, StringTable.GetString1133(), StringTable.GetString1135()), row)
                 MsgBox(StringTable.GetString1206(), MsgBoxStyle.Information, StringTable.GetString90())
                 Exit Sub
             End If
@@ -682,7 +682,7 @@ Public Class SaleEntryForm
 
         If Not _isExistingSale Then
             TemplateHelpers.SaveNumberedEntry(_customerCode, _formatId, txtSale_Code.Text, _codePrefix, _codeSuffix)
-            If AppSettings.IsActive Then
+            If AppSettings.AutosaveSalePrice Then
                 For row = 0 To Grid.Rows.Count - 2
                     DatabaseModule.ExecuteCommand(StringTable.GetString1219() & Replace(CDec(Grid(StringTable.GetString1131(), row).Value).ToString, StringTable.GetString306(), StringTable.GetString553(), 1, -1, CompareMethod.Text) & StringTable.GetString1220() & CLng(Grid(StringTable.GetString258(), row).Value).ToString)
                 Next

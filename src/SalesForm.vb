@@ -328,7 +328,7 @@ Public Class SalesForm
             MnuSettingGeneral_Click(sender, e)
         End If
         MnuAbout.Text = StringTable.CachedString815() & Application.ProductName
-        Me.Text = Application.ProductName & strTitle & StringTable.CachedString816() & DatabaseModule.UserName & StringTable.CachedString817() & Format(DatabaseModule.ExpiryDate, DatabaseModule.HostName) & StringTable.GetString318()
+        Me.Text = Application.ProductName & strTitle & StringTable.CachedString816() & DatabaseModule.UserName & StringTable.CachedString817() & Format(DatabaseModule.ExpiryDate, DatabaseModule.DateFormat) & StringTable.GetString318()
         ' The flag is set from ten days before expiry. With expiry on the 20th it is set from the
         ' 11th on. SalesForm_Shown shows AboutForm when it is set.
         If DatabaseModule.ExpiryDate.AddDays(-10) < Today Then
@@ -342,16 +342,16 @@ Public Class SalesForm
 
         ' Only the designer columns show, each bound through its DataPropertyName.
         Grid.AutoGenerateColumns = False
-        ' The two date columns take their format from HostName and the four amount columns from
-        ' MachineName. The title's expiry date also uses HostName.
-        Grid.Columns(StringTable.GetString682()).DefaultCellStyle.Format = DatabaseModule.HostName
-        Grid.Columns(StringTable.GetString698()).DefaultCellStyle.Format = DatabaseModule.HostName
-        Grid.Columns(StringTable.GetString687()).DefaultCellStyle.Format = DatabaseModule.MachineName
-        Grid.Columns(StringTable.GetString689()).DefaultCellStyle.Format = DatabaseModule.MachineName
-        Grid.Columns(StringTable.GetString691()).DefaultCellStyle.Format = DatabaseModule.MachineName
-        Grid.Columns(StringTable.GetString693()).DefaultCellStyle.Format = DatabaseModule.MachineName
+        ' The two date columns take their format from DateFormat and the four amount columns from
+        ' CurrencyFormat. The title's expiry date also uses DateFormat.
+        Grid.Columns(StringTable.GetString682()).DefaultCellStyle.Format = DatabaseModule.DateFormat
+        Grid.Columns(StringTable.GetString698()).DefaultCellStyle.Format = DatabaseModule.DateFormat
+        Grid.Columns(StringTable.GetString687()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
+        Grid.Columns(StringTable.GetString689()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
+        Grid.Columns(StringTable.GetString691()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
+        Grid.Columns(StringTable.GetString693()).DefaultCellStyle.Format = DatabaseModule.CurrencyFormat
 
-        strSQL_Main = StringTable.CachedString818() & DatabaseModule.RetryCount.ToString() & StringTable.CachedString819()
+        strSQL_Main = StringTable.CachedString818() & DatabaseModule.PageSize.ToString() & StringTable.CachedString819()
         strSQL_Sort = StringTable.CachedString820()
         ' Setting the first day of the month fires DtDate_ValueChanged, which builds the filter
         ' and loads the grid. strSQL_Main and strSQL_Sort must already be set above.
@@ -513,7 +513,7 @@ Public Class SalesForm
 
     Private Sub DtDate_ValueChanged(sender As Object, e As EventArgs) Handles DtDate.ValueChanged
         ' Only the month and year of DtDate are used, so the day picked does not matter.
-        strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString826() & CStr(DtDate.Value.Month) & StringTable.CachedString827() & CStr(DtDate.Value.Year)
+        strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString826() & CStr(DtDate.Value.Month) & StringTable.CachedString827() & CStr(DtDate.Value.Year)
         fn_Load_Subfolder(False)
     End Sub
 
@@ -529,7 +529,7 @@ Public Class SalesForm
         Else
             ' Replace runs from position 1 with count -1, so every occurrence is replaced,
             ' matching case-insensitively.
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString828() & Replace(TxtCode.Text, StringTable.GetString309(), StringTable.GetString310(), 1, -1, CompareMethod.Text) & StringTable.GetString311()
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString828() & Replace(TxtCode.Text, StringTable.GetString309(), StringTable.GetString310(), 1, -1, CompareMethod.Text) & StringTable.GetString311()
             fn_Load_Subfolder(False)
         End If
 
@@ -539,7 +539,7 @@ Public Class SalesForm
         If TxtName.Text = StringTable.GetString102() Then
             Me.DtDate_ValueChanged(sender, e)
         Else
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString829() & Replace(TxtName.Text, StringTable.GetString309(), StringTable.GetString310(), 1, -1, CompareMethod.Text) & StringTable.GetString311()
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString829() & Replace(TxtName.Text, StringTable.GetString309(), StringTable.GetString310(), 1, -1, CompareMethod.Text) & StringTable.GetString311()
             fn_Load_Subfolder(False)
         End If
 
@@ -553,7 +553,7 @@ Public Class SalesForm
 
         ' Index 0 removes the status filter, and index n filters on status n - 1. Index 2 filters
         ' on status 1.
-        strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString830() & CStr(CboStatus.SelectedIndex - 1)
+        strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString830() & CStr(CboStatus.SelectedIndex - 1)
         fn_Load_Subfolder(False)
     End Sub
 
@@ -564,7 +564,7 @@ Public Class SalesForm
         If TxtSaleValue.Text = StringTable.GetString102() Or Not IsNumeric(TxtSaleValue.Text) Then
             Me.DtDate_ValueChanged(sender, e)
         Else
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString831() & Replace(CDec(TxtSaleValue.Text).ToString, StringTable.GetString306(), StringTable.GetString553())
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString831() & Replace(CDec(TxtSaleValue.Text).ToString, StringTable.GetString306(), StringTable.GetString553())
             fn_Load_Subfolder(False)
         End If
     End Sub
@@ -573,7 +573,7 @@ Public Class SalesForm
         If TxtSaleVatTotal.Text = StringTable.GetString102() Or Not IsNumeric(TxtSaleVatTotal.Text) Then
             Me.DtDate_ValueChanged(sender, e)
         Else
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString832() & Replace(CDec(TxtSaleVatTotal.Text).ToString, StringTable.GetString306(), StringTable.GetString553())
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString832() & Replace(CDec(TxtSaleVatTotal.Text).ToString, StringTable.GetString306(), StringTable.GetString553())
             fn_Load_Subfolder(False)
         End If
     End Sub
@@ -582,7 +582,7 @@ Public Class SalesForm
         If TxtReceiptDescription.Text = StringTable.GetString102() Then
             Me.DtDate_ValueChanged(sender, e)
         Else
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString833() & Replace(TxtReceiptDescription.Text, StringTable.GetString309(), StringTable.GetString310(), 1, -1, CompareMethod.Text) & StringTable.GetString311()
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString833() & Replace(TxtReceiptDescription.Text, StringTable.GetString309(), StringTable.GetString310(), 1, -1, CompareMethod.Text) & StringTable.GetString311()
             fn_Load_Subfolder(False)
         End If
     End Sub
@@ -601,27 +601,27 @@ Public Class SalesForm
         ' Unchecking applies the opposite clause rather than clearing the filter. Changing the
         ' date clears it.
         If ChkPrinted.Checked Then
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString834()
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString834()
         Else
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString835()
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString835()
         End If
         fn_Load_Subfolder(False)
     End Sub
 
     Private Sub ChkDoPrinted_CheckedChanged(sender As Object, e As EventArgs) Handles ChkDoPrinted.CheckedChanged
         If ChkDoPrinted.Checked Then
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString836()
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString836()
         Else
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString837()
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString837()
         End If
         fn_Load_Subfolder(False)
     End Sub
 
     Private Sub ChkPaid_CheckedChanged(sender As Object, e As EventArgs) Handles ChkPaid.CheckedChanged
         If ChkPaid.Checked Then
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString838()
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString838()
         Else
-            strSQL_Filter = StringTable.CachedString825() & AppSettings.LicenseExpiry.ToString(StringTable.GetString326()) & StringTable.CachedString839()
+            strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString839()
         End If
         fn_Load_Subfolder(False)
     End Sub

@@ -2,7 +2,7 @@ Public Class AppSettingsTests
     <Fact>
     Public Sub UpdateTitleBarTitlesTheMainWindowWithTheHolderAndExpiry()
         DatabaseModule.UserName = "Holder"
-        DatabaseModule.HostName = "yyyy-MM-dd"
+        DatabaseModule.DateFormat = "yyyy-MM-dd"
         DatabaseModule.ExpiryDate = #3/14/2027#
         AppSettings.UpdateTitleBar()
         Assert.Contains("Holder" & StringTable.CachedString817() & "2027-03-14", Global.App.Licensing.My.MyProject.Forms.SalesForm.Text)
