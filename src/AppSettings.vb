@@ -19,8 +19,7 @@ Module AppSettings
     Sub Get_Company_Details()
         ' CInt throws if the configured value is not numeric.
         DatabaseModule.PageSize = CInt(ConfigFile.ReadValue(StringTable.CachedString966()))
-        DatabaseModule.SharedSetting = StringTable.CachedString967()
-        Dim dt As DataTable = DatabaseModule.LoadTable(DatabaseModule.SharedSetting)
+        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString967())
         ' With no rows, every field keeps its earlier value and no error is raised.
         If dt.Rows.Count > 0 Then
             DatabaseModule.CustomerName = dt.Rows(0)(StringTable.CachedString968()).ToString
@@ -119,9 +118,9 @@ Module AppSettings
             Case StringTable.GetString580()
                 _Value = Now
             Case StringTable.GetString250()
-                _Value = DatabaseModule.LastImportedFile
+                _Value = DatabaseModule.ReportPeriod
             Case StringTable.CachedString995()
-                _Value = DatabaseModule.ImportStatus
+                _Value = DatabaseModule.ReportName
             Case StringTable.CachedString996()
                 ' The optional argument is passed to the speller as its text input. When it is
                 ' omitted, the speller receives an empty string.

@@ -94,8 +94,7 @@ Partial Public Class BusinessSetupForm
         ' Initializing title
         Me.Text = System.Windows.Forms.Application.ProductName & StringTable.GetString1386()
 
-        DatabaseModule.SharedSetting = StringTable.GetString1387()
-        DatabaseModule.SettingsTable = DatabaseModule.LoadTable(DatabaseModule.SharedSetting)
+        DatabaseModule.SettingsTable = DatabaseModule.LoadTable(StringTable.GetString1387())
         CompanyNameBox.Text = DatabaseModule.UserName
         companyAddress.Text = DatabaseModule.CompanyName
         TaxId.Text = AppSettings.TaxId

@@ -66,12 +66,12 @@ Public Class CustomerListForm
         Dim Criteria As String
         Dim ReportPath As String = StringTable.GetString102()
 
-        DatabaseModule.ReportTitle = GetSelectedIds()
-        If DatabaseModule.ReportTitle <> StringTable.GetString102() Then
-            DatabaseModule.LastImportedFile = StringTable.GetString370() & Format(Now, StringTable.GetString371())
-            DatabaseModule.ImportStatus = StringTable.CachedString1036()
-            DatabaseModule.ReportTitle = StringTable.GetString322() & DatabaseModule.ReportTitle & StringTable.GetString318()
-            Criteria = StringTable.CachedString1037() & DatabaseModule.ReportTitle & StringTable.GetString358()
+        DatabaseModule.SelectedIds = GetSelectedIds()
+        If DatabaseModule.SelectedIds <> StringTable.GetString102() Then
+            DatabaseModule.ReportPeriod = StringTable.GetString370() & Format(Now, StringTable.GetString371())
+            DatabaseModule.ReportName = StringTable.CachedString1036()
+            DatabaseModule.SelectedIds = StringTable.GetString322() & DatabaseModule.SelectedIds & StringTable.GetString318()
+            Criteria = StringTable.CachedString1037() & DatabaseModule.SelectedIds & StringTable.GetString358()
 
             Select Case FileType
                 Case 0
@@ -80,7 +80,7 @@ Public Class CustomerListForm
                     ReportPath = Application.StartupPath & StringTable.CachedString1039()
             End Select
 
-            If DatabaseModule.ShowEditDialog(ReportPath, Criteria, Nothing) Then
+            If DatabaseModule.ShowReport(ReportPath, Criteria, Nothing) Then
                 ConfigFile.WriteValue(StringTable.CachedString1040(), FileType.ToString)
             End If
         End If
@@ -116,8 +116,8 @@ Public Class CustomerListForm
         Dim Criteria As String
         Dim ReportPath As String = StringTable.GetString102()
 
-        DatabaseModule.ReportTitle = GetSelectedIds()
-        Criteria = StringTable.CachedString1041() & DatabaseModule.ReportTitle & StringTable.GetString301()
+        DatabaseModule.SelectedIds = GetSelectedIds()
+        Criteria = StringTable.CachedString1041() & DatabaseModule.SelectedIds & StringTable.GetString301()
 
         Select Case FileType
             Case 0
@@ -126,8 +126,8 @@ Public Class CustomerListForm
                 ReportPath = Application.StartupPath & StringTable.CachedString1043()
         End Select
 
-        DatabaseModule.ImportStatus = StringTable.CachedString1044()
-        DatabaseModule.ShowEditDialog(ReportPath, Criteria, Nothing)
+        DatabaseModule.ReportName = StringTable.CachedString1044()
+        DatabaseModule.ShowReport(ReportPath, Criteria, Nothing)
 
     End Sub
 

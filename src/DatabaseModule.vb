@@ -8,7 +8,7 @@ Friend Module DatabaseModule
     Public FullConnectionString, BaseConnectionString, ProductName, DatabaseFolder, DataFolder, DocumentsFolder, DatabaseName As String
     Public ServerName As String = StringTable.GetString1422
     Public InstanceName As String = StringTable.GetString1423
-    Public SharedSetting, DecimalSeparator, ReportTitle As String
+    Public DecimalSeparator, SelectedIds As String
     Public PageSize As Integer
     Public ReleaseDate, ExpiryDate As Date
     Public CustomerName As String = StringTable.GetString50
@@ -18,8 +18,8 @@ Friend Module DatabaseModule
     Public LicenseType As String = StringTable.GetString102
     Public ConfigFilePath As String
     Public BackupNote As String
-    Public LastImportedFile As String
-    Public ImportStatus As String
+    Public ReportPeriod As String
+    Public ReportName As String
     Public IsAdminMode As Boolean
     Public IsTrialMode As Boolean
     Public CurrencyFormat As String
@@ -477,9 +477,9 @@ err_:
         Return current
     End Function
 
-    Public Function ShowEditDialog(ByVal caption As String, Optional ByVal sql As String = "", Optional ByVal table As DataTable = Nothing) As Boolean
+    Public Function ShowReport(ByVal templatePath As String, Optional ByVal sql As String = "", Optional ByVal table As DataTable = Nothing) As Boolean
         If sql <> StringTable.GetString102 Then table = LoadTable(sql)
-        My.Forms.ReportPreviewForm._templatePath = caption
+        My.Forms.ReportPreviewForm._templatePath = templatePath
         My.Forms.ReportPreviewForm._reportData = table
         My.Forms.ReportPreviewForm.ShowDialog()
         Dim result As Boolean = My.Forms.ReportPreviewForm._isPrinted
@@ -487,7 +487,7 @@ err_:
         ' re-run, so the table is not reloaded.
         If My.Forms.ReportPreviewForm._isPreviewing Then
             My.Forms.ReportPreviewForm.Dispose()
-            result = ShowEditDialog(caption, StringTable.GetString102, table)
+            result = ShowReport(templatePath, StringTable.GetString102, table)
         Else
             My.Forms.ReportPreviewForm.Dispose()
         End If

@@ -60,7 +60,7 @@ Public Class ProductListForm
 
     Private Sub PrintItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintItem.Click, PrintButton.Click
         Dim Param As String = StringTable.CachedString1100()
-        DatabaseModule.ShowEditDialog(Application.StartupPath & StringTable.CachedString1101(), Param, Nothing)
+        DatabaseModule.ShowReport(Application.StartupPath & StringTable.CachedString1101(), Param, Nothing)
     End Sub
 
     Private Sub ContentPanel_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContentPanel.SizeChanged

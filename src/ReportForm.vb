@@ -341,8 +341,8 @@ Public Class ReportForm
         ' each one.
         start_date = StringTable.GetString325() & Format(Me.FromDatePicker.Value, StringTable.GetString326()) & StringTable.GetString327()
         end_date = StringTable.GetString325() & Format(Me.ToDatePicker.Value, StringTable.GetString326()) & StringTable.GetString328()
-        DatabaseModule.ImportStatus = Me.MainGrid.Item(StringTable.GetString104(), Me.MainGrid.CurrentRow.Index).Value.ToString
-        DatabaseModule.LastImportedFile = Format(Me.FromDatePicker.Value, DatabaseModule.DateFormat) & StringTable.GetString329() & Format(Me.ToDatePicker.Value, DatabaseModule.DateFormat)
+        DatabaseModule.ReportName = Me.MainGrid.Item(StringTable.GetString104(), Me.MainGrid.CurrentRow.Index).Value.ToString
+        DatabaseModule.ReportPeriod = Format(Me.FromDatePicker.Value, DatabaseModule.DateFormat) & StringTable.GetString329() & Format(Me.ToDatePicker.Value, DatabaseModule.DateFormat)
         Dim customer_option As String, date_option As String, report_folder As String
         ' The hidden Custom column chooses between the two report folders under the startup path.
         If CBool(Me.MainGrid.Item(StringTable.GetString106(), Me.MainGrid.CurrentRow.Index).Value) Then
@@ -387,16 +387,16 @@ Public Class ReportForm
                 report_query = StringTable.GetString366() & start_date & StringTable.GetString334() & end_date & Get_Product_option() & Get_Customer_Option() & StringTable.GetString367()
                 report_file = report_folder & StringTable.GetString368()
             Case StringTable.GetString369()
-                ' These two cases replace LastImportedFile with text built from the To date alone,
+                ' These two cases replace ReportPeriod with text built from the To date alone,
                 ' and filter on that date rather than the picked range.
-                DatabaseModule.LastImportedFile = StringTable.GetString370() & Format(Me.ToDatePicker.Value, StringTable.GetString371())
+                DatabaseModule.ReportPeriod = StringTable.GetString370() & Format(Me.ToDatePicker.Value, StringTable.GetString371())
                 option_criteria = Get_All_Option()
                 customer_option = Get_Customer_Option()
                 date_option = StringTable.GetString372() & Format(Me.ToDatePicker.Value, StringTable.GetString326()) & StringTable.GetString373()
                 report_query = StringTable.GetString374() & date_option & StringTable.GetString375() & date_option & StringTable.GetString376() & date_option & StringTable.GetString377() & date_option & StringTable.GetString378() & date_option & StringTable.GetString379() & date_option & StringTable.GetString380() & option_criteria & StringTable.GetString381() & customer_option & StringTable.GetString382()
                 report_file = report_folder & StringTable.GetString383()
             Case StringTable.GetString384()
-                DatabaseModule.LastImportedFile = StringTable.GetString370() & Format(Me.ToDatePicker.Value, StringTable.GetString371())
+                DatabaseModule.ReportPeriod = StringTable.GetString370() & Format(Me.ToDatePicker.Value, StringTable.GetString371())
                 option_criteria = Get_All_Option()
                 customer_option = Get_Customer_Option()
                 date_option = StringTable.GetString372() & Format(Me.ToDatePicker.Value, StringTable.GetString326()) & StringTable.GetString373()
@@ -404,7 +404,7 @@ Public Class ReportForm
                 report_file = report_folder & StringTable.GetString385()
             Case StringTable.GetString386()
                 option_criteria = Get_All_Option()
-                DatabaseModule.LastImportedFile = StringTable.GetString387() & Format(Me.FromDatePicker.Value, StringTable.GetString72())
+                DatabaseModule.ReportPeriod = StringTable.GetString387() & Format(Me.FromDatePicker.Value, StringTable.GetString72())
                 date_option = StringTable.GetString388()
                 ' Only the year of the month picker is used here. The From/To range does not enter
                 ' this query.
@@ -412,7 +412,7 @@ Public Class ReportForm
                 report_file = report_folder & StringTable.GetString394()
             Case StringTable.GetString395()
                 option_criteria = Get_All_Option()
-                DatabaseModule.LastImportedFile = StringTable.GetString387() & Format(Me.FromDatePicker.Value, StringTable.GetString72())
+                DatabaseModule.ReportPeriod = StringTable.GetString387() & Format(Me.FromDatePicker.Value, StringTable.GetString72())
                 customer_option = Get_Customer_Option()
                 date_option = StringTable.GetString396()
                 report_query = StringTable.GetString397() & date_option & StringTable.GetString398() & date_option & StringTable.GetString399() & date_option & StringTable.GetString400() & date_option & StringTable.GetString401() & date_option & StringTable.GetString402() & date_option & StringTable.GetString403() & date_option & StringTable.GetString404() & date_option & StringTable.GetString405() & date_option & StringTable.GetString406() & date_option & StringTable.GetString407() & date_option & StringTable.GetString408() & date_option & StringTable.GetString409() & option_criteria & StringTable.GetString410() & CStr(Me.PeriodPicker.Value.Year) & customer_option & StringTable.GetString411()
@@ -422,7 +422,7 @@ Public Class ReportForm
         If report_query <> StringTable.GetString102() Then
             report_data = DatabaseModule.LoadTable(report_query)
         End If
-        DatabaseModule.ShowEditDialog(report_file, StringTable.GetString102(), report_data)
+        DatabaseModule.ShowReport(report_file, StringTable.GetString102(), report_data)
     End Sub
 #End Region
 End Class

@@ -179,17 +179,17 @@ Public Class SalesForm
         Dim strSQL As String
         Dim strTemplate As String = StringTable.GetString102()
         If Grid.Rows.Count <> 0 Then
-            ' ReportTitle carries this id list into the existence check, the report query and the
+            ' SelectedIds carries this id list into the existence check, the report query and the
             ' update run after printing. All three must see the same selection.
-            DatabaseModule.ReportTitle = GetSelectedIds()
-            strSQL = StringTable.CachedString792() & DatabaseModule.ReportTitle
+            DatabaseModule.SelectedIds = GetSelectedIds()
+            strSQL = StringTable.CachedString792() & DatabaseModule.SelectedIds
             dtDataTable = DatabaseModule.LoadTable(strSQL)
             If dtDataTable.Rows.Count = 0 Then
                 MsgBox(StringTable.CachedString793(), MsgBoxStyle.Information, StringTable.GetString90())
                 Exit Sub
             End If
-            DatabaseModule.ImportStatus = StringTable.CachedString794()
-            strSQL = StringTable.CachedString795() & DatabaseModule.ReportTitle & StringTable.CachedString796()
+            DatabaseModule.ReportName = StringTable.CachedString794()
+            strSQL = StringTable.CachedString795() & DatabaseModule.SelectedIds & StringTable.CachedString796()
             Select Case bytType
                 Case 0
                     strTemplate = Application.StartupPath & StringTable.CachedString797()
@@ -198,8 +198,8 @@ Public Class SalesForm
             End Select
             ' The update runs and the grid reloads only when the dialog returns True. A cancelled
             ' print leaves the rows as they were.
-            If DatabaseModule.ShowEditDialog(strTemplate, strSQL, Nothing) Then
-                strSQL = StringTable.CachedString799() & DatabaseModule.ReportTitle
+            If DatabaseModule.ShowReport(strTemplate, strSQL, Nothing) Then
+                strSQL = StringTable.CachedString799() & DatabaseModule.SelectedIds
                 DatabaseModule.ExecuteCommand(strSQL)
                 ' The current id is saved before the reload so fn_Load_Subfolder can select the
                 ' same row again.
@@ -221,15 +221,15 @@ Public Class SalesForm
         Dim strSQL As String
         Dim strTemplate As String = StringTable.GetString102()
         If Grid.Rows.Count <> 0 Then
-            DatabaseModule.ReportTitle = GetSelectedIds()
-            strSQL = StringTable.CachedString792() & DatabaseModule.ReportTitle
+            DatabaseModule.SelectedIds = GetSelectedIds()
+            strSQL = StringTable.CachedString792() & DatabaseModule.SelectedIds
             dtDataTable = DatabaseModule.LoadTable(strSQL)
             If dtDataTable.Rows.Count = 0 Then
                 MsgBox(StringTable.CachedString800(), MsgBoxStyle.Information, StringTable.GetString90())
                 Exit Sub
             End If
-            DatabaseModule.ImportStatus = StringTable.CachedString801()
-            strSQL = StringTable.CachedString802() & DatabaseModule.ReportTitle & StringTable.GetString335()
+            DatabaseModule.ReportName = StringTable.CachedString801()
+            strSQL = StringTable.CachedString802() & DatabaseModule.SelectedIds & StringTable.GetString335()
             Select Case bytType
                 Case 0
                     strTemplate = Application.StartupPath & StringTable.CachedString803()
@@ -243,8 +243,8 @@ Public Class SalesForm
             ' The chosen type is saved before the dialog opens, so BtnPrint repeats it even if
             ' this print is cancelled.
             ConfigFile.WriteValue(StringTable.CachedString807(), bytType.ToString())
-            If DatabaseModule.ShowEditDialog(strTemplate, strSQL, Nothing) Then
-                DatabaseModule.ExecuteCommand(StringTable.CachedString808() & DatabaseModule.ReportTitle)
+            If DatabaseModule.ShowReport(strTemplate, strSQL, Nothing) Then
+                DatabaseModule.ExecuteCommand(StringTable.CachedString808() & DatabaseModule.SelectedIds)
                 _selectedId = Grid(StringTable.GetString680(), Grid.CurrentRow.Index).Value.ToString()
                 fn_Load_Subfolder(True)
             End If
@@ -280,16 +280,16 @@ Public Class SalesForm
 
     Private Sub MnuPrintReceipt_Click(sender As Object, e As EventArgs) Handles MnuPrintReceipt.Click
         If Grid.Rows.Count <> 0 Then
-            DatabaseModule.ReportTitle = GetSelectedIds()
-            Dim strSQL As String = StringTable.CachedString792() & DatabaseModule.ReportTitle
+            DatabaseModule.SelectedIds = GetSelectedIds()
+            Dim strSQL As String = StringTable.CachedString792() & DatabaseModule.SelectedIds
             dtDataTable = DatabaseModule.LoadTable(strSQL)
             If dtDataTable.Rows.Count = 0 Then
                 MsgBox(StringTable.CachedString800(), MsgBoxStyle.Information, StringTable.GetString90())
                 Exit Sub
             End If
-            DatabaseModule.ImportStatus = StringTable.CachedString809()
-            strSQL = StringTable.CachedString810() & DatabaseModule.ReportTitle & StringTable.GetString358()
-            If DatabaseModule.ShowEditDialog(Application.StartupPath & StringTable.CachedString811(), strSQL, Nothing) Then
+            DatabaseModule.ReportName = StringTable.CachedString809()
+            strSQL = StringTable.CachedString810() & DatabaseModule.SelectedIds & StringTable.GetString358()
+            If DatabaseModule.ShowReport(Application.StartupPath & StringTable.CachedString811(), strSQL, Nothing) Then
                 _selectedId = Grid(StringTable.GetString680(), Grid.CurrentRow.Index).Value.ToString()
                 fn_Load_Subfolder(True)
             End If

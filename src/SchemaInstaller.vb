@@ -19,54 +19,39 @@ Module SchemaInstaller
 
         as_biro = StringTable.GetString309() & Format(Today, StringTable.GetString326()) & StringTable.CachedString908()
 
-        DatabaseModule.SharedSetting = StringTable.CachedString909()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString909())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString910()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString910())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString911()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString911())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString912()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString912())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString913()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString913())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString914()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString914())
 
 
-        DatabaseModule.SharedSetting = StringTable.CachedString915()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString915())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString916()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString916())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString917()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString917())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString918()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString918())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString919()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString919())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString920()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString920())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString921()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString921())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString922()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        DatabaseModule.ExecuteCommand(StringTable.CachedString922())
 
-        DatabaseModule.SharedSetting = StringTable.CachedString923() & Replace(DatabaseModule.CustomerName, "'", "''") & StringTable.CachedString924() & Replace(DatabaseModule.UserName, "'", "''") & StringTable.CachedString925() & as_biro _
+        DatabaseModule.ExecuteCommand(StringTable.CachedString923() & Replace(DatabaseModule.CustomerName, "'", "''") & StringTable.CachedString924() & Replace(DatabaseModule.UserName, "'", "''") & StringTable.CachedString925() & as_biro _
         & StringTable.CachedString926() & as_biro & StringTable.CachedString926() & as_biro & StringTable.CachedString927() _
         & My.Application.Info.Version.ToString() _
-        & StringTable.CachedString928()
-        DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+        & StringTable.CachedString928())
 
     End Sub
 End Module

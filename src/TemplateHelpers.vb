@@ -21,9 +21,7 @@ Module TemplateHelpers
         If IsNumeric(counterText) Then
             'dapatkan no_id dari urutan
             'ambil tabel no_id
-            DatabaseModule.SharedSetting = StringTable.CachedString856() & counterText & StringTable.CachedString857() & key & StringTable.CachedString858() & value
-
-            DatabaseModule.ExecuteCommand(DatabaseModule.SharedSetting)
+            DatabaseModule.ExecuteCommand(StringTable.CachedString856() & counterText & StringTable.CachedString857() & key & StringTable.CachedString858() & value)
             'update no_id dengan no_id baru
             ConfigFile.WriteValue(key, value)
         End If
