@@ -6,7 +6,7 @@ Public Class BackupForm
     Dim filepath As String
     Friend _showAdvanced As Boolean
     Friend _isInitialized As Boolean
-    Friend _sortColumn As String
+    Friend _selectedFile As String
 
     '-------------------------------------------------------------------------
     Private Sub btnCreate_Click(sender As Object, e As EventArgs) Handles BackupButton.Click, BackupItem.Click
@@ -89,8 +89,8 @@ Public Class BackupForm
             BackupGrid.Item(StringTable.GetString143(), rowBackup).Value = ResultList(rowBackup).LastWriteTime
         Next
         If BackupGrid.Rows.Count > 0 Then
-            ' Only after a create does this reselect the row whose file name matches _sortColumn.
-            If lastRow Then DatabaseModule.SelectRowByValue(BackupGrid, StringTable.GetString141(), _sortColumn)
+            ' Only after a create does this reselect the row whose file name matches _selectedFile.
+            If lastRow Then DatabaseModule.SelectRowByValue(BackupGrid, StringTable.GetString141(), _selectedFile)
         End If
     End Sub
     '-------------------------------------------------------------------------

@@ -25,7 +25,7 @@ Public Class BackupNameForm
 
             Me._saved = True
 
-            My.Forms.BackupForm._sortColumn = Me.txtBackup_Name.Text & StringTable.GetString177()
+            My.Forms.BackupForm._selectedFile = Me.txtBackup_Name.Text & StringTable.GetString177()
 
             Me.Close()
         End If

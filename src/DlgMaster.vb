@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Edits the stored code formats of one transaction type: SalesForm sets MasterType (the type, as
-''' SaleEntryForm passes it in _customerCode) and MasterName (the title) before showing it. The
+''' SaleEntryForm passes it in _transactionType) and MasterName (the title) before showing it. The
 ''' list is the one SaleEntryForm's format menu reads.
 ''' </summary>
 Partial Public Class DlgMaster

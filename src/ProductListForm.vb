@@ -18,10 +18,10 @@ Public Class ProductListForm
     Private _windowResized As Boolean
 
     Private Sub NewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewItem.Click, NewButton.Click
-        My.Forms.ProductEditForm.NewForm = StringTable.GetString102()
-        My.Forms.ProductEditForm.EditForm = False
+        My.Forms.ProductEditForm._productId = StringTable.GetString102()
+        My.Forms.ProductEditForm._isEditing = False
         My.Forms.ProductEditForm.ShowDialog()
-        If My.Forms.ProductEditForm.FormSaveSuccessfuly = True Then
+        If My.Forms.ProductEditForm._saved = True Then
             LoadData(True)
         End If
         My.Forms.ProductEditForm.Dispose()
@@ -29,10 +29,10 @@ Public Class ProductListForm
 
     Private Sub EditItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditItem.Click, EditButton.Click
         If ProductGrid.Rows.Count <> 0 And EditButton.Enabled Then
-            My.Forms.ProductEditForm.NewForm = ProductGrid.Item(StringTable.GetString258(), ProductGrid.CurrentRow.Index).Value.ToString
-            My.Forms.ProductEditForm.EditForm = True
+            My.Forms.ProductEditForm._productId = ProductGrid.Item(StringTable.GetString258(), ProductGrid.CurrentRow.Index).Value.ToString
+            My.Forms.ProductEditForm._isEditing = True
             My.Forms.ProductEditForm.ShowDialog()
-            If My.Forms.ProductEditForm.FormSaveSuccessfuly = True Then
+            If My.Forms.ProductEditForm._saved = True Then
                 LoadData(True)
             End If
             My.Forms.ProductEditForm.Dispose()

@@ -9,10 +9,10 @@ Imports App.Strings
 Public Class SaleEntryForm
 
     ''' <summary>
-    ''' Callers set _currentSaleId and _customerCode before showing the form. _saleSaved and the id
+    ''' Callers set _currentSaleId and _transactionType before showing the form. _saleSaved and the id
     ''' written back on success tell them the outcome.
     ''' </summary>
-    Friend _currentSaleId, _customerCode As String
+    Friend _currentSaleId, _transactionType As String
     Friend _isExistingSale, _saleSaved As Boolean
 
     Dim _rowCount, _lastNumber As Integer
@@ -52,12 +52,12 @@ Public Class SaleEntryForm
 
     ''' <summary>
     ''' The menu is rebuilt on every press, so it always lists the formats currently stored for
-    ''' _customerCode. Each item's Tag holds the format id.
+    ''' _transactionType. Each item's Tag holds the format id.
     ''' </summary>
     Private Sub btnCode_Format_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnCode_Format.MouseDown
         Dim sql As String
         Dim formatMenu As New System.Windows.Forms.ContextMenuStrip
-        sql = StringTable.GetString206() & _customerCode & StringTable.GetString1183()
+        sql = StringTable.GetString206() & _transactionType & StringTable.GetString1183()
         _table = DatabaseModule.LoadTable(sql)
         For i As Integer = 0 To _table.Rows.Count - 1
             Dim itm As System.Windows.Forms.ToolStripItem = _
@@ -80,7 +80,7 @@ Public Class SaleEntryForm
     ''' chosen format and the sale date.
     ''' </summary>
     Private Sub LoadCodeFormat(ByVal formatId As String)
-        TemplateHelpers.LoadNumberedEntry(_customerCode, formatId, _codeTemplate, _numberFormat, _lastNumber, dtSale_Date.Value, _codePrefix, _codeSuffix, txtSale_Code.Text)
+        TemplateHelpers.LoadNumberedEntry(_transactionType, formatId, _codeTemplate, _numberFormat, _lastNumber, dtSale_Date.Value, _codePrefix, _codeSuffix, txtSale_Code.Text)
     End Sub
 
 #Region "Form"
@@ -147,7 +147,7 @@ Public Class SaleEntryForm
     Private Sub Form_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' The code format is loaded first. For an existing sale, LoadSale then replaces
         ' txtSale_Code with the stored code.
-        _formatId = TemplateHelpers.ResolveValue(_customerCode)
+        _formatId = TemplateHelpers.ResolveValue(_transactionType)
         LoadCodeFormat(_formatId)
 
         If _currentSaleId = StringTable.GetString102() Then
@@ -590,10 +590,10 @@ Public Class SaleEntryForm
                 GoTo insert_failure
             End If
 
-            ' CByte throws OverflowException unless _customerCode is 0–255. Called with −1 here
+            ' CByte throws OverflowException unless _transactionType is 0–255. Called with −1 here
             ' and with 1 after the lines are saved; a failure at either point rolls back the whole
             ' save.
-            If Not RecordUpdater.TryUpdateRecord(_currentSaleId, CByte(_customerCode), -1) Then
+            If Not RecordUpdater.TryUpdateRecord(_currentSaleId, CByte(_transactionType), -1) Then
                 message = StringTable.GetString1212()
                 GoTo insert_failure
             End If
@@ -674,14 +674,14 @@ Public Class SaleEntryForm
         DatabaseModule.SaveTable(_table)
 
         If cboStatus.SelectedIndex = 0 Then
-            If Not RecordUpdater.TryUpdateRecord(_currentSaleId, CByte(_customerCode), 1) Then
+            If Not RecordUpdater.TryUpdateRecord(_currentSaleId, CByte(_transactionType), 1) Then
                 message = StringTable.GetString1218()
                 GoTo insert_failure
             End If
         End If
 
         If Not _isExistingSale Then
-            TemplateHelpers.SaveNumberedEntry(_customerCode, _formatId, txtSale_Code.Text, _codePrefix, _codeSuffix)
+            TemplateHelpers.SaveNumberedEntry(_transactionType, _formatId, txtSale_Code.Text, _codePrefix, _codeSuffix)
             If AppSettings.AutosaveSalePrice Then
                 For row = 0 To Grid.Rows.Count - 2
                     DatabaseModule.ExecuteCommand(StringTable.GetString1219() & Replace(CDec(Grid(StringTable.GetString1131(), row).Value).ToString, StringTable.GetString306(), StringTable.GetString553(), 1, -1, CompareMethod.Text) & StringTable.GetString1220() & CLng(Grid(StringTable.GetString258(), row).Value).ToString)

@@ -111,13 +111,13 @@ Public Class SalesForm
     End Sub
 
     Private Sub MnuNew_Click(sender As Object, e As EventArgs) Handles MnuNew.Click, BtnNew.Click
-        SaleEntryForm._customerCode = strTransaction_Type
+        SaleEntryForm._transactionType = strTransaction_Type
         SaleEntryForm._currentSaleId = StringTable.GetString102()
         SaleEntryForm._isExistingSale = False
         SaleEntryForm.ShowDialog()
         ' The grid reloads and reselects only when the dialog saved.
         If SaleEntryForm._saleSaved Then
-            fn_Load_Subfolder(True)
+            fn_LoadGrid(True)
         End If
         SaleEntryForm.Dispose()
     End Sub
@@ -126,12 +126,12 @@ Public Class SalesForm
         ' Requiring BtnEdit.Enabled means disabling the button also blocks the menu, double-click,
         ' Enter and filter-box paths.
         If Grid.Rows.Count <> 0 And BtnEdit.Enabled Then
-            SaleEntryForm._customerCode = strTransaction_Type
+            SaleEntryForm._transactionType = strTransaction_Type
             SaleEntryForm._currentSaleId = Grid(StringTable.GetString680(), Grid.CurrentRow.Index).Value.ToString()
             SaleEntryForm._isExistingSale = True
             SaleEntryForm.ShowDialog()
             If SaleEntryForm._saleSaved Then
-                fn_Load_Subfolder(True)
+                fn_LoadGrid(True)
             End If
             SaleEntryForm.Dispose()
         End If
@@ -201,10 +201,10 @@ Public Class SalesForm
             If DatabaseModule.ShowReport(strTemplate, strSQL, Nothing) Then
                 strSQL = StringTable.CachedString799() & DatabaseModule.SelectedIds
                 DatabaseModule.ExecuteCommand(strSQL)
-                ' The current id is saved before the reload so fn_Load_Subfolder can select the
+                ' The current id is saved before the reload so fn_LoadGrid can select the
                 ' same row again.
                 _selectedId = Grid(StringTable.GetString680(), Grid.CurrentRow.Index).Value.ToString()
-                fn_Load_Subfolder(True)
+                fn_LoadGrid(True)
             End If
         End If
     End Sub
@@ -246,7 +246,7 @@ Public Class SalesForm
             If DatabaseModule.ShowReport(strTemplate, strSQL, Nothing) Then
                 DatabaseModule.ExecuteCommand(StringTable.CachedString808() & DatabaseModule.SelectedIds)
                 _selectedId = Grid(StringTable.GetString680(), Grid.CurrentRow.Index).Value.ToString()
-                fn_Load_Subfolder(True)
+                fn_LoadGrid(True)
             End If
         End If
     End Sub
@@ -291,7 +291,7 @@ Public Class SalesForm
             strSQL = StringTable.CachedString810() & DatabaseModule.SelectedIds & StringTable.GetString358()
             If DatabaseModule.ShowReport(Application.StartupPath & StringTable.CachedString811(), strSQL, Nothing) Then
                 _selectedId = Grid(StringTable.GetString680(), Grid.CurrentRow.Index).Value.ToString()
-                fn_Load_Subfolder(True)
+                fn_LoadGrid(True)
             End If
         End If
     End Sub
@@ -389,7 +389,7 @@ Public Class SalesForm
         End If
     End Sub
 
-    Private Sub fn_Load_Subfolder(ByVal blnIs_Refresh_Data_Needed As Boolean)
+    Private Sub fn_LoadGrid(ByVal blnIs_Refresh_Data_Needed As Boolean)
         ' Each filter handler overwrites strSQL_Filter, so only one filter applies at a time.
         Grid.DataSource = DatabaseModule.LoadTable(strSQL_Main & strSQL_Filter & strSQL_Sort)
 
@@ -445,7 +445,7 @@ Public Class SalesForm
     End Sub
 
     Private Sub MnuRefresh_Click(sender As Object, e As EventArgs) Handles MnuRefresh.Click
-        fn_Load_Subfolder(False)
+        fn_LoadGrid(False)
     End Sub
 
     Private Sub BtnExit_Click(sender As Object, e As EventArgs) Handles BtnExit.Click
@@ -501,7 +501,7 @@ Public Class SalesForm
                         drSale(StringTable.GetString701()) = DatabaseModule.GetCurrentTime()
                         DatabaseModule.SaveTable(dtSale)
                         RecordUpdater.TryUpdateRecord(_selectedId, 4, 1)
-                        fn_Load_Subfolder(True)
+                        fn_LoadGrid(True)
                     End If
                     PaymentEntryForm.Dispose()
                     Exit Sub
@@ -514,7 +514,7 @@ Public Class SalesForm
     Private Sub DtDate_ValueChanged(sender As Object, e As EventArgs) Handles DtDate.ValueChanged
         ' Only the month and year of DtDate are used, so the day picked does not matter.
         strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString826() & CStr(DtDate.Value.Month) & StringTable.CachedString827() & CStr(DtDate.Value.Year)
-        fn_Load_Subfolder(False)
+        fn_LoadGrid(False)
     End Sub
 
     Private Sub Filter_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtName.KeyDown, TxtCode.KeyDown, TxtSaleValue.KeyDown, TxtSaleVatTotal.KeyDown
@@ -530,7 +530,7 @@ Public Class SalesForm
             ' Replace runs from position 1 with count -1, so every occurrence is replaced,
             ' matching case-insensitively.
             strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString828() & Replace(TxtCode.Text, StringTable.GetString309(), StringTable.GetString310(), 1, -1, CompareMethod.Text) & StringTable.GetString311()
-            fn_Load_Subfolder(False)
+            fn_LoadGrid(False)
         End If
 
     End Sub
@@ -540,7 +540,7 @@ Public Class SalesForm
             Me.DtDate_ValueChanged(sender, e)
         Else
             strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString829() & Replace(TxtName.Text, StringTable.GetString309(), StringTable.GetString310(), 1, -1, CompareMethod.Text) & StringTable.GetString311()
-            fn_Load_Subfolder(False)
+            fn_LoadGrid(False)
         End If
 
     End Sub
@@ -554,7 +554,7 @@ Public Class SalesForm
         ' Index 0 removes the status filter, and index n filters on status n - 1. Index 2 filters
         ' on status 1.
         strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString830() & CStr(CboStatus.SelectedIndex - 1)
-        fn_Load_Subfolder(False)
+        fn_LoadGrid(False)
     End Sub
 
     Private Sub TxtSaleValue_TextChanged(sender As Object, e As EventArgs) Handles TxtSaleValue.TextChanged
@@ -565,7 +565,7 @@ Public Class SalesForm
             Me.DtDate_ValueChanged(sender, e)
         Else
             strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString831() & Replace(CDec(TxtSaleValue.Text).ToString, StringTable.GetString306(), StringTable.GetString553())
-            fn_Load_Subfolder(False)
+            fn_LoadGrid(False)
         End If
     End Sub
 
@@ -574,7 +574,7 @@ Public Class SalesForm
             Me.DtDate_ValueChanged(sender, e)
         Else
             strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString832() & Replace(CDec(TxtSaleVatTotal.Text).ToString, StringTable.GetString306(), StringTable.GetString553())
-            fn_Load_Subfolder(False)
+            fn_LoadGrid(False)
         End If
     End Sub
 
@@ -583,7 +583,7 @@ Public Class SalesForm
             Me.DtDate_ValueChanged(sender, e)
         Else
             strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString833() & Replace(TxtReceiptDescription.Text, StringTable.GetString309(), StringTable.GetString310(), 1, -1, CompareMethod.Text) & StringTable.GetString311()
-            fn_Load_Subfolder(False)
+            fn_LoadGrid(False)
         End If
     End Sub
 
@@ -605,7 +605,7 @@ Public Class SalesForm
         Else
             strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString835()
         End If
-        fn_Load_Subfolder(False)
+        fn_LoadGrid(False)
     End Sub
 
     Private Sub ChkDoPrinted_CheckedChanged(sender As Object, e As EventArgs) Handles ChkDoPrinted.CheckedChanged
@@ -614,7 +614,7 @@ Public Class SalesForm
         Else
             strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString837()
         End If
-        fn_Load_Subfolder(False)
+        fn_LoadGrid(False)
     End Sub
 
     Private Sub ChkPaid_CheckedChanged(sender As Object, e As EventArgs) Handles ChkPaid.CheckedChanged
@@ -623,6 +623,6 @@ Public Class SalesForm
         Else
             strSQL_Filter = StringTable.CachedString825() & AppSettings.MinimalSearchingDate.ToString(StringTable.GetString326()) & StringTable.CachedString839()
         End If
-        fn_Load_Subfolder(False)
+        fn_LoadGrid(False)
     End Sub
 End Class
