@@ -82,7 +82,7 @@ Module AppSettings
         Return result
     End Function
 
-    Public Function GetSettingValue(_id As String, Optional cBank_Acc_Name_Arabic As String = "") As Object
+    Public Function GetSettingValue(_id As String, Optional numberText As String = "") As Object
         ' Unknown keys return the Integer 0, not Nothing.
         Dim _Value As Object = 0
         ' Option Compare Text makes these key matches case-insensitive.
@@ -124,51 +124,51 @@ Module AppSettings
             Case StringTable.CachedString996()
                 ' The optional argument is passed to the speller as its text input. When it is
                 ' omitted, the speller receives an empty string.
-                _Value = AlternateNumberSpeller.SpellNumberText(cBank_Acc_Name_Arabic)
+                _Value = AlternateNumberSpeller.SpellNumberText(numberText)
             Case StringTable.CachedString997()
-                _Value = NumberSpeller.SpellNumberText(cBank_Acc_Name_Arabic)
+                _Value = NumberSpeller.SpellNumberText(numberText)
         End Select
         Return _Value
     End Function
 
-    Public Sub LoadCustomerDueDay(ByVal cStock_Item_Name_ As String, Optional ByRef cItem_Barcode As String = "", Optional ByRef cItem_Measure As String = "", Optional ByRef csymbol As String = "", Optional ByRef cDue_Day As Decimal = 0)
+    Public Sub LoadCustomerDueDay(ByVal customerId As String, Optional ByRef customerName As String = "", Optional ByRef address As String = "", Optional ByRef contact As String = "", Optional ByRef dueDay As Decimal = 0)
         ' This exit leaves every ByRef output at the caller's value.
-        If cStock_Item_Name_ = StringTable.GetString50() Then Exit Sub
-        ' Doubling single quotes keeps the name inside one quoted SQL literal, so O'Neil becomes
+        If customerId = StringTable.GetString50() Then Exit Sub
+        ' Doubling single quotes keeps the value inside one quoted SQL literal, so O'Neil becomes
         ' O''Neil.
-        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString998() + Replace(cStock_Item_Name_, "'", "''") + StringTable.GetString309())
+        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString998() + Replace(customerId, "'", "''") + StringTable.GetString309())
         ' With no row, the ByRef outputs are left unchanged.
         If dt.Rows.Count > 0 Then
-            cItem_Barcode = dt.Rows(0)(StringTable.GetString272()).ToString
-            cItem_Measure = Trim(dt.Rows(0)(StringTable.CachedString999()).ToString)
-            csymbol = dt.Rows(0)(StringTable.GetString9()).ToString
-            cDue_Day = CDec(dt.Rows(0)(StringTable.CachedString1000()))
+            customerName = dt.Rows(0)(StringTable.GetString272()).ToString
+            address = Trim(dt.Rows(0)(StringTable.CachedString999()).ToString)
+            contact = dt.Rows(0)(StringTable.GetString9()).ToString
+            dueDay = CDec(dt.Rows(0)(StringTable.CachedString1000()))
         End If
     End Sub
 
-    Public Sub LoadSaleDetails(ByVal cStock_Item_Name_ As String, Optional ByRef cItem_Barcode As String = "", Optional ByRef cItem_Measure As String = "", Optional ByRef csymbol As String = "", Optional ByRef cSale_Price As Decimal = 0, Optional ByRef cSale_Discount As Decimal = 0, Optional ByRef cSale_Discount_price As Decimal = 0)
-        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString1001() + Replace(cStock_Item_Name_, "'", "''") + StringTable.GetString309())
+    Public Sub LoadSaleDetails(ByVal productId As String, Optional ByRef productCode As String = "", Optional ByRef productName As String = "", Optional ByRef unitName As String = "", Optional ByRef salePrice As Decimal = 0, Optional ByRef discount As Decimal = 0, Optional ByRef discountPrice As Decimal = 0)
+        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString1001() + Replace(productId, "'", "''") + StringTable.GetString309())
         If dt.Rows.Count > 0 Then
-            ' The item name is passed ByVal, so this assignment never reaches the caller.
-            cStock_Item_Name_ = dt.Rows(0)(StringTable.GetString258()).ToString
-            cItem_Barcode = dt.Rows(0)(StringTable.GetString259()).ToString
-            cItem_Measure = dt.Rows(0)(StringTable.GetString261()).ToString
-            csymbol = dt.Rows(0)(StringTable.CachedString1002()).ToString
-            cSale_Price = CDec(dt.Rows(0)(StringTable.CachedString1003()))
-            cSale_Discount = CDec(dt.Rows(0)(StringTable.CachedString1004()))
-            cSale_Discount_price = CDec(dt.Rows(0)(StringTable.CachedString1005()))
+            ' The product id is passed ByVal, so this assignment never reaches the caller.
+            productId = dt.Rows(0)(StringTable.GetString258()).ToString
+            productCode = dt.Rows(0)(StringTable.GetString259()).ToString
+            productName = dt.Rows(0)(StringTable.GetString261()).ToString
+            unitName = dt.Rows(0)(StringTable.CachedString1002()).ToString
+            salePrice = CDec(dt.Rows(0)(StringTable.CachedString1003()))
+            discount = CDec(dt.Rows(0)(StringTable.CachedString1004()))
+            discountPrice = CDec(dt.Rows(0)(StringTable.CachedString1005()))
         End If
     End Sub
 
-    Public Function ReadSingleValue(cItem_Barcode As String) As String
+    Public Function ReadSingleValue(productCode As String) As String
         ' This default is returned when no row matches, after the message box is shown.
-        Dim tmpItemCode As String = StringTable.GetString102()
-        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString1006() + Replace(cItem_Barcode, "'", "''") + StringTable.GetString309())
+        Dim productId As String = StringTable.GetString102()
+        Dim dt As DataTable = DatabaseModule.LoadTable(StringTable.CachedString1006() + Replace(productCode, "'", "''") + StringTable.GetString309())
         If dt.Rows.Count > 0 Then
-            tmpItemCode = dt.Rows(0)(StringTable.GetString258()).ToString
+            productId = dt.Rows(0)(StringTable.GetString258()).ToString
         Else
-            MsgBox(StringTable.CachedString1007() + cItem_Barcode + StringTable.CachedString1008(), vbInformation, StringTable.GetString90())
+            MsgBox(StringTable.CachedString1007() + productCode + StringTable.CachedString1008(), vbInformation, StringTable.GetString90())
         End If
-        Return tmpItemCode
+        Return productId
     End Function
 End Module

@@ -10,7 +10,7 @@ Partial Public Class CustomerEditForm
     Dim stQuery As String 'mengandung string Query
     Dim DT As DataTable 'mengandung hasil pemanggilan stored procedure
 
-    Private Sub frmDaftarToko_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CustomerEditForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = Application.ProductName & StringTable.CachedString1071() 'Label ini mengandung nama aplikasi dan nama tampilan
 

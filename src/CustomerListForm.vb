@@ -256,7 +256,7 @@ Public Class CustomerListForm
 
     Private Sub SearchBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles NameBox.KeyDown, ContactBox.KeyDown
 
-        If DatabaseModule.HandleGridKey(CInt(e.KeyCode), Me, _pickMode, CustomerGrid) Then
+        If DatabaseModule.HandleGridKey(e.KeyCode, Me, _pickMode, CustomerGrid) Then
             EditMenuItem_Click(sender, e)
         End If
 

@@ -374,8 +374,7 @@ err_:
     End Sub
 
     Public Function TakeRight(ByVal text As String, ByVal length As Integer) As String
-        Dim result As String = Right(text, length)
-        Return result
+        Return Right(text, length)
     End Function
 
     Public Function TrimOrEmpty(ByVal text As String) As String
@@ -428,21 +427,20 @@ err_:
 
 
     ''' <summary>
-    ''' Key 13 is Enter, 40 is Down and 38 is Up. The result is True only for Enter when the form is
-    ''' not closed.
+    ''' The result is True only for Enter when the form is not closed.
     ''' </summary>
     Public Function HandleGridKey(ByVal keyCode As Integer, ByVal form As Form, ByVal closeOnEnter As Boolean, ByVal grid As DataGridView) As Boolean
         Dim enterPressed As Boolean
         Select Case keyCode
-            Case 13
+            Case Keys.Enter
                 If closeOnEnter Then
                     form.Close()
                 Else
                     enterPressed = True
                 End If
-            Case 40
+            Case Keys.Down
                 MoveDown(grid)
-            Case 38
+            Case Keys.Up
                 MoveUp(grid)
         End Select
         Return enterPressed
@@ -473,8 +471,7 @@ err_:
     End Sub
 
     Public Function GetCurrentTime() As Date
-        Dim current As Date = Now()
-        Return current
+        Return Now()
     End Function
 
     Public Function ShowReport(ByVal templatePath As String, Optional ByVal sql As String = "", Optional ByVal table As DataTable = Nothing) As Boolean

@@ -5,7 +5,7 @@ Public Class DisclaimerForm
         Return CType(New ImageConverter().ConvertTo(pImage, GetType(Byte())), Byte())
     End Function
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub DisclaimerForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' tulisan hijau
         Dim sBase64A As String = Convert.ToBase64String(ImageToByte(ImageResources.ew))
         Dim sBase64I As String = Convert.ToBase64String(ImageToByte(ImageResources.fn))

@@ -10,10 +10,10 @@ Public NotInheritable Class DownloadProgressForm
     Private sPath As String
 
 
-    Private Sub Update_Load(sender As Object, e As EventArgs) Handles Me.Load
-        sanicheck()
+    Private Sub DownloadProgressForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+        StartDownload()
     End Sub
-    Private Sub sanicheck()
+    Private Sub StartDownload()
         ' alamat lengkap ke file
         sURL = "https://downloads.example/NR_frmsag.files/SFP%20" & FileVersion & ".zip"
         ' direktori File sementara Windows
@@ -30,10 +30,10 @@ Public NotInheritable Class DownloadProgressForm
         End If
 
         ' download
-        Using webA As New WebClient()
-            AddHandler webA.DownloadProgressChanged, AddressOf webClient_DownloadProgressChanged
-            AddHandler webA.DownloadFileCompleted, AddressOf webClient_DownloadFileCompleted
-            webA.DownloadFileAsync(New Uri(sURL), sPath)
+        Using webClient As New WebClient()
+            AddHandler webClient.DownloadProgressChanged, AddressOf webClient_DownloadProgressChanged
+            AddHandler webClient.DownloadFileCompleted, AddressOf webClient_DownloadFileCompleted
+            webClient.DownloadFileAsync(New Uri(sURL), sPath)
         End Using
     End Sub
     Private Sub webClient_DownloadProgressChanged(sender As Object, e As Net.DownloadProgressChangedEventArgs)
@@ -61,16 +61,16 @@ Public NotInheritable Class DownloadProgressForm
         Dim hasil As Integer = 0
         Try
             hasil = Await Task.Run(Function()
-                                       Using osi2 As New Process()
-                                           With osi2.StartInfo
+                                       Using expandProcess As New Process()
+                                           With expandProcess.StartInfo
                                                .FileName = "expand.exe"
                                                .Arguments = String.Format("""{0}""", sPath)
                                                .Verb = "RunAs"
                                                .UseShellExecute = True
                                            End With
-                                           osi2.Start()
-                                           osi2.WaitForExit()
-                                           Return osi2.ExitCode
+                                           expandProcess.Start()
+                                           expandProcess.WaitForExit()
+                                           Return expandProcess.ExitCode
                                        End Using
                                    End Function)
             If hasil = 0 Then

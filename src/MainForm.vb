@@ -16,35 +16,35 @@ Partial Public Class MainForm
 
     End Sub
    
-    Private Sub Pantau_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim hitung As String
+    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim line As String
 
         Me.Text = Application.ProductName + StringTable.CachedString851()
 
         Dim r, d As Integer
-        Dim izin As String = Application.StartupPath + StringTable.CachedString852()
+        Dim listPath As String = Application.StartupPath + StringTable.CachedString852()
 
         ' Opened before the Try, so a missing file raises out of Load instead of reaching the
         ' message box.
-        Dim bsk As New System.IO.StreamReader(izin)
+        Dim reader As New System.IO.StreamReader(listPath)
         Try
             Do
-                hitung = bsk.ReadLine
-                r = InStr(hitung, StringTable.CachedString853())
+                line = reader.ReadLine
+                r = InStr(line, StringTable.CachedString853())
                 ' Split at the first separator: title before, link after. Lines without a
                 ' separator are skipped.
                 If r > 0 Then
                     TutorialGrid.Rows.Add()
-                    TutorialGrid(StringTable.CachedString846(), d).Value = Microsoft.VisualBasic.Strings.Left(hitung, r - 1)
-                    TutorialGrid(StringTable.CachedString848(), d).Value = Mid(hitung, r + Len(StringTable.CachedString853()))
+                    TutorialGrid(StringTable.CachedString846(), d).Value = Microsoft.VisualBasic.Strings.Left(line, r - 1)
+                    TutorialGrid(StringTable.CachedString848(), d).Value = Mid(line, r + Len(StringTable.CachedString853()))
                     d = d + 1
                 End If
-            Loop Until bsk.Peek = -1
+            Loop Until reader.Peek = -1
 
         Catch ex As Exception
             MsgBox(StringTable.CachedString854() + ex.ToString, MsgBoxStyle.Critical, StringTable.CachedString855())
         Finally
-            bsk.Close()
+            reader.Close()
         End Try
     End Sub
 

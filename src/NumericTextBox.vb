@@ -17,30 +17,30 @@ Public Class NumericTextBox
     Private Sub Text1_GotFocus(sender As Object, e As EventArgs) Handles Text1.GotFocus
         Text1.Text = Formatting()
         Text1.SelectAll()
-        ' Arms Faktur, so the text is reparsed only after the box has had focus; a Validated
+        ' Arms ParseText, so the text is reparsed only after the box has had focus; a Validated
         ' without a prior focus keeps the stored value.
-        _ObjSender = True
+        _hadFocus = True
     End Sub
 
     Private Sub Text1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Text1.KeyPress
 
         Dim SBDesimal As String
-        Dim IXAsc As Integer
+        Dim keyAscii As Integer
 
 
-        IXAsc = Asc(e.KeyChar)
+        keyAscii = Asc(e.KeyChar)
         SBDesimal = CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
         ' Backspace, Escape and Enter pass this filter; the separator follows the current culture,
         ' so the accepted key changes with regional settings.
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> SBDesimal And e.KeyChar <> StringTable.GetString1469() And Not IXAsc = 8 And Not IXAsc = 27 And Not IXAsc = 13 Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> SBDesimal And e.KeyChar <> StringTable.GetString1469() And Not keyAscii = 8 And Not keyAscii = 27 And Not keyAscii = 13 Then
             e.KeyChar = vbNullChar
-        ElseIf IXAsc <> 8 Then
+        ElseIf keyAscii <> 8 Then
             ' MaxLength counts the characters the typed key would join (the text less its
             ' selection), and 0 disables the cap; with MaxLength 5 and five characters, every key
             ' but Backspace is dropped.
-            If Len(Text1.Text) - Text1.SelectionLength >= Decimals And Decimals <> 0 Then
+            If Len(Text1.Text) - Text1.SelectionLength >= _maxLength And _maxLength <> 0 Then
                 e.KeyChar = vbNullChar
-            ElseIf Chr(IXAsc) = SBDesimal Then
+            ElseIf Chr(keyAscii) = SBDesimal Then
                 ' A second decimal separator is dropped, so typing adds at most one separator.
                 If InStr(1, Text1.Text, SBDesimal, CompareMethod.Text) Then
                     e.KeyChar = vbNullChar
@@ -57,7 +57,7 @@ Public Class NumericTextBox
     End Sub
 
     Private Sub Text1_Validated(sender As Object, e As EventArgs) Handles Text1.Validated
-        Faktur()
+        ParseText()
 
         RaiseEvent ValueChanged(sender, e)
 
@@ -105,7 +105,7 @@ Public Class NumericTextBox
     ' Deklarasi
     Private DecimalFormat As String
     Private DecimalValue As Decimal
-    Private Decimals As Byte
+    Private _maxLength As Byte
 
     <DefaultValue(0)> _
     Public Property Value() As Decimal
@@ -132,20 +132,20 @@ Public Class NumericTextBox
     <DefaultValue(0)> _
     Public Property MaxLength() As Byte
         Get
-            Return Decimals
+            Return _maxLength
         End Get
         Set(ByVal value As Byte)
-            Decimals = value
+            _maxLength = value
         End Set
     End Property
 
 #End Region
 #Region "Methode"
-    Private _ObjSender As Boolean = False
+    Private _hadFocus As Boolean = False
 
-    Private Sub Faktur()
-        If _ObjSender Then
-            _ObjSender = False
+    Private Sub ParseText()
+        If _hadFocus Then
+            _hadFocus = False
             ' Text that is not numeric resets the value to 0 instead of failing.
             If IsNumeric(Text1.Text) Then
                 DecimalValue = Text1.Text

@@ -8,21 +8,21 @@ Module RecordUpdater
     ''' </summary>
     Function TryUpdateRecord(ByVal id As String, ByVal tipe As Byte, ByVal okeluar As Integer) As Boolean
         Dim dt As DataTable
-        Dim s_kcab As String = StringTable.GetString102()
+        Dim sql As String = StringTable.GetString102()
         On Error GoTo errHnd
-        ' Any other tipe leaves s_kcab at its initial value, which is still passed to
+        ' Any other tipe leaves sql at its initial value, which is still passed to
         ' LoadTable.
         Select Case tipe
             Case 3
-                s_kcab = StringTable.GetString1492() & okeluar.ToString & StringTable.GetString1493() & Replace(id, "'", "''")
+                sql = StringTable.GetString1492() & okeluar.ToString & StringTable.GetString1493() & Replace(id, "'", "''")
             Case 4
-                s_kcab = StringTable.GetString1494() & okeluar.ToString & StringTable.GetString1495() & Replace(id, "'", "''")
+                sql = StringTable.GetString1494() & okeluar.ToString & StringTable.GetString1495() & Replace(id, "'", "''")
         End Select
-        dt = DatabaseModule.LoadTable(s_kcab)
+        dt = DatabaseModule.LoadTable(sql)
         ' Only the first row is used.
         If dt.Rows.Count > 0 Then
-            s_kcab = String.Concat(StringTable.GetString1496(), Replace(dt.Rows(0).Item(StringTable.CachedString1016()).ToString, StringTable.GetString306(), StringTable.GetString553()), StringTable.GetString1497(), dt.Rows(0).Item(StringTable.GetString271()).ToString)
-            DatabaseModule.ExecuteCommand(s_kcab)
+            sql = String.Concat(StringTable.GetString1496(), Replace(dt.Rows(0).Item(StringTable.CachedString1016()).ToString, StringTable.GetString306(), StringTable.GetString553()), StringTable.GetString1497(), dt.Rows(0).Item(StringTable.GetString271()).ToString)
+            DatabaseModule.ExecuteCommand(sql)
         End If
         TryUpdateRecord = True
         Exit Function

@@ -26,7 +26,7 @@ Public Class ReportForm
     ''' Focus goes to the report list once the form is shown, so the arrow keys move through the
     ''' reports.
     ''' </summary>
-    Private Sub GetInfo(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+    Private Sub ReportForm_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
         MainGrid.Focus()
     End Sub
     Private Sub ReportForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
@@ -86,7 +86,7 @@ Public Class ReportForm
             OptionGrid.EndEdit()
         End If
     End Sub
-    Private Sub Selected_Isometric_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles MainGrid.SelectionChanged
+    Private Sub MainGrid_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MainGrid.SelectionChanged
         Dim report_type_id As Integer
         ' SelectionChanged can fire while the grid has no rows, for example during binding.
         If MainGrid.RowCount <> 0 Then

@@ -64,7 +64,7 @@ Public Class ReportPreviewForm
     ''' <summary>
     ''' The x offset of the current column, a multiple of Max_Detail_Per_Page.
     ''' </summary>
-    Private col_HoritontalTemp As Integer
+    Private col_HorizontalTemp As Integer
     Private headerHeight As Integer
     Private detailHeight As Integer
     Private detailSpacing As Integer = 0
@@ -257,7 +257,7 @@ Public Class ReportPreviewForm
         End If
     End Sub
 
-    Private Sub OnResize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
+    Private Sub ReportPreviewForm_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         ' Centers the progress panel on the form.
         Panel1.Left = CInt((Me.Width - Panel1.Width) / 2)
         Panel1.Top = CInt((Me.Height - Panel1.Height) / 2)
@@ -478,7 +478,7 @@ Public Class ReportPreviewForm
 
     Private Sub NewPage()
         iColumnPage = 0
-        col_HoritontalTemp = 0
+        col_HorizontalTemp = 0
         currentTop = 0
         PrintDetail_Page_Number += 1
         ' Each page is a numbered element that BeginPrint later finds by the same name. The
@@ -501,7 +501,7 @@ Public Class ReportPreviewForm
         End If
         Application.DoEvents()
         If FindElement(StringTable.GetString499()) Then
-            col_HoritontalTemp = 0
+            col_HorizontalTemp = 0
             ' The page footer reads the row before Row_Number, which is the last row placed on the
             ' page. When a page break happens inside printFooter or AddSummary, the index has
             ' already been stepped back once. With an empty table the index becomes -1. The row
@@ -785,7 +785,7 @@ Public Class ReportPreviewForm
                                 ' offset is added to x and the section top to y. Example: 20 and 5
                                 ' in the second column of width 400, in a section at top 300,
                                 ' become 420 and 305.
-                                newVariableName &= StringTable.GetString524() & (CInt(arLocation(0)) + col_HoritontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
+                                newVariableName &= StringTable.GetString524() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
                             Case StringTable.GetString525()
                                 newVariableName &= StringTable.GetString526() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString527()
@@ -824,7 +824,7 @@ Public Class ReportPreviewForm
                                 newVariableName &= StringTable.GetString530() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString523()
                                 arLocation = Split(oXML_DefNav.Value, StringTable.GetString306())
-                                newVariableName &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HoritontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString306() & (CInt(arLocation(2)) + col_HoritontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(3)) + iTop).ToString & StringTable.GetString519()
+                                newVariableName &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString306() & (CInt(arLocation(2)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(3)) + iTop).ToString & StringTable.GetString519()
                         End Select
                     Loop While oXML_DefNav.MoveToNextAttribute
                     oXML_DefNav.MoveToParent()
@@ -842,7 +842,7 @@ Public Class ReportPreviewForm
                                 newVariableName &= StringTable.GetString540() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString523()
                                 arLocation = Split(oXML_DefNav.Value, StringTable.GetString306())
-                                newVariableName &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HoritontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
+                                newVariableName &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
                             Case StringTable.GetString525()
                                 newVariableName &= StringTable.GetString526() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString527()
@@ -864,7 +864,7 @@ Public Class ReportPreviewForm
                                 newVariableName &= StringTable.GetString550() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString523()
                                 arLocation = Split(oXML_DefNav.Value, StringTable.GetString306())
-                                newVariableName &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HoritontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
+                                newVariableName &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
                             Case StringTable.GetString525()
                                 newVariableName &= StringTable.GetString526() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString527()
@@ -1175,7 +1175,7 @@ Public Class ReportPreviewForm
                     sXml = sXml & StringTable.GetString599() & sValue & StringTable.GetString519()
                 Case StringTable.GetString601()
                     ' The x position is shifted by the offset of the current column.
-                    iLeft = oXML_DefNav.ValueAsInt + col_HoritontalTemp
+                    iLeft = oXML_DefNav.ValueAsInt + col_HorizontalTemp
                     sXml = sXml & StringTable.GetString602() & iLeft.ToString & StringTable.GetString519()
                 Case StringTable.GetString525()
                     iWidth = oXML_DefNav.ValueAsInt
@@ -1284,11 +1284,11 @@ Public Class ReportPreviewForm
             ' headerHeight.
             If iColumnPage < Total_Detail_Page Then
                 iColumnPage += 1
-                col_HoritontalTemp = iColumnPage * Max_Detail_Per_Page
+                col_HorizontalTemp = iColumnPage * Max_Detail_Per_Page
                 currentTop = topMargin + headerHeight
             Else
                 iColumnPage = 0
-                col_HoritontalTemp = 0
+                col_HorizontalTemp = 0
                 EndPage()
                 NewPage()
             End If

@@ -518,7 +518,7 @@ Public Class SalesForm
     End Sub
 
     Private Sub Filter_KeyDown(sender As Object, e As KeyEventArgs) Handles TxtName.KeyDown, TxtCode.KeyDown, TxtSaleValue.KeyDown, TxtSaleVatTotal.KeyDown
-        If DatabaseModule.HandleGridKey(CType(e.KeyCode, Integer), Me, False, Grid) Then
+        If DatabaseModule.HandleGridKey(e.KeyCode, Me, False, Grid) Then
             MnuEdit_Click(sender, e)
         End If
     End Sub

@@ -3,7 +3,7 @@ Imports App.Strings
 Public Class YearEndSourceForm
     Private _SourceTable As String
     Private _SourceSlctDT As DataTable
-    Private SourseYear As Integer
+    Private SourceYear As Integer
     Private YearNum As String
 
     ''' <summary>	
@@ -18,10 +18,10 @@ Public Class YearEndSourceForm
         _SourceTable = StringTable.GetString86()
 
         _SourceSlctDT = DatabaseModule.LoadTable(_SourceTable)
-        ' Needs at least one row; the year of its first row becomes SourseYear.
-        SourseYear = CDate(_SourceSlctDT.Rows(0).Item(StringTable.GetString87())).Year
-        ' With SourseYear Y, the earliest selectable date is 1 January of Y - 1.
-        DatePicker.MinDate = DateSerial(SourseYear - 1, 1, 1)
+        ' Needs at least one row; the year of its first row becomes SourceYear.
+        SourceYear = CDate(_SourceSlctDT.Rows(0).Item(StringTable.GetString87())).Year
+        ' With SourceYear Y, the earliest selectable date is 1 January of Y - 1.
+        DatePicker.MinDate = DateSerial(SourceYear - 1, 1, 1)
         ' Must follow MinDate, since DateTimePicker rejects a Value earlier than MinDate.
         DatePicker.Value = DateSerial(Today.Year - 1, 1, 1)
 
@@ -63,9 +63,9 @@ Public Class YearEndSourceForm
                 DatabaseModule.ExecuteCommand(StringTable.GetString94() & YearNum)
 
                 ' New tables are for the year after the picked one, so picking Y prepares Y + 1.
-                SourseYear = DatePicker.Value.Year + 1
+                SourceYear = DatePicker.Value.Year + 1
 
-                _SourceTable = StringTable.GetString95() & SourseYear.ToString & StringTable.GetString96()
+                _SourceTable = StringTable.GetString95() & SourceYear.ToString & StringTable.GetString96()
                 DatabaseModule.ExecuteCommand(_SourceTable)
 
                 'CREATE AND COPY NEW TABLE
