@@ -49,7 +49,7 @@ Public Class ReportPreviewForm
     Private fontName As String = StringTable.GetString101()
     Private fontSize As Byte = 8
     Private oStr As New StringFormat
-    Private newVariableName As String
+    Private newElementXml As String
     Private cGraph As Graphics
     Private arGridDef() As RowGroup
     Private iGridDef As Integer = 0
@@ -356,13 +356,13 @@ Public Class ReportPreviewForm
         ' R, G, B parts.
         If oXML_ResultNav.MoveToChild(StringTable.GetString464(), "") Then
             For iGrd = 0 To arItemDef.Length - 1
-                Me.newVariableName = StringTable.GetString465() & arItemDef(iGrd).itemName & StringTable.GetString466() & arItemDef(iGrd).itemFormat & StringTable.GetString467() & arItemDef(iGrd).itemAlignment & StringTable.GetString468() & arItemDef(iGrd).itemText & StringTable.GetString469() & arItemDef(iGrd).displayText & StringTable.GetString470() & arItemDef(iGrd).fontFamilyName & StringTable.GetString471() & arItemDef(iGrd).fontPointSize.ToString & _
+                Me.newElementXml = StringTable.GetString465() & arItemDef(iGrd).itemName & StringTable.GetString466() & arItemDef(iGrd).itemFormat & StringTable.GetString467() & arItemDef(iGrd).itemAlignment & StringTable.GetString468() & arItemDef(iGrd).itemText & StringTable.GetString469() & arItemDef(iGrd).displayText & StringTable.GetString470() & arItemDef(iGrd).fontFamilyName & StringTable.GetString471() & arItemDef(iGrd).fontPointSize.ToString & _
                     StringTable.GetString472() & Math.Abs(CInt(arItemDef(iGrd).isBold)).ToString & StringTable.GetString473() & Math.Abs(CInt(arItemDef(iGrd).isItalic)).ToString & StringTable.GetString474() & Math.Abs(CInt(arItemDef(iGrd).isUnderline)).ToString & _
                     StringTable.GetString475() & arItemDef(iGrd).foreColor.A.ToString & StringTable.GetString306() & arItemDef(iGrd).foreColor.R.ToString & StringTable.GetString306() & arItemDef(iGrd).foreColor.G.ToString & StringTable.GetString306() & arItemDef(iGrd).foreColor.B.ToString & _
                     StringTable.GetString476() & arItemDef(iGrd).backColor.A.ToString & StringTable.GetString306() & arItemDef(iGrd).backColor.R.ToString & StringTable.GetString306() & arItemDef(iGrd).backColor.G.ToString & StringTable.GetString306() & arItemDef(iGrd).backColor.B.ToString & _
                     StringTable.GetString477() & arItemDef(iGrd).borderColor.A.ToString & StringTable.GetString306() & arItemDef(iGrd).borderColor.R.ToString & StringTable.GetString306() & arItemDef(iGrd).borderColor.G.ToString & StringTable.GetString306() & arItemDef(iGrd).borderColor.B.ToString & _
                     StringTable.GetString478() & arItemDef(iGrd).itemX.ToString & StringTable.GetString479() & arItemDef(iGrd).itemY.ToString & StringTable.GetString480() & arItemDef(iGrd).itemWidth.ToString & StringTable.GetString481() & arItemDef(iGrd).itemHeight.ToString & StringTable.GetString482()
-                oXML_ResultNav.AppendChild(newVariableName)
+                oXML_ResultNav.AppendChild(newElementXml)
             Next
 
             oXML_ResultNav.MoveToParent()
@@ -489,7 +489,7 @@ Public Class ReportPreviewForm
             ' The page header is built at top 0, so its template coordinates are absolute on the
             ' page.
             CreateSection(0)
-            oXML_ResultNav.AppendChild(newVariableName)
+            oXML_ResultNav.AppendChild(newElementXml)
         End If
         ' Content starts at topMargin + headerHeight, whatever height the header section measured.
         currentTop = topMargin + headerHeight
@@ -510,7 +510,7 @@ Public Class ReportPreviewForm
             Row_Number -= 1
             ' The page footer is built with pageBottom as its top.
             CreateSection(pageBottom)
-            oXML_ResultNav.AppendChild(newVariableName)
+            oXML_ResultNav.AppendChild(newElementXml)
             Row_Number += 1
         End If
         ' The navigator leaves the page element so the next NewPage appends a sibling page.
@@ -532,7 +532,7 @@ Public Class ReportPreviewForm
                     FindElement(StringTable.GetString500() & iGroup.ToString)
                 End If
                 CreateSection(currentTop)
-                oXML_ResultNav.AppendChild(newVariableName)
+                oXML_ResultNav.AppendChild(newElementXml)
                 currentTop += arGridDef(iGroup).groupHeight
             Else
                 iHeight = CreateSection(currentTop)
@@ -546,7 +546,7 @@ Public Class ReportPreviewForm
                     FindElement(StringTable.GetString500() & iGroup.ToString)
                     CreateSection(currentTop)
                 End If
-                oXML_ResultNav.AppendChild(newVariableName)
+                oXML_ResultNav.AppendChild(newElementXml)
                 currentTop += iHeight
             End If
         End If
@@ -571,7 +571,7 @@ Public Class ReportPreviewForm
                 ' groupWidth 50 and groupSpacing 10 place it at 940 and set currentTop to 1060, so
                 ' the next section always triggers a break.
                 CreateSection(pageBottom - arGridDef(iGroup).groupWidth - arGridDef(iGroup).groupSpacing)
-                oXML_ResultNav.AppendChild(newVariableName)
+                oXML_ResultNav.AppendChild(newElementXml)
                 currentTop = pageBottom + arGridDef(iGroup).groupWidth + arGridDef(iGroup).groupSpacing
             Else
                 iHeight = CreateSection(currentTop)
@@ -582,10 +582,10 @@ Public Class ReportPreviewForm
                     FindElement(StringTable.GetString501() & iGroup.ToString)
                     CreateSection(currentTop)
                 End If
-                oXML_ResultNav.AppendChild(newVariableName)
+                oXML_ResultNav.AppendChild(newElementXml)
                 If FindElement(StringTable.GetString502() & iGroup.ToString) Then
                     CreateSection(currentTop + iHeight)
-                    oXML_ResultNav.AppendChild(newVariableName)
+                    oXML_ResultNav.AppendChild(newElementXml)
                 End If
                 If arGridDef(iGroup).isHeaderGroup Then
                     ' Moving currentTop past pageBottom makes the next CheckPageBreak start a new
@@ -608,7 +608,7 @@ Public Class ReportPreviewForm
             If titleHeight > iHeight Then
                 iHeight = titleHeight
             End If
-            oXML_ResultNav.AppendChild(newVariableName)
+            oXML_ResultNav.AppendChild(newElementXml)
             ' The title is placed once, on the first page under the page header, without a break
             ' check, and its height is at least titleHeight.
             currentTop += iHeight
@@ -630,7 +630,7 @@ Public Class ReportPreviewForm
                 FindElement(StringTable.GetString483())
                 CreateSection(currentTop)
             End If
-            oXML_ResultNav.AppendChild(newVariableName)
+            oXML_ResultNav.AppendChild(newElementXml)
             oXML_DefNav.MoveToNextNamespace()
             Row_Number += 1
         End If
@@ -650,13 +650,13 @@ Public Class ReportPreviewForm
                 FindElement(StringTable.GetString504())
                 CreateSection(currentTop)
             End If
-            oXML_ResultNav.AppendChild(newVariableName)
+            oXML_ResultNav.AppendChild(newElementXml)
             ' The extra section is placed directly under the detail at currentTop + iHeight, but
             ' its height is not added to currentTop. The same holds for the extra footer section
             ' in printFooter.
             If FindElement(StringTable.GetString505()) Then
                 CreateSection(currentTop + iHeight)
-                oXML_ResultNav.AppendChild(newVariableName)
+                oXML_ResultNav.AppendChild(newElementXml)
             End If
             currentTop += iHeight + detailSpacing
         End If
@@ -720,7 +720,7 @@ Public Class ReportPreviewForm
 
     ''' <summary>
     ''' Walks the child elements of the section the navigator is on and collects their result XML in
-    ''' newVariableName, which the caller appends to the current page. The return value is the
+    ''' newElementXml, which the caller appends to the current page. The return value is the
     ''' tallest image or field. Lines and rectangles do not count toward it.
     ''' </summary>
     Private Function CreateSection(ByVal iTop As Integer) As Integer
@@ -731,7 +731,7 @@ Public Class ReportPreviewForm
         Dim strm As MemoryStream
         Dim sBase64 As String
         Dim decZoom As Decimal
-        newVariableName = ""
+        newElementXml = ""
         oXML_DefNav.MoveToFirstChild()
         Do
             Select Case oXML_DefNav.Name
@@ -745,23 +745,23 @@ Public Class ReportPreviewForm
                     ' zoom attribute comes before the file attribute. When it comes after, only
                     ' the height already recorded is scaled.
                     decZoom = 1
-                    newVariableName &= StringTable.GetString516()
+                    newElementXml &= StringTable.GetString516()
                     oXML_DefNav.MoveToFirstAttribute()
                     Do
                         Select Case oXML_DefNav.Name
                             Case StringTable.GetString517()
-                                newVariableName &= StringTable.GetString518() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString518() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString520()
                                 If _reportData.Rows.Count = 0 Then
-                                    newVariableName &= StringTable.GetString521()
+                                    newElementXml &= StringTable.GetString521()
                                 ElseIf IsDBNull(_reportData.Rows(Row_Number).Item(oXML_DefNav.Value)) Then
-                                    newVariableName &= StringTable.GetString521()
+                                    newElementXml &= StringTable.GetString521()
                                 Else
                                     sBase64 = Convert.ToBase64String(CType(_reportData.Rows(Row_Number).Item(oXML_DefNav.Value), Byte()))
-                                    newVariableName &= StringTable.GetString518() & sBase64 & StringTable.GetString519()
+                                    newElementXml &= StringTable.GetString518() & sBase64 & StringTable.GetString519()
                                 End If
                             Case StringTable.GetString522()
-                                newVariableName &= StringTable.GetString518() & AppSettings.GetSettingValue(oXML_DefNav.Value, "").ToString & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString518() & AppSettings.GetSettingValue(oXML_DefNav.Value, "").ToString & StringTable.GetString519()
                             Case StringTable.GetString15()
                                 strm = New MemoryStream
                                 If decZoom = 1 Then
@@ -774,7 +774,7 @@ Public Class ReportPreviewForm
                                 imgX.Save(strm, Imaging.ImageFormat.Jpeg)
                                 strm.Close()
                                 sBase64 = Convert.ToBase64String(strm.ToArray)
-                                newVariableName &= StringTable.GetString518() & sBase64 & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString518() & sBase64 & StringTable.GetString519()
                                 iHeight = imgX.Height
                                 iHeight = imgX.Height
                                 imgX.Dispose()
@@ -785,23 +785,23 @@ Public Class ReportPreviewForm
                                 ' offset is added to x and the section top to y. Example: 20 and 5
                                 ' in the second column of width 400, in a section at top 300,
                                 ' become 420 and 305.
-                                newVariableName &= StringTable.GetString524() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString524() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
                             Case StringTable.GetString525()
-                                newVariableName &= StringTable.GetString526() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString526() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString527()
-                                newVariableName &= StringTable.GetString528() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString528() & oXML_DefNav.Value & StringTable.GetString519()
                                 iHeight = oXML_DefNav.ValueAsInt
                             Case StringTable.GetString529()
-                                newVariableName &= StringTable.GetString530() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString530() & oXML_DefNav.Value & StringTable.GetString519()
                                 decZoom = CDec(oXML_DefNav.Value)
                                 iHeight = CInt(iHeight * decZoom)
                             Case StringTable.GetString531()
-                                newVariableName &= StringTable.GetString532() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString532() & oXML_DefNav.Value & StringTable.GetString519()
                                 iHeight = CInt(iHeight * oXML_DefNav.ValueAsDouble)
                         End Select
                     Loop While oXML_DefNav.MoveToNextAttribute
                     oXML_DefNav.MoveToParent()
-                    newVariableName &= StringTable.GetString533()
+                    newElementXml &= StringTable.GetString533()
                     If iHeight > iMaxHeight Then
                         iMaxHeight = iHeight
                     End If
@@ -812,67 +812,67 @@ Public Class ReportPreviewForm
                     End If
                     oXML_DefNav.MoveToParent()
                 Case StringTable.GetString535()
-                    newVariableName &= StringTable.GetString536()
+                    newElementXml &= StringTable.GetString536()
                     oXML_DefNav.MoveToFirstAttribute()
                     Do
                         Select Case oXML_DefNav.Name
                             Case StringTable.GetString537()
-                                newVariableName &= StringTable.GetString538() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString538() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString539()
-                                newVariableName &= StringTable.GetString540() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString540() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString541()
-                                newVariableName &= StringTable.GetString530() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString530() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString523()
                                 arLocation = Split(oXML_DefNav.Value, StringTable.GetString306())
-                                newVariableName &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString306() & (CInt(arLocation(2)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(3)) + iTop).ToString & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString306() & (CInt(arLocation(2)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(3)) + iTop).ToString & StringTable.GetString519()
                         End Select
                     Loop While oXML_DefNav.MoveToNextAttribute
                     oXML_DefNav.MoveToParent()
-                    newVariableName &= StringTable.GetString533()
+                    newElementXml &= StringTable.GetString533()
                 Case StringTable.GetString543()
-                    newVariableName &= StringTable.GetString544()
+                    newElementXml &= StringTable.GetString544()
                     oXML_DefNav.MoveToFirstAttribute()
                     Do
                         Select Case oXML_DefNav.Name
                             Case StringTable.GetString537()
-                                newVariableName &= StringTable.GetString538() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString538() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString545()
-                                newVariableName &= StringTable.GetString546() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString546() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString539()
-                                newVariableName &= StringTable.GetString540() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString540() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString523()
                                 arLocation = Split(oXML_DefNav.Value, StringTable.GetString306())
-                                newVariableName &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
                             Case StringTable.GetString525()
-                                newVariableName &= StringTable.GetString526() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString526() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString527()
-                                newVariableName &= StringTable.GetString528() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString528() & oXML_DefNav.Value & StringTable.GetString519()
                         End Select
                     Loop While oXML_DefNav.MoveToNextAttribute
                     oXML_DefNav.MoveToParent()
-                    newVariableName &= StringTable.GetString533()
+                    newElementXml &= StringTable.GetString533()
                 Case StringTable.GetString547()
-                    newVariableName &= StringTable.GetString548()
+                    newElementXml &= StringTable.GetString548()
                     oXML_DefNav.MoveToFirstAttribute()
                     Do
                         Select Case oXML_DefNav.Name
                             Case StringTable.GetString537()
-                                newVariableName &= StringTable.GetString538() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString538() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString539()
-                                newVariableName &= StringTable.GetString540() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString540() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString549()
-                                newVariableName &= StringTable.GetString550() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString550() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString523()
                                 arLocation = Split(oXML_DefNav.Value, StringTable.GetString306())
-                                newVariableName &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString542() & (CInt(arLocation(0)) + col_HorizontalTemp).ToString & StringTable.GetString306() & (CInt(arLocation(1)) + iTop).ToString & StringTable.GetString519()
                             Case StringTable.GetString525()
-                                newVariableName &= StringTable.GetString526() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString526() & oXML_DefNav.Value & StringTable.GetString519()
                             Case StringTable.GetString527()
-                                newVariableName &= StringTable.GetString528() & oXML_DefNav.Value & StringTable.GetString519()
+                                newElementXml &= StringTable.GetString528() & oXML_DefNav.Value & StringTable.GetString519()
                         End Select
                     Loop While oXML_DefNav.MoveToNextAttribute
                     oXML_DefNav.MoveToParent()
-                    newVariableName &= StringTable.GetString533()
+                    newElementXml &= StringTable.GetString533()
             End Select
         Loop While oXML_DefNav.MoveToNext
         oXML_DefNav.MoveToParent()
@@ -1237,7 +1237,7 @@ Public Class ReportPreviewForm
         ' Field XML is emitted only after a height attribute has produced a height above 0. A
         ' field without a height attribute contributes nothing to the page.
         If iFieldHeight > 0 Then
-            newVariableName &= sXml
+            newElementXml &= sXml
         End If
         ' A field counts toward the section height only when it has display text, and the value it
         ' returns is its y offset plus its height. Example: y 5, a measured text height of 14 and

@@ -1,7 +1,7 @@
 Imports App.Strings
 
 Public Class YearEndSourceForm
-    Private _SourceTable As String
+    Private _SourceQuery As String
     Private _SourceSlctDT As DataTable
     Private SourceYear As Integer
     Private YearNum As String
@@ -15,9 +15,9 @@ Public Class YearEndSourceForm
 
         Me.Text = Application.ProductName & StringTable.GetString85()
 
-        _SourceTable = StringTable.GetString86()
+        _SourceQuery = StringTable.GetString86()
 
-        _SourceSlctDT = DatabaseModule.LoadTable(_SourceTable)
+        _SourceSlctDT = DatabaseModule.LoadTable(_SourceQuery)
         ' Needs at least one row; the year of its first row becomes SourceYear.
         SourceYear = CDate(_SourceSlctDT.Rows(0).Item(StringTable.GetString87())).Year
         ' With SourceYear Y, the earliest selectable date is 1 January of Y - 1.
@@ -30,9 +30,9 @@ Public Class YearEndSourceForm
     Private Function GetListExceptUpdated() As Boolean
         YearNum = DatePicker.Value.Year.ToString
 
-        _SourceTable = StringTable.GetString88() & YearNum
+        _SourceQuery = StringTable.GetString88() & YearNum
 
-        SourceGrid.DataSource = DatabaseModule.LoadTable(_SourceTable)
+        SourceGrid.DataSource = DatabaseModule.LoadTable(_SourceQuery)
         Dim IsNoExcept As Boolean
         ' Any row means that year's table still holds records, so nothing is dropped.
         If SourceGrid.Rows.Count > 0 Then
@@ -65,12 +65,12 @@ Public Class YearEndSourceForm
                 ' New tables are for the year after the picked one, so picking Y prepares Y + 1.
                 SourceYear = DatePicker.Value.Year + 1
 
-                _SourceTable = StringTable.GetString95() & SourceYear.ToString & StringTable.GetString96()
-                DatabaseModule.ExecuteCommand(_SourceTable)
+                _SourceQuery = StringTable.GetString95() & SourceYear.ToString & StringTable.GetString96()
+                DatabaseModule.ExecuteCommand(_SourceQuery)
 
                 'CREATE AND COPY NEW TABLE
-                _SourceTable = StringTable.GetString97()
-                DatabaseModule.ExecuteCommand(_SourceTable)
+                _SourceQuery = StringTable.GetString97()
+                DatabaseModule.ExecuteCommand(_SourceQuery)
 
                 MsgBox(StringTable.GetString98(), MsgBoxStyle.Information, StringTable.GetString90())
                 Me.Close()
