@@ -26,7 +26,7 @@ Public Class BackupForm
             ' state gates both.
             If RestoreButton.Enabled = True Then
                 If MsgBox(StringTable.GetString163() + BackupGrid.Item(StringTable.GetString141(), BackupGrid.CurrentRow.Index).Value.ToString + StringTable.GetString164(), vbYesNo + vbQuestion, StringTable.GetString93()) <> vbNo Then
-                    DatabaseSetup.CreateNamedTable(DatabaseModule.DataFolder + StringTable.GetString165() + BackupGrid.Item(StringTable.GetString141(), BackupGrid.CurrentRow.Index).Value.ToString)
+                    DatabaseSetup.RestoreDatabase(DatabaseModule.DataFolder + StringTable.GetString165() + BackupGrid.Item(StringTable.GetString141(), BackupGrid.CurrentRow.Index).Value.ToString)
                     MsgBox(StringTable.GetString166(), vbInformation, StringTable.GetString90())
                     ' Restart starts a new instance so the restored data is loaded from scratch,
                     ' and ExitThread ends this thread's message loop so the current instance does

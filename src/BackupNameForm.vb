@@ -21,7 +21,7 @@ Public Class BackupNameForm
             MsgBox(StringTable.GetString176(), MsgBoxStyle.Information, StringTable.GetString90())
             Me.txtBackup_Name.Focus()
         Else
-            Call DatabaseSetup.ExecuteOrReportError(DatabaseModule.DataFolder & StringTable.GetString165() & Me.txtBackup_Name.Text & StringTable.GetString177())
+            Call DatabaseSetup.BackupDatabase(DatabaseModule.DataFolder & StringTable.GetString165() & Me.txtBackup_Name.Text & StringTable.GetString177())
 
             Me._saved = True
 

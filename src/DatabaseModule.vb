@@ -257,7 +257,7 @@ Friend Module DatabaseModule
             ' The old file in the chosen slot is deleted before the new backup is written to it.
             If My.Computer.FileSystem.FileExists(backupPath) Then My.Computer.FileSystem.DeleteFile(backupPath)
 
-            DatabaseSetup.ExecuteOrReportError(backupPath)
+            DatabaseSetup.BackupDatabase(backupPath)
         End If
 
         Adapter.Dispose()

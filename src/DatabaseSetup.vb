@@ -47,9 +47,9 @@ Module DatabaseSetup
         SchemaInstaller.InstallTables()
     End Sub
 
-    Sub ExecuteOrReportError(ByVal tableName As String)
+    Sub BackupDatabase(ByVal backupPath As String)
         On Error GoTo errHandler
-        DatabaseModule.ExecuteCommand(StringTable.CachedString891() & DatabaseModule.ProductName & StringTable.CachedString892() & tableName & StringTable.GetString309())
+        DatabaseModule.ExecuteCommand(StringTable.CachedString891() & DatabaseModule.ProductName & StringTable.CachedString892() & backupPath & StringTable.GetString309())
 
         Exit Sub
 errHandler:
@@ -57,7 +57,7 @@ errHandler:
         Err.Description = StringTable.GetString102()
     End Sub
 
-    Sub CreateNamedTable(ByVal tableName As String)
+    Sub RestoreDatabase(ByVal backupPath As String)
         'awalnya masih berada pada database rumah
         DatabaseModule.Connection.Close()
         DatabaseModule.Connection.ConnectionString = DatabaseModule.BaseConnectionString
@@ -66,7 +66,7 @@ errHandler:
         DatabaseModule.ExecuteCommand(StringTable.CachedString887() & DatabaseModule.ProductName & StringTable.CachedString888())
 
         'Setelah instalasi selesai maka ddimasukkan ke biro
-        DatabaseModule.ExecuteCommand(StringTable.CachedString893() & DatabaseModule.ProductName & StringTable.CachedString894() & tableName & StringTable.CachedString895() & DatabaseModule.ProductName & StringTable.CachedString896() & DatabaseModule.DatabaseFolder & StringTable.GetString165() & DatabaseModule.ProductName & _
+        DatabaseModule.ExecuteCommand(StringTable.CachedString893() & DatabaseModule.ProductName & StringTable.CachedString894() & backupPath & StringTable.CachedString895() & DatabaseModule.ProductName & StringTable.CachedString896() & DatabaseModule.DatabaseFolder & StringTable.GetString165() & DatabaseModule.ProductName & _
         StringTable.CachedString897() & DatabaseModule.ProductName & StringTable.CachedString898() & DatabaseModule.DatabaseFolder & StringTable.GetString165() & DatabaseModule.ProductName & StringTable.CachedString899())
 
         DatabaseModule.ExecuteCommand(StringTable.CachedString887() & DatabaseModule.ProductName & StringTable.CachedString900())

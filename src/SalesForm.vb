@@ -97,8 +97,8 @@ Public Class SalesForm
     End Sub
 
     Private Sub MnuTutorial_Click(sender As Object, e As EventArgs) Handles MnuTutorial.Click
-        MainForm.ShowDialog()
-        MainForm.Dispose()
+        TutorialForm.ShowDialog()
+        TutorialForm.Dispose()
     End Sub
 
     Private Sub MnuAbout_Click(sender As Object, e As EventArgs) Handles MnuAbout.Click

@@ -15,9 +15,9 @@ Module SchemaInstaller
     End Sub
 
     Private Sub InsertDefaultData()
-        Dim as_biro As String
+        Dim todayLiteral As String
 
-        as_biro = StringTable.GetString309() & Format(Today, StringTable.GetString326()) & StringTable.CachedString908()
+        todayLiteral = StringTable.GetString309() & Format(Today, StringTable.GetString326()) & StringTable.CachedString908()
 
         DatabaseModule.ExecuteCommand(StringTable.CachedString909())
 
@@ -48,8 +48,8 @@ Module SchemaInstaller
 
         DatabaseModule.ExecuteCommand(StringTable.CachedString922())
 
-        DatabaseModule.ExecuteCommand(StringTable.CachedString923() & Replace(DatabaseModule.CustomerName, "'", "''") & StringTable.CachedString924() & Replace(DatabaseModule.UserName, "'", "''") & StringTable.CachedString925() & as_biro _
-        & StringTable.CachedString926() & as_biro & StringTable.CachedString926() & as_biro & StringTable.CachedString927() _
+        DatabaseModule.ExecuteCommand(StringTable.CachedString923() & Replace(DatabaseModule.CustomerName, "'", "''") & StringTable.CachedString924() & Replace(DatabaseModule.UserName, "'", "''") & StringTable.CachedString925() & todayLiteral _
+        & StringTable.CachedString926() & todayLiteral & StringTable.CachedString926() & todayLiteral & StringTable.CachedString927() _
         & My.Application.Info.Version.ToString() _
         & StringTable.CachedString928())
 

@@ -1,7 +1,7 @@
 Imports App.Strings
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class MainForm
+Partial Class TutorialForm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -283,7 +283,7 @@ Partial Class MainForm
         Me.UrlColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.UrlColumn.Visible = False
         '
-        'MainForm
+        'TutorialForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi

@@ -7,7 +7,7 @@ Imports System.Diagnostics
 Imports System.Windows.Forms
 Imports App.Strings
 
-Partial Public Class MainForm
+Partial Public Class TutorialForm
     Private notMaximized As Boolean
 
     Private Sub Panel1_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContentPanel.SizeChanged
@@ -16,7 +16,7 @@ Partial Public Class MainForm
 
     End Sub
    
-    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TutorialForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim line As String
 
         Me.Text = Application.ProductName + StringTable.CachedString851()

@@ -1,11 +1,11 @@
-Public Class MainFormTests
+Public Class TutorialFormTests
     <Fact>
     Public Sub TheTutorialListShowsTheTitleAndLinkOfEachLineWithASeparator()
         Dim separator As String = StringTable.CachedString853()
         Dim listFile As String = Windows.Forms.Application.StartupPath + StringTable.CachedString852()
         IO.File.WriteAllLines(listFile, {"Sales" & separator & "http://localhost/sales", "no separator",
                                          "Backup" & separator & "http://localhost/backup"})
-        Dim form As New MainForm
+        Dim form As New TutorialForm
         Try
             form.Show()
             Dim rows = form.TutorialGrid.Rows.Cast(Of Windows.Forms.DataGridViewRow)().Select(
